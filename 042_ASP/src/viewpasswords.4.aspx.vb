@@ -1,0 +1,5 @@
+Imports System.Net.Mail
+Partial Class passwords_Shared_viewpasswords
+    Inherits GridViewPage
+
+End Class
