@@ -1,0 +1,340 @@
+-- The site's database (SQLite), applied at application start (CREATE TABLE IF NOT EXISTS).
+-- Names are the ones the code reads (given SQL, DataRow/Eval reads, Session keys).
+-- Types: BOOLEAN is used for flags on purpose (SQLite NUMERIC affinity, stored as 0/1): System.Data.SQLite
+-- reads a column declared BOOLEAN as System.Boolean, which the pages' `= True`, `= "False"`, `.ToString() == "True"`
+-- and Convert.ToBoolean all accept; an INTEGER 1 fails `= True` (VB: True is -1) and throws on `= "True"`.
+-- Columns that Session_Start / login copy into Session are NOT NULL with a default: a DBNull in Session
+-- throws on the pages' `<> ""` comparisons. Dates are TEXT ('yyyy-MM-dd HH:mm:ss'); '' = none where the page tests "".
+
+-- [SystemSettings]: one row; every column is copied into Session under its name (SystemSetting.QuerySystemSettings).
+-- Read by: 018 (given SQL UPDATE NewVersionNo/NewBuildNo/LastUpdateCheck; most keys), 002, 005, 013, 014, 021, 025, 030, 033, 035, 038, 040, 042, 044, 048, 049 (service loads settings)
+CREATE TABLE IF NOT EXISTS [SystemSettings] (
+    SystemSettingID INTEGER PRIMARY KEY,
+    NewVersionNo TEXT NOT NULL DEFAULT '',
+    NewBuildNo TEXT NOT NULL DEFAULT '',
+    LastUpdateCheck TEXT NOT NULL DEFAULT '',
+    Version TEXT NOT NULL DEFAULT '',
+    BuildNo INTEGER NOT NULL DEFAULT 0,
+    ProposedBuildNo TEXT NOT NULL DEFAULT '',
+    ShowBuilNoToAllUsers BOOLEAN NOT NULL DEFAULT 1,
+    CheckForNewUpdates INTEGER NOT NULL DEFAULT 0,
+    ShowNewBuildsTo INTEGER NOT NULL DEFAULT 0,
+    ProxyServer TEXT NOT NULL DEFAULT '',
+    ProxyUserName TEXT NOT NULL DEFAULT '',
+    ProxyPassword TEXT NOT NULL DEFAULT '',
+    PageTitle TEXT NOT NULL DEFAULT '',
+    DialogTitle TEXT NOT NULL DEFAULT '',
+    DialogLogoFileName TEXT NOT NULL DEFAULT '',
+    CustomLogoFileName TEXT NOT NULL DEFAULT '',
+    BaseColor TEXT NOT NULL DEFAULT '',
+    BackgroundColor TEXT NOT NULL DEFAULT '',
+    NavigationMenuType TEXT NOT NULL DEFAULT 'H',
+    DisableMenusWithNoAccess BOOLEAN NOT NULL DEFAULT 0,
+    TrackingCodePosition INTEGER NOT NULL DEFAULT 0,
+    CultureInfo TEXT NOT NULL DEFAULT 'en-US',
+    ForceSSL BOOLEAN NOT NULL DEFAULT 0,
+    InactivityTimeout INTEGER NOT NULL DEFAULT 20,
+    RemoteInactivityTimeout INTEGER NOT NULL DEFAULT 20,
+    BruteForceAttempts INTEGER NOT NULL DEFAULT 5,
+    FormsBasedAuthentication BOOLEAN NOT NULL DEFAULT 0,
+    DisableFormsPasswordResets BOOLEAN NOT NULL DEFAULT 0,
+    ShowDomainsLoginScreens BOOLEAN NOT NULL DEFAULT 0,
+    AutoPopManualUserID BOOLEAN NOT NULL DEFAULT 0,
+    ADAnonymousEnabled BOOLEAN NOT NULL DEFAULT 0,
+    AllowADActions BOOLEAN NOT NULL DEFAULT 0,
+    DuoIntegrationKey TEXT NOT NULL DEFAULT '',
+    DuoSecretKey TEXT NOT NULL DEFAULT '',
+    DuoAPIHostName TEXT NOT NULL DEFAULT '',
+    DuoUsernameReadOnly BOOLEAN NOT NULL DEFAULT 0,
+    PassiveNode BOOLEAN NOT NULL DEFAULT 0,
+    SendHAAccessEmail INTEGER NOT NULL DEFAULT 0,
+    MaintenanceModeUserID TEXT NOT NULL DEFAULT '',
+    PolicyAlertOption TEXT NOT NULL DEFAULT '',
+    DisableGuidedTour BOOLEAN NOT NULL DEFAULT 0,
+    AutoClearClipboard TEXT NOT NULL DEFAULT '',
+    AutoHidePasswords TEXT NOT NULL DEFAULT '',
+    AutoHidePasswordsComplexity TEXT NOT NULL DEFAULT '',
+    AutoHidePasswordsLength TEXT NOT NULL DEFAULT '',
+    BadPasswordStrengthIndicator TEXT NOT NULL DEFAULT '',
+    UseRegExMatchingBadPasswords BOOLEAN NOT NULL DEFAULT 0,
+    PreventPersonalGenerator BOOLEAN NOT NULL DEFAULT 0,
+    PreventGeneratorChange BOOLEAN NOT NULL DEFAULT 0,
+    DefaultPasswordGenerator INTEGER NOT NULL DEFAULT 0,
+    PasswordGeneratorAPIKey TEXT NOT NULL DEFAULT '',
+    ExportSharedPasswordLists BOOLEAN NOT NULL DEFAULT 0,
+    APR_Shared_Enabled BOOLEAN NOT NULL DEFAULT 0,
+    SyncLinkedPasswordDeleteStatus BOOLEAN NOT NULL DEFAULT 0,
+    MailServer TEXT NOT NULL DEFAULT '',
+    MB_Password TEXT NOT NULL DEFAULT ''
+);
+INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
+
+-- [Users]: UserID is the 'DOMAIN\name' text key (Session("UserID")); local accounts have no '\'.
+-- Session-loaded columns (by name) at sign-in (Authenticate.QueryADAuthenticationDetails, part 025) / Session_Start (Windows sign-in).
+-- Read by: 001/018 (ReturnRSLScreen), 018 (FirstName, Surname, UserNavigationMenuType, ClickToOpenNavMenu, MenuPinned, HideNodes, FormsPassReset, UAPAccepted, APIKey),
+-- 014/042 (ShowTour, Notes_Visible, RecentActivity_Visible, ShowAccountTypeLabel), 017/030/032/035 (FirstName, Surname), 034 (HP_PasswordListID, HomePageIsFolder),
+-- 035/038 (UserCultureInfo), 025 (Password, LastLoginDate, DuoUserName, ResetPasswordFirstLogon), 032 (RemoteSessionAPIKey), 017 (QueryUsersForExporting)
+CREATE TABLE IF NOT EXISTS [Users] (
+    UserID TEXT PRIMARY KEY COLLATE NOCASE,
+    FirstName TEXT NOT NULL DEFAULT '',
+    Surname TEXT NOT NULL DEFAULT '',
+    EmailAddress TEXT NOT NULL DEFAULT '',
+    Password TEXT NOT NULL DEFAULT '',
+    ResetPasswordFirstLogon BOOLEAN NOT NULL DEFAULT 0,
+    FormsPassReset TEXT NOT NULL DEFAULT '',
+    LastLoginDate TEXT NOT NULL DEFAULT '',
+    APIKey TEXT NOT NULL DEFAULT '',
+    RemoteSessionAPIKey TEXT NOT NULL DEFAULT '',
+    DuoUserName TEXT NOT NULL DEFAULT '',
+    UAPAccepted BOOLEAN NOT NULL DEFAULT 0,
+    ReturnRSLScreen BOOLEAN NOT NULL DEFAULT 0,
+    UserNavigationMenuType TEXT NOT NULL DEFAULT '',
+    ClickToOpenNavMenu BOOLEAN NOT NULL DEFAULT 0,
+    MenuPinned BOOLEAN NOT NULL DEFAULT 0,
+    HideNodes BOOLEAN NOT NULL DEFAULT 0,
+    HP_PasswordListID INTEGER NOT NULL DEFAULT 0,
+    HomePageIsFolder BOOLEAN NOT NULL DEFAULT 0,
+    ShowTour BOOLEAN NOT NULL DEFAULT 1,
+    Notes_Visible BOOLEAN NOT NULL DEFAULT 1,
+    RecentActivity_Visible BOOLEAN NOT NULL DEFAULT 1,
+    ShowAccountTypeLabel BOOLEAN NOT NULL DEFAULT 0,
+    UserCultureInfo TEXT NOT NULL DEFAULT '',
+    AuthenticateUsingOption TEXT NOT NULL DEFAULT '19',
+    Enabled BOOLEAN NOT NULL DEFAULT 1
+);
+
+-- [SecurityGroups] + membership. Read by: 027 (SecurityGroup.QueryIfUserExistsInSecurityGroupsMembership; UserSGID), 017 (ExportSecurityGroupsMemberships_Admin), 009 (bulk permissions), 049 (AD sync)
+CREATE TABLE IF NOT EXISTS [SecurityGroups] (
+    SecurityGroupID INTEGER PRIMARY KEY AUTOINCREMENT,
+    SecurityGroupName TEXT NOT NULL
+);
+CREATE TABLE IF NOT EXISTS [SecurityGroupsMembership] (
+    SecurityGroupID INTEGER NOT NULL REFERENCES [SecurityGroups] (SecurityGroupID),
+    UserID TEXT NOT NULL COLLATE NOCASE REFERENCES [Users] (UserID),
+    PRIMARY KEY (SecurityGroupID, UserID)
+);
+
+-- [SecurityAdministrators]: one row per user or security group holding admin roles. A signed-in user's Session Role_* = OR over
+-- their own row and their groups' rows; UserIsAdministrator = any row applies. Read by: 027 (QuerySecurityAdmins / UpdateSecurityAdministratorRole),
+-- 007/017/019/021/027 (Session Role_*), 017 (SecurityAdministratorsReport_Admin), 018/022 (UserIsAdministrator)
+CREATE TABLE IF NOT EXISTS [SecurityAdministrators] (
+    SecurityAdminID INTEGER PRIMARY KEY AUTOINCREMENT,
+    UserSGType TEXT NOT NULL,
+    UserSGID TEXT NOT NULL,
+    UserSecurityGroup TEXT NOT NULL DEFAULT '',
+    Role_ADDomains BOOLEAN NOT NULL DEFAULT 0,
+    Role_Auditing BOOLEAN NOT NULL DEFAULT 0,
+    Role_BadPasswords BOOLEAN NOT NULL DEFAULT 0,
+    Role_EmailTemplates BOOLEAN NOT NULL DEFAULT 0,
+    Role_EmergencyAccess BOOLEAN NOT NULL DEFAULT 0,
+    Role_ExportPasswords BOOLEAN NOT NULL DEFAULT 0,
+    Role_Licensing BOOLEAN NOT NULL DEFAULT 0,
+    Role_PasswordGenerator BOOLEAN NOT NULL DEFAULT 0,
+    Role_PasswordLists BOOLEAN NOT NULL DEFAULT 0,
+    Role_PasswordStrengthPolicy BOOLEAN NOT NULL DEFAULT 0,
+    Role_Reporting BOOLEAN NOT NULL DEFAULT 0,
+    Role_SecurityAdministrators BOOLEAN NOT NULL DEFAULT 0,
+    Role_SecurityGroups BOOLEAN NOT NULL DEFAULT 0,
+    Role_SystemSettings BOOLEAN NOT NULL DEFAULT 0,
+    Role_UserAccounts BOOLEAN NOT NULL DEFAULT 0
+);
+
+-- [PasswordLists]: the navigation tree's nodes, folders AND password lists, in one ID space (see datamodel.md "Navigation tree"):
+-- a folder is a row with IsFolder = 1. ParentID = PasswordListID of the parent folder (0 = root). TreePath = path of the parent
+-- folders, '\' at the root, '\IT\Web' below (full path = TreePath & '\' & PasswordList, see 038 ReturnTreePath / 014 ReturnFullTreePath).
+-- Read by: 001 (given SQL: PasswordListID, PasswordList; fid permalink), 035 (given SQL join), 003, 004, 006, 011, 014, 031, 032, 034, 038, 042
+CREATE TABLE IF NOT EXISTS [PasswordLists] (
+    PasswordListID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordList TEXT NOT NULL,
+    Description TEXT NOT NULL DEFAULT '',
+    IsFolder BOOLEAN NOT NULL DEFAULT 0,
+    ParentID INTEGER NOT NULL DEFAULT 0,
+    TreePath TEXT NOT NULL DEFAULT '\',
+    PrivatePasswordList BOOLEAN NOT NULL DEFAULT 0,
+    ImageFileName TEXT NOT NULL DEFAULT '',
+    Guide TEXT NOT NULL DEFAULT '',
+    ShowGuide BOOLEAN NOT NULL DEFAULT 0,
+    PropagatePermissions BOOLEAN NOT NULL DEFAULT 0,
+    PreventDragDrop BOOLEAN NOT NULL DEFAULT 0,
+    PasswordStrengthPolicyID INTEGER NOT NULL DEFAULT 0,
+    PasswordGeneratorID INTEGER NOT NULL DEFAULT 0,
+    ProvideAccessReason BOOLEAN NOT NULL DEFAULT 0,
+    HidePasswords BOOLEAN NOT NULL DEFAULT 0,
+    PasswordResetEnabled BOOLEAN NOT NULL DEFAULT 0
+);
+
+-- [Passwords]. Password and the GenericFieldN flagged encrypted are stored encrypted (see datamodel.md); queries hand them back decrypted.
+-- Read by: 001 (given SQL: PasswordID, PasswordListID, Title, Deleted), 035 (given SQL: PasswordID, Title, PasswordListID, LinkID),
+-- 013/032 (Password.QueryPassword), 014 (3 password grids), 042 (password grid, GenericField1..10), 005/030 (add/edit), 011 (copy/move/link), 017 (reports)
+CREATE TABLE IF NOT EXISTS [Passwords] (
+    PasswordID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordListID INTEGER NOT NULL REFERENCES [PasswordLists] (PasswordListID),
+    Title TEXT NOT NULL DEFAULT '',
+    UserName TEXT NOT NULL DEFAULT '',
+    Description TEXT NOT NULL DEFAULT '',
+    Password TEXT NOT NULL DEFAULT '',
+    URL TEXT NOT NULL DEFAULT '',
+    Notes TEXT NOT NULL DEFAULT '',
+    DomainOrHost TEXT NOT NULL DEFAULT '',
+    ADDomainID INTEGER,
+    HostID INTEGER,
+    GenericField1 TEXT NOT NULL DEFAULT '',
+    GenericField2 TEXT NOT NULL DEFAULT '',
+    GenericField3 TEXT NOT NULL DEFAULT '',
+    GenericField4 TEXT NOT NULL DEFAULT '',
+    GenericField5 TEXT NOT NULL DEFAULT '',
+    GenericField6 TEXT NOT NULL DEFAULT '',
+    GenericField7 TEXT NOT NULL DEFAULT '',
+    GenericField8 TEXT NOT NULL DEFAULT '',
+    GenericField9 TEXT NOT NULL DEFAULT '',
+    GenericField10 TEXT NOT NULL DEFAULT '',
+    ExpiryDate TEXT,
+    LastUpdated TEXT,
+    LinkID INTEGER,
+    Deleted BOOLEAN NOT NULL DEFAULT 0,
+    PasswordResetEnabled BOOLEAN NOT NULL DEFAULT 0,
+    ScriptID INTEGER,
+    ValidationScriptID INTEGER,
+    HeartbeatEnabled BOOLEAN NOT NULL DEFAULT 0,
+    Unmanaged BOOLEAN NOT NULL DEFAULT 0,
+    RequiresCheckOut BOOLEAN NOT NULL DEFAULT 0,
+    CheckOutUserID TEXT NOT NULL DEFAULT '',
+    CheckInAt TEXT NOT NULL DEFAULT '',
+    ChangeOnCheckin BOOLEAN NOT NULL DEFAULT 0
+);
+
+-- [Permissions]: rights on a tree node (list or folder: PasswordListID) or on one password (PasswordID > 0; its PermissionID is the grids'
+-- PasswordACLID). Exactly one of UserID / SecurityGroupID is set. Permissions = 'V' view, 'M' modify, 'A' administrator.
+-- Read by: 014/042 (Permissions, PasswordACLID), 038 (Permissions, AccessExpiresAt), 046 (given SQL Permissions), 009 (bulk), 017 (permission reports), 004 (folder permissions)
+CREATE TABLE IF NOT EXISTS [Permissions] (
+    PermissionID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordListID INTEGER NOT NULL REFERENCES [PasswordLists] (PasswordListID),
+    PasswordID INTEGER NOT NULL DEFAULT 0,
+    UserID TEXT COLLATE NOCASE,
+    SecurityGroupID INTEGER,
+    Permissions TEXT NOT NULL,
+    AccessExpiresAt TEXT
+);
+
+-- [Auditing]: Audit.AddAuditing(Activity, Description, PasswordListID, PasswordID) (0 = none), AddHostAuditing(..., HostID).
+-- Read by: 017 (QueryAuditing_Admin_Reporting "General" = PasswordListID 0 / "Passwords"), 020 (audit grid: AuditDate, Description, PasswordID, PasswordListID), 042 (recent activity grid), 022 (count)
+CREATE TABLE IF NOT EXISTS [Auditing] (
+    AuditingID INTEGER PRIMARY KEY AUTOINCREMENT,
+    AuditDate TEXT NOT NULL,
+    UserID TEXT NOT NULL DEFAULT '',
+    Activity TEXT NOT NULL,
+    Description TEXT NOT NULL DEFAULT '',
+    PasswordListID INTEGER NOT NULL DEFAULT 0,
+    PasswordID INTEGER NOT NULL DEFAULT 0,
+    HostID TEXT NOT NULL DEFAULT ''
+);
+
+-- [AccessRequests]: given SQL in 046 (SELECT * ... WHERE AccessRequestID = ?). Read by: 046, 018 (PasswordList.QueryPendingAccessRequests), 038 (requests)
+CREATE TABLE IF NOT EXISTS [AccessRequests] (
+    AccessRequestID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordListID INTEGER NOT NULL,
+    PasswordID INTEGER NOT NULL DEFAULT 0,
+    PasswordList TEXT NOT NULL DEFAULT '',
+    Title TEXT NOT NULL DEFAULT '',
+    Permissions TEXT NOT NULL,
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    UserName TEXT NOT NULL DEFAULT '',
+    Reason TEXT NOT NULL DEFAULT '',
+    Status TEXT NOT NULL DEFAULT 'Pending'
+);
+
+-- [ADDomains]: given SQL in 025 (SELECT * ... WHERE ADDomainNetBIOS = ? ORDER BY DefaultDomain ASC, reads ADDomainLDAP).
+-- Read by: 025, 019 (ActiveDirectory.QueryADDomains / ToggleDefaultDomain / DomainInUse / DeleteADDomain), 008 (setup), 042 (Passwords.ADDomainID)
+CREATE TABLE IF NOT EXISTS [ADDomains] (
+    ADDomainID INTEGER PRIMARY KEY AUTOINCREMENT,
+    ADDomainNetBIOS TEXT NOT NULL COLLATE NOCASE,
+    ADDomainLDAP TEXT NOT NULL DEFAULT '',
+    DefaultDomain BOOLEAN NOT NULL DEFAULT 0
+);
+
+-- [PasswordStrengthPolicies]. Read by: 002 (QueryPasswordStrengthPolicy: PolicyName, PasswordStrengthPolicyID, PolicyDescription),
+-- 014 (grid columns), 005/030 (Session keys of the list's policy), 038 (PasswordStrengthPolicyID)
+CREATE TABLE IF NOT EXISTS [PasswordStrengthPolicies] (
+    PasswordStrengthPolicyID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PolicyName TEXT NOT NULL,
+    PolicyDescription TEXT NOT NULL DEFAULT '',
+    PreferredPasswordLength INTEGER NOT NULL DEFAULT 0,
+    MinimumLowerCaseCharacters INTEGER NOT NULL DEFAULT 0,
+    MinimumUpperCaseCharacters INTEGER NOT NULL DEFAULT 0,
+    MinimumNumericCharacters INTEGER NOT NULL DEFAULT 0,
+    MinimumSymbolCharacters INTEGER NOT NULL DEFAULT 0,
+    RequiresUpperAndLowerCase BOOLEAN NOT NULL DEFAULT 0,
+    CalculationWeightings TEXT NOT NULL DEFAULT ''
+);
+
+-- [PasswordGenerators]. Read by: 018/021 (QueryPasswordGenerators: GeneratorName, PasswordGeneratorID, GeneratorDescription),
+-- 036 (policy view; option columns named as its controls), 030 (GeneratePassword by generator ID)
+CREATE TABLE IF NOT EXISTS [PasswordGenerators] (
+    PasswordGeneratorID INTEGER PRIMARY KEY AUTOINCREMENT,
+    GeneratorName TEXT NOT NULL,
+    GeneratorDescription TEXT NOT NULL DEFAULT '',
+    IncludeAlphaSpecial BOOLEAN NOT NULL DEFAULT 1,
+    MinLength INTEGER NOT NULL DEFAULT 12,
+    MaxLength INTEGER NOT NULL DEFAULT 12,
+    LowerCaseChars BOOLEAN NOT NULL DEFAULT 1,
+    UpperCaseChars BOOLEAN NOT NULL DEFAULT 1,
+    NumberChars BOOLEAN NOT NULL DEFAULT 1,
+    IncludeHigherAlphaRatio BOOLEAN NOT NULL DEFAULT 0,
+    IncludeAmbiguousChars BOOLEAN NOT NULL DEFAULT 0,
+    PG_ExcludeChars TEXT NOT NULL DEFAULT '',
+    IncludeSpecialChars BOOLEAN NOT NULL DEFAULT 0,
+    SpecialChars TEXT NOT NULL DEFAULT '',
+    IncludeBrackets BOOLEAN NOT NULL DEFAULT 0,
+    BracketChars TEXT NOT NULL DEFAULT '',
+    GeneratePattern BOOLEAN NOT NULL DEFAULT 0,
+    Pattern TEXT NOT NULL DEFAULT '',
+    IncludeWordPhrases BOOLEAN NOT NULL DEFAULT 0,
+    NumberOfWords INTEGER NOT NULL DEFAULT 0,
+    MaxWordLength INTEGER NOT NULL DEFAULT 0,
+    PrefixAppend TEXT NOT NULL DEFAULT 'P',
+    SeparateWords TEXT NOT NULL DEFAULT 'D'
+);
+
+-- [PasswordListTemplates]: the 29 values PasswordListTemplate.AddPasswordListTemplate writes (002), in its argument order; 028 edits them,
+-- 026 lists them (DefaultPasswordListTemplate combos).
+CREATE TABLE IF NOT EXISTS [PasswordListTemplates] (
+    PasswordListTemplateID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordList TEXT NOT NULL,
+    Description TEXT NOT NULL DEFAULT '',
+    ImageFileName TEXT NOT NULL DEFAULT '',
+    Guide TEXT NOT NULL DEFAULT '',
+    AllowExport BOOLEAN NOT NULL DEFAULT 0,
+    TimeBasedAccessRequired BOOLEAN NOT NULL DEFAULT 0,
+    HandshakeApprovalRequired BOOLEAN NOT NULL DEFAULT 0,
+    PasswordStrengthPolicyID INTEGER NOT NULL DEFAULT 0,
+    PasswordGeneratorID TEXT NOT NULL DEFAULT '',
+    CodePage TEXT NOT NULL DEFAULT '',
+    PreventPasswordReuse INTEGER NOT NULL DEFAULT 0,
+    AuthenticationType INTEGER NOT NULL DEFAULT 0,
+    AuthenticationPerSession BOOLEAN NOT NULL DEFAULT 0,
+    Password TEXT NOT NULL DEFAULT '',
+    PreventExpiryDateModification BOOLEAN NOT NULL DEFAULT 0,
+    SetExpiryDate INTEGER NOT NULL DEFAULT 0,
+    ResetExpiryDate INTEGER NOT NULL DEFAULT 0,
+    PreventDragDrop BOOLEAN NOT NULL DEFAULT 0,
+    PreventBadPasswordUse BOOLEAN NOT NULL DEFAULT 0,
+    ProvideAccessReason BOOLEAN NOT NULL DEFAULT 0,
+    ShowActiveDirectoryActions BOOLEAN NOT NULL DEFAULT 0,
+    EnablePasswordResetSchedule BOOLEAN NOT NULL DEFAULT 0,
+    PasswordResetTime TEXT NOT NULL DEFAULT '',
+    AddDaysToExpiryDate INTEGER NOT NULL DEFAULT 0,
+    PasswordResetEnabled BOOLEAN NOT NULL DEFAULT 0,
+    ForcePasswordGenerator BOOLEAN NOT NULL DEFAULT 0,
+    HidePasswords BOOLEAN NOT NULL DEFAULT 0,
+    ShowGuide BOOLEAN NOT NULL DEFAULT 0
+);
+
+-- [DebugInfo]: Common.AddDebugInfoData(DebugType, DebugInfo, Severity), called by 001, 013, 018, 035, 046 (as already in site/App_Data/Schema.sql).
+CREATE TABLE IF NOT EXISTS [DebugInfo] (
+    DebugInfoID INTEGER PRIMARY KEY AUTOINCREMENT,
+    DebugType TEXT,
+    DebugInfo TEXT,
+    Severity TEXT,
+    UserID TEXT,
+    DateTime TEXT
+);
