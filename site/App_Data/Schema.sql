@@ -64,7 +64,9 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     ExportSharedPasswordLists BOOLEAN NOT NULL DEFAULT 0,
     APR_Shared_Enabled BOOLEAN NOT NULL DEFAULT 0,
     SyncLinkedPasswordDeleteStatus BOOLEAN NOT NULL DEFAULT 0,
-    MailServer TEXT NOT NULL DEFAULT '',
+    MailServer TEXT NOT NULL DEFAULT '127.0.0.1',
+    MailServerPort INTEGER NOT NULL DEFAULT 25,
+    FromEmailAddress TEXT NOT NULL DEFAULT 'passwords@localhost',
     MB_Password TEXT NOT NULL DEFAULT ''
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
@@ -327,6 +329,15 @@ CREATE TABLE IF NOT EXISTS [PasswordListTemplates] (
     ForcePasswordGenerator BOOLEAN NOT NULL DEFAULT 0,
     HidePasswords BOOLEAN NOT NULL DEFAULT 0,
     ShowGuide BOOLEAN NOT NULL DEFAULT 0
+);
+
+-- [QueuedEmails]: e-mails that could not be sent yet; the service sends them (Email.SendEmail queues on failure).
+CREATE TABLE IF NOT EXISTS [QueuedEmails] (
+    QueuedEmailID INTEGER PRIMARY KEY AUTOINCREMENT,
+    ToAddress TEXT NOT NULL,
+    Subject TEXT NOT NULL DEFAULT '',
+    Body TEXT NOT NULL DEFAULT '',
+    QueuedAt TEXT NOT NULL
 );
 
 -- [DebugInfo]: Common.AddDebugInfoData(DebugType, DebugInfo, Severity), called by 001, 013, 018, 035, 046 (as already in site/App_Data/Schema.sql).
