@@ -569,7 +569,7 @@ Public Class logins_duoad
                         Authenticate.QueryADAuthenticationDetails(Session("UserID"), False, True)
                         SystemSetting.QuerySystemSettings()
                         Audit.AddAuditing("Login Attempt Succeeded", "Successful 'Duo Push Authentication' login for UserID '" & Session("UserID") & "' from the IP Address '" & Common.GetIPAddress & "'.", 0, 0)
-                        User.UpdateLastLoginDate(Session("UserID"))
+                        Passwordstate.User.UpdateLastLoginDate(Session("UserID"))
 
 
                         Session.Remove("DuoIntegrationKey")
@@ -785,7 +785,7 @@ Public Class logins_duoad
                 Session("UserID") = Username
 
                 ' Update the tblUsers tables LastLoginDate field
-                User.UpdateLastLoginDate(Session("UserID"))
+                Passwordstate.User.UpdateLastLoginDate(Session("UserID"))
 
                 ' Get AD Authentication details
                 Authenticate.QueryADAuthenticationDetails(HttpContext.Current.Session("UserID"), True, True)

@@ -27,6 +27,11 @@ Namespace Passwordstate
             Database.Execute("INSERT INTO [DebugInfo] (DebugType, DebugInfo, Severity, UserID, DateTime) VALUES (?, ?, ?, ?, ?)", DebugType, DebugInfo, Severity, UserID, Now())
         End Sub
 
+        ''' <summary>The client's IP address.</summary>
+        Public Shared Function GetIPAddress() As String
+            Return HttpContext.Current.Request.UserHostAddress
+        End Function
+
     End Class
 
 End Namespace

@@ -13,8 +13,8 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     NewVersionNo TEXT NOT NULL DEFAULT '',
     NewBuildNo TEXT NOT NULL DEFAULT '',
     LastUpdateCheck TEXT NOT NULL DEFAULT '',
-    Version TEXT NOT NULL DEFAULT '',
-    BuildNo INTEGER NOT NULL DEFAULT 0,
+    Version TEXT NOT NULL DEFAULT '7',
+    BuildNo TEXT NOT NULL DEFAULT '7721',
     ProposedBuildNo TEXT NOT NULL DEFAULT '',
     ShowBuilNoToAllUsers BOOLEAN NOT NULL DEFAULT 1,
     CheckForNewUpdates INTEGER NOT NULL DEFAULT 0,
@@ -349,3 +349,17 @@ CREATE TABLE IF NOT EXISTS [DebugInfo] (
     UserID TEXT,
     DateTime TEXT
 );
+
+-- [EmergencyAccess]: one row; the Emergency Access password, encrypted ('' = not set). Read by: 043 (EmergencyAccess.QueryEmergencyAccessPassword, decrypted)
+CREATE TABLE IF NOT EXISTS [EmergencyAccess] (
+    EmergencyAccessID INTEGER PRIMARY KEY,
+    EA_Password TEXT NOT NULL DEFAULT ''
+);
+INSERT OR IGNORE INTO [EmergencyAccess] (EmergencyAccessID) VALUES (1);
+
+-- [AuthorizedWebServers]: the GUID1 values (web.config appSettings) of the registered web servers; the session start sends a server whose
+-- GUID1 is not here to 043, which registers it (WebServer.WriteGUID1ToWebConfigFile). The row below registers the GUID1 of the site as shipped.
+CREATE TABLE IF NOT EXISTS [AuthorizedWebServers] (
+    GUID1 TEXT PRIMARY KEY
+);
+INSERT OR IGNORE INTO [AuthorizedWebServers] (GUID1) VALUES ('30800fd3-96e0-4c0a-b6cd-100b7485980b');

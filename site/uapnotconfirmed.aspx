@@ -1,4 +1,4 @@
-<%@ Page Language="vb" AutoEventWireup="false" Inherits="uapnotconfirmed" CodeFile="uapnotconfirmed.aspx.vb" EnableViewState="true" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="C#" AutoEventWireup="false" Inherits="uapnotconfirmed" EnableViewState="true" ViewStateEncryptionMode="Always" %>
 <%@ Register Assembly="Telerik.Web.UI" Namespace="Telerik.Web.UI" TagPrefix="telerik" %>
 
 <!DOCTYPE html>
