@@ -120,6 +120,7 @@ public partial class passwords_templates_add : System.Web.UI.Page
             // Passing false to Redirect does not end the request. Execution carries on past this
             // branch to the default selection and Dispose below.
             Response.Redirect("/error/recordnotfound.aspx", false);
+            return;
         }
         else
         {
@@ -150,6 +151,7 @@ public partial class passwords_templates_add : System.Web.UI.Page
     /// </summary>
     protected void SaveButton_Click(object sender, EventArgs e)
     {
+        if (!Page.IsValid) return;
         int PasswordListTemplateID = 0;
         int PreventPasswordReuseCount = 0;
 

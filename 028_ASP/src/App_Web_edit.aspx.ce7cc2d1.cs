@@ -113,7 +113,7 @@ namespace ASP {
         /// Static invoke with a null target; the parameter array must match the helper's signature
         /// or Invoke throws at runtime.
         /// </summary>
-        private void __PageInspector_SetTraceData(object[] parameters) {
+        private void __PageInspector_SetTraceData(params object[] parameters) {
             if ((passwords_templates_edit_aspx.__PageInspector_SetTraceDataMethod != null)) {
                 passwords_templates_edit_aspx.__PageInspector_SetTraceDataMethod.Invoke(null, parameters);
             }
