@@ -25,11 +25,21 @@ public static class Program
         while (true)
         {
             // the app domain restarts when web.config or bin/ changes: start a new one then
+            // Mono does not always restart the app when the site saves its own web.config: the host watches it too
+            string config = Path.Combine(dir, "web.config");
+            DateTime stamp = File.GetLastWriteTimeUtc(config);
             var l = (Listener)ApplicationHost.CreateApplicationHost(typeof(Listener), "/", dir);
             l.Start(port, user, dir);
             if (first) Console.WriteLine("Listening on http://127.0.0.1:" + port + "/");
             first = false;
-            try { while (true) { Thread.Sleep(500); l.Ping(); } }
+            try
+            {
+                while (true)
+                {
+                    Thread.Sleep(500); l.Ping();
+                    if (File.GetLastWriteTimeUtc(config) != stamp) l.Unload();
+                }
+            }
             catch (AppDomainUnloadedException) { }
             catch (System.Runtime.Remoting.RemotingException) { }
         }
@@ -43,7 +53,18 @@ public class Listener : MarshalByRefObject
 
     public override object InitializeLifetimeService() { return null; }
 
+    internal int busy;
+
     public void Ping() { }
+
+    /// <summary>Stops taking requests, lets those in flight finish, then unloads this app domain.</summary>
+    public void Unload()
+    {
+        http.Close();
+        while (Volatile.Read(ref busy) > 0) Thread.Sleep(50);
+        HttpRuntime.UnloadAppDomain();
+        while (true) Thread.Sleep(500);
+    }
 
     public void Start(int port, string user, string dir)
     {
@@ -70,6 +91,7 @@ public class Listener : MarshalByRefObject
     void Serve(HttpListenerContext c)
     {
         var wr = new WorkerRequest(this, c);
+        Interlocked.Increment(ref busy);
         try { HttpRuntime.ProcessRequest(wr); }
         catch (Exception e)
         {
@@ -202,6 +224,7 @@ class WorkerRequest : SimpleWorkerRequest
     public override void EndOfRequest()
     {
         if (Interlocked.Exchange(ref done, 1) != 0) return;
+        Interlocked.Decrement(ref host.busy);
         Console.WriteLine(ctx.Request.HttpMethod + " " + rawUrl + " " + status);
         try { resp.Close(); } catch { }
         if (endCb != null) endCb(this, endData);
