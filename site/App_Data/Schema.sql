@@ -247,11 +247,14 @@ CREATE TABLE IF NOT EXISTS [AccessRequests] (
 
 -- [ADDomains]: given SQL in 025 (SELECT * ... WHERE ADDomainNetBIOS = ? ORDER BY DefaultDomain ASC, reads ADDomainLDAP).
 -- Read by: 025, 019 (ActiveDirectory.QueryADDomains / ToggleDefaultDomain / DomainInUse / DeleteADDomain), 008 (setup), 042 (Passwords.ADDomainID)
+-- ADReadUserID / ADReadPassword (encrypted): the domain's "Read" account that queries AD users and groups (008 setup).
 CREATE TABLE IF NOT EXISTS [ADDomains] (
     ADDomainID INTEGER PRIMARY KEY AUTOINCREMENT,
     ADDomainNetBIOS TEXT NOT NULL COLLATE NOCASE,
     ADDomainLDAP TEXT NOT NULL DEFAULT '',
-    DefaultDomain BOOLEAN NOT NULL DEFAULT 0
+    DefaultDomain BOOLEAN NOT NULL DEFAULT 0,
+    ADReadUserID TEXT NOT NULL DEFAULT '',
+    ADReadPassword TEXT NOT NULL DEFAULT ''
 );
 
 -- [PasswordStrengthPolicies]. Read by: 002 (QueryPasswordStrengthPolicy: PolicyName, PasswordStrengthPolicyID, PolicyDescription),
