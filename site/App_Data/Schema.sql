@@ -483,3 +483,24 @@ CREATE TABLE IF NOT EXISTS [FeaturePermissions] (
     UserSGType TEXT NOT NULL,
     UserSGID TEXT NOT NULL DEFAULT ''
 );
+
+-- [Documents]: files attached to a password record (035: Document.QueryPasswordDocuments / QueryPasswordDocument / DeleteDocument).
+CREATE TABLE IF NOT EXISTS [Documents] (
+    DocumentID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordID INTEGER NOT NULL,
+    DocumentName TEXT NOT NULL,
+    DocumentContent TEXT NOT NULL DEFAULT '',
+    Modified DATETIME NOT NULL
+);
+
+-- [FavoritePasswords] / [FavoritePasswordLists]: the signed-in user's favourites (042 toggles them; the grids' FavoritePasswordID).
+CREATE TABLE IF NOT EXISTS [FavoritePasswords] (
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    PasswordID INTEGER NOT NULL,
+    PRIMARY KEY (UserID, PasswordID)
+);
+CREATE TABLE IF NOT EXISTS [FavoritePasswordLists] (
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    PasswordListID INTEGER NOT NULL,
+    PRIMARY KEY (UserID, PasswordListID)
+);
