@@ -137,7 +137,7 @@ Partial Public Class passwords_validationscripts_testscript
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents Title As Global.System.Web.UI.WebControls.TextBox
+    Protected Title As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''URLDiv control.

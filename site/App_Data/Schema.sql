@@ -480,3 +480,11 @@ CREATE TABLE IF NOT EXISTS [FeaturePermissions] (
     UserSGType TEXT NOT NULL,
     UserSGID TEXT NOT NULL DEFAULT ''
 );
+
+-- [PasswordValidationScripts]: PowerShell scripts that validate a password against its host (Passwords.ValidationScriptID).
+-- Read by: 045 (ValidationScript.QueryValidationScript / UpdateValidationScript)
+CREATE TABLE IF NOT EXISTS [PasswordValidationScripts] (
+    ValidationScriptID INTEGER PRIMARY KEY AUTOINCREMENT,
+    ScriptName TEXT NOT NULL,
+    Script TEXT NOT NULL DEFAULT ''
+);

@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="testscript.aspx.vb" Inherits="passwords_validationscripts_testscript" EnableViewState="True" ValidateRequest="false" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="C#" AutoEventWireup="false" CodeBehind="testscript.aspx.vb" Inherits="passwords_validationscripts_testscript" EnableViewState="True" ValidateRequest="false" ViewStateEncryptionMode="Always" %>
 
 <!DOCTYPE html>
 
@@ -45,7 +45,7 @@
     </style>
 
     <telerik:RadCodeBlock ID="RadCodeBlock2" runat="server">
-    <!--<%=Session("PassiveNode")%>-->
+    <!--<%=Session["PassiveNode"]%>-->
     </telerik:RadCodeBlock>
 
     <title></title>
