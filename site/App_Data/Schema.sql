@@ -491,3 +491,16 @@ CREATE TABLE IF NOT EXISTS [PasswordValidationScripts] (
     ScriptName TEXT NOT NULL,
     Script TEXT NOT NULL DEFAULT ''
 );
+
+-- [Hosts]: the hosts that remote sessions are launched to. Read by: 032 (Host.QueryHostsForRemoteSessionLaunch: CombinedHostName = HostName
+-- with its OperatingSystem, HostID; Host.QueryHosts: HostName, RemoteConnectionType RDP/SSH/Telnet/VNC, RemoteConnectionPortNumber, RemoteConnectionParameters)
+CREATE TABLE IF NOT EXISTS [Hosts] (
+    HostID INTEGER PRIMARY KEY AUTOINCREMENT,
+    HostName TEXT NOT NULL,
+    HostType TEXT NOT NULL DEFAULT '',
+    OperatingSystem TEXT NOT NULL DEFAULT '',
+    Tag TEXT NOT NULL DEFAULT '',
+    RemoteConnectionType TEXT NOT NULL DEFAULT 'RDP',
+    RemoteConnectionPortNumber TEXT NOT NULL DEFAULT '3389',
+    RemoteConnectionParameters TEXT NOT NULL DEFAULT ''
+);

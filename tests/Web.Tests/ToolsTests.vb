@@ -1,3 +1,4 @@
+Imports System.Security.Cryptography
 Imports Xunit
 
 ' Issue 12: the tools pages (013 and 039 self-destruct messages, 010 and 032 remote session launcher, 045 validation script
@@ -11,6 +12,49 @@ Public Class ToolsTests
         Me.site = site
         site.Execute("INSERT OR IGNORE INTO [Users] (UserID, FirstName, Surname, EmailAddress) VALUES ('TESTDOMAIN\admin', 'Ada', 'Admin', 'ada@localhost')")
         site.Cookies = New Net.CookieContainer()
+    End Sub
+
+    ' The key the site encrypts with at rest: its two split secrets (web.config) joined.
+    Private Function SiteKey() As Byte()
+        Dim app = XElement.Load(IO.Path.Combine(site.Dir, "web.config")).<appSettings>.<add>
+        Dim s1 = Convert.FromBase64String(app.First(Function(a) a.@key = "Secret1").@value), s2 = Convert.FromBase64String(app.First(Function(a) a.@key = "Secret2").@value)
+        Return s1.Select(Function(b, i) CByte(b Xor s2(i))).ToArray()
+    End Function
+
+    ' A value stored as the site stores it: AES, IV first, Base64.
+    Private Function Encrypt(plain As String) As String
+        Using a = Aes.Create()
+            a.Key = SiteKey()
+            Dim data = Text.Encoding.UTF8.GetBytes(plain)
+            Return Convert.ToBase64String(a.IV.Concat(a.CreateEncryptor().TransformFinalBlock(data, 0, data.Length)).ToArray())
+        End Using
+    End Function
+
+    ' A password record in a list of its own, made the current password of the session (through its permalink).
+    Private Function SelectPassword(userName As String, password As String, Optional provideReason As Boolean = False) As Object
+        Dim list = site.Scalar("INSERT INTO [PasswordLists] (PasswordList, ProvideAccessReason) VALUES ('Servers', ?); SELECT last_insert_rowid()", provideReason)
+        Dim id = site.Scalar("INSERT INTO [Passwords] (PasswordListID, Title, Description, UserName, Password) VALUES (?, 'Web root', 'web & db', ?, ?); SELECT last_insert_rowid()", list, userName, Encrypt(password))
+        site.Get(site.Get("/pid=" & id).Location)
+        Return id
+    End Function
+
+    Private Shared Function XorText(key As String, text As String) As String
+        Return New String(text.Select(Function(c, i) ChrW(AscW(c) Xor AscW(key(i Mod key.Length)))).ToArray())
+    End Function
+
+    <Fact>
+    Public Sub ManualLaunchBuildsTheConnectionOfThePickedHostAndAuditsIt()
+        site.Execute("UPDATE [Users] SET RemoteSessionAPIKey = 'K3y' WHERE UserID = 'TESTDOMAIN\admin'")
+        Dim id = SelectPassword("root", "S3cret")
+        Dim host = site.Scalar("INSERT INTO [Hosts] (HostName, RemoteConnectionType, RemoteConnectionPortNumber, RemoteConnectionParameters) VALUES ('web01', 'SSH', '2222', '-v'); SELECT last_insert_rowid()")
+        Dim p = site.Get("/remotesessionlauncher/manuallaunchwithcredentials.aspx?width=800&height=600&top=0&left=0")
+        p = site.PostBack(p, "QueryHostButton", New Dictionary(Of String, String) From {{"HostID", host.ToString()}})
+        Assert.Equal("SSH", p.Fields("RemoteConnectionType"))
+        p = site.PostBack(p, "LaunchButton")
+        Dim connection = Text.RegularExpressions.Regex.Match(p.Html, "openConnection\('psssh://(.*?):([^:']*)','800','600','0','0'\);", Text.RegularExpressions.RegexOptions.Singleline)
+        Assert.Equal("web01:2222:-v:root:S3cret", XorText("K3y", connection.Groups(1).Value))
+        Assert.Equal("TESTDOMAIN\admin", XorText("9119", connection.Groups(2).Value))
+        Assert.Equal(host, site.Scalar("SELECT CAST(HostID AS INTEGER) FROM [Auditing] WHERE Activity = 'Remote Session Connection' AND PasswordID = ? AND Description LIKE '%to Host ''web01'' using credential ''\ -> root''.'", id))
     End Sub
 
     <Fact>
