@@ -504,3 +504,28 @@ CREATE TABLE IF NOT EXISTS [Hosts] (
     RemoteConnectionPortNumber TEXT NOT NULL DEFAULT '3389',
     RemoteConnectionParameters TEXT NOT NULL DEFAULT ''
 );
+
+-- [EmailTemplates]: the HTML bodies of the e-mails and messages the site composes, one a category. Read by: 013 (EmailTemplate.QueryEmailTemplateByCategory:
+-- "Self Destruct Message Content", its placeholders [Title] [Description] [UserName] [Updated When Message Sent - Do Not Alter])
+CREATE TABLE IF NOT EXISTS [EmailTemplates] (
+    EmailTemplateID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Category TEXT NOT NULL,
+    EmailBody TEXT NOT NULL DEFAULT ''
+);
+INSERT OR IGNORE INTO [EmailTemplates] (EmailTemplateID, Category, EmailBody) VALUES (1, 'Self Destruct Message Content',
+    '<p>Title: [Title]</p><p>Description: [Description]</p><p>UserName: [UserName]</p><p>Password: [Updated When Message Sent - Do Not Alter]</p>');
+
+-- [SelfDestructMessages]: messages readable through their URL GUID until ExpiresAt or for NoViews views; Message is stored encrypted.
+-- Written by: 013 (SelfDestruct.AddSelfDestructMessage; PasswordID/PasswordListID 0 when the message shares no password record)
+CREATE TABLE IF NOT EXISTS [SelfDestructMessages] (
+    SelfDestructID INTEGER PRIMARY KEY AUTOINCREMENT,
+    URLGuid TEXT NOT NULL,
+    Message TEXT NOT NULL DEFAULT '',
+    ExpiresAt TEXT NOT NULL,
+    NoViews INTEGER NOT NULL DEFAULT 1,
+    PasswordID INTEGER NOT NULL DEFAULT 0,
+    PasswordListID INTEGER NOT NULL DEFAULT 0,
+    Reason TEXT NOT NULL DEFAULT '',
+    UserID TEXT NOT NULL DEFAULT '',
+    DateCreated TEXT NOT NULL
+);

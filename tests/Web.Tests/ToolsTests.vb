@@ -30,6 +30,14 @@ Public Class ToolsTests
         End Using
     End Function
 
+    Private Function Decrypt(stored As String, Optional key As Byte() = Nothing) As String
+        Dim data = Convert.FromBase64String(stored)
+        Using a = Aes.Create()
+            a.Key = If(key, SiteKey()) : a.IV = data.Take(16).ToArray()
+            Return Text.Encoding.UTF8.GetString(a.CreateDecryptor().TransformFinalBlock(data, 16, data.Length - 16))
+        End Using
+    End Function
+
     ' A password record in a list of its own, made the current password of the session (through its permalink).
     Private Function SelectPassword(userName As String, password As String, Optional provideReason As Boolean = False) As Object
         Dim list = site.Scalar("INSERT INTO [PasswordLists] (PasswordList, ProvideAccessReason) VALUES ('Servers', ?); SELECT last_insert_rowid()", provideReason)
@@ -55,6 +63,49 @@ Public Class ToolsTests
         Assert.Equal("web01:2222:-v:root:S3cret", XorText("K3y", connection.Groups(1).Value))
         Assert.Equal("TESTDOMAIN\admin", XorText("9119", connection.Groups(2).Value))
         Assert.Equal(host, site.Scalar("SELECT CAST(HostID AS INTEGER) FROM [Auditing] WHERE Activity = 'Remote Session Connection' AND PasswordID = ? AND Description LIKE '%to Host ''web01'' using credential ''\ -> root''.'", id))
+    End Sub
+
+    Private Function LastMessage() As DataRow
+        Return site.Query("SELECT * FROM [SelfDestructMessages] ORDER BY SelfDestructID DESC LIMIT 1").Rows(0)
+    End Function
+
+    <Fact>
+    Public Sub SelfDestructMessageIsStoredEncryptedWithItsExpiryAndViews()
+        Dim p = site.PostBack(site.Get("/selfdestructcreate/createmessage.aspx"), "CreateButton", New Dictionary(Of String, String) From {
+            {"RadEditor1", "<p>the code is 1234</p>"}, {"ExpiresAt", "1440"}, {"NoViews", "3"}})
+        Dim m = LastMessage()
+        Assert.Equal("/selfdestructcreate/sendemail.aspx?SelfDestructURL=" & m("URLGuid") & "&ExpiresIn=1+Day", p.Location)
+        Assert.Equal("<p>the code is 1234</p>", Decrypt(m("Message")))
+        Assert.Equal(3L, m("NoViews"))
+        Assert.InRange(DateTime.Parse(m("ExpiresAt")), Now.AddMinutes(1439), Now.AddMinutes(1441))
+    End Sub
+
+    <Fact>
+    Public Sub SelfDestructMessageOfAPasswordFillsTheSanitisedTemplateAndNeedsTheReason()
+        site.Execute("UPDATE [EmailTemplates] SET EmailBody = EmailBody || '<img src=""x.png"" onerror=""alert(1)"">' WHERE Category = 'Self Destruct Message Content'")
+        Dim id = SelectPassword("root", "p<w>d", provideReason:=True)
+        Dim p = site.Get("/selfdestructcreate/createmessage.aspx?For=PasswordRecord")
+        Assert.Contains("<p>Description: web &amp; db</p><p>UserName: root</p><p>Password: [Updated When Message Sent - Do Not Alter]</p><img src=""x.png"">", p.Fields("RadEditor1"))
+        Assert.Contains("You must first specify a reason", site.PostBack(p, "CreateButton").Html)
+        p = site.PostBack(p, "CreateButton", New Dictionary(Of String, String) From {{"Reason", "handover"}})
+        Dim m = LastMessage()
+        Assert.Contains("<p>Password: p&lt;w&gt;d</p>", Decrypt(m("Message")))
+        Assert.Equal({id, "handover"}, {m("PasswordID"), m("Reason")})
+    End Sub
+
+    <Fact>
+    Public Sub BlankSelfDestructMessageIsRefused()
+        Dim count = site.Scalar("SELECT COUNT(*) FROM [SelfDestructMessages]")
+        Dim p = site.PostBack(site.Get("/selfdestructcreate/createmessage.aspx"), "CreateButton", New Dictionary(Of String, String) From {{"RadEditor1", ""}})
+        Assert.Contains("You must first type your message to be encrypted.", p.Html)
+        Assert.Equal(count, site.Scalar("SELECT COUNT(*) FROM [SelfDestructMessages]"))
+    End Sub
+
+    <Fact>
+    Public Sub SelfDestructMessageOfAnUnknownPasswordGoesToRecordNotFound()
+        Dim id = SelectPassword("root", "x")
+        site.Execute("UPDATE [Passwords] SET Deleted = 1 WHERE PasswordID = ?", id)
+        Assert.Equal("/error/recordnotfound.aspx", site.Get("/selfdestructcreate/createmessage.aspx?For=PasswordRecord").Location)
     End Sub
 
     <Fact>
