@@ -529,3 +529,9 @@ CREATE TABLE IF NOT EXISTS [SelfDestructMessages] (
     UserID TEXT NOT NULL DEFAULT '',
     DateCreated TEXT NOT NULL
 );
+
+-- [UpgradeSteps]: the upgrade steps done. Written by: 016 (Upgrade.CompleteReEncryption, step "Re-Encrypt Data 7580")
+CREATE TABLE IF NOT EXISTS [UpgradeSteps] (
+    UpgradeStep TEXT PRIMARY KEY,
+    CompletedAt TEXT NOT NULL
+);

@@ -14,34 +14,10 @@ Public Class ToolsTests
         site.Cookies = New Net.CookieContainer()
     End Sub
 
-    ' The key the site encrypts with at rest: its two split secrets (web.config) joined.
-    Private Function SiteKey() As Byte()
-        Dim app = XElement.Load(IO.Path.Combine(site.Dir, "web.config")).<appSettings>.<add>
-        Dim s1 = Convert.FromBase64String(app.First(Function(a) a.@key = "Secret1").@value), s2 = Convert.FromBase64String(app.First(Function(a) a.@key = "Secret2").@value)
-        Return s1.Select(Function(b, i) CByte(b Xor s2(i))).ToArray()
-    End Function
-
-    ' A value stored as the site stores it: AES, IV first, Base64.
-    Private Function Encrypt(plain As String) As String
-        Using a = Aes.Create()
-            a.Key = SiteKey()
-            Dim data = Text.Encoding.UTF8.GetBytes(plain)
-            Return Convert.ToBase64String(a.IV.Concat(a.CreateEncryptor().TransformFinalBlock(data, 0, data.Length)).ToArray())
-        End Using
-    End Function
-
-    Private Function Decrypt(stored As String, Optional key As Byte() = Nothing) As String
-        Dim data = Convert.FromBase64String(stored)
-        Using a = Aes.Create()
-            a.Key = If(key, SiteKey()) : a.IV = data.Take(16).ToArray()
-            Return Text.Encoding.UTF8.GetString(a.CreateDecryptor().TransformFinalBlock(data, 16, data.Length - 16))
-        End Using
-    End Function
-
     ' A password record in a list of its own, made the current password of the session (through its permalink).
     Private Function SelectPassword(userName As String, password As String, Optional provideReason As Boolean = False) As Object
         Dim list = site.Scalar("INSERT INTO [PasswordLists] (PasswordList, ProvideAccessReason) VALUES ('Servers', ?); SELECT last_insert_rowid()", provideReason)
-        Dim id = site.Scalar("INSERT INTO [Passwords] (PasswordListID, Title, Description, UserName, Password) VALUES (?, 'Web root', 'web & db', ?, ?); SELECT last_insert_rowid()", list, userName, Encrypt(password))
+        Dim id = site.Scalar("INSERT INTO [Passwords] (PasswordListID, Title, Description, UserName, Password) VALUES (?, 'Web root', 'web & db', ?, ?); SELECT last_insert_rowid()", list, userName, Encrypt(site, password))
         site.Get(site.Get("/pid=" & id).Location)
         Return id
     End Function
@@ -75,7 +51,7 @@ Public Class ToolsTests
             {"RadEditor1", "<p>the code is 1234</p>"}, {"ExpiresAt", "1440"}, {"NoViews", "3"}})
         Dim m = LastMessage()
         Assert.Equal("/selfdestructcreate/sendemail.aspx?SelfDestructURL=" & m("URLGuid") & "&ExpiresIn=1+Day", p.Location)
-        Assert.Equal("<p>the code is 1234</p>", Decrypt(m("Message")))
+        Assert.Equal("<p>the code is 1234</p>", Decrypt(site, m("Message")))
         Assert.Equal(3L, m("NoViews"))
         Assert.InRange(DateTime.Parse(m("ExpiresAt")), Now.AddMinutes(1439), Now.AddMinutes(1441))
     End Sub
@@ -89,7 +65,7 @@ Public Class ToolsTests
         Assert.Contains("You must first specify a reason", site.PostBack(p, "CreateButton").Html)
         p = site.PostBack(p, "CreateButton", New Dictionary(Of String, String) From {{"Reason", "handover"}})
         Dim m = LastMessage()
-        Assert.Contains("<p>Password: p&lt;w&gt;d</p>", Decrypt(m("Message")))
+        Assert.Contains("<p>Password: p&lt;w&gt;d</p>", Decrypt(site, m("Message")))
         Assert.Equal({id, "handover"}, {m("PasswordID"), m("Reason")})
     End Sub
 
@@ -141,6 +117,68 @@ Public Class ToolsTests
         Dim p = site.PostBack(ScriptPage(), "SaveButton", New Dictionary(Of String, String) From {{"HiddenScript", "Write-Output ""v2"""}})
         Assert.Contains("has been saved.", p.Html)
         Assert.Equal("Write-Output ""v2""", site.Scalar("SELECT Script FROM [PasswordValidationScripts] ORDER BY ValidationScriptID DESC LIMIT 1"))
+    End Sub
+
+End Class
+
+' Values as the site stores them at rest (Crypto): AES with the key joined from its two split secrets (web.config), IV first, Base64.
+Module SiteCrypto
+    Function SiteKey(site As TestSite) As Byte()
+        Dim app = XElement.Load(IO.Path.Combine(site.Dir, "web.config")).<appSettings>.<add>
+        Dim s1 = Convert.FromBase64String(app.First(Function(a) a.@key = "Secret1").@value), s2 = Convert.FromBase64String(app.First(Function(a) a.@key = "Secret2").@value)
+        Return s1.Select(Function(b, i) CByte(b Xor s2(i))).ToArray()
+    End Function
+
+    Function Encrypt(site As TestSite, plain As String) As String
+        Using a = Aes.Create()
+            a.Key = SiteKey(site)
+            Dim data = Text.Encoding.UTF8.GetBytes(plain)
+            Return Convert.ToBase64String(a.IV.Concat(a.CreateEncryptor().TransformFinalBlock(data, 0, data.Length)).ToArray())
+        End Using
+    End Function
+
+    Function Decrypt(site As TestSite, stored As String) As String
+        Dim data = Convert.FromBase64String(stored)
+        Using a = Aes.Create()
+            a.Key = SiteKey(site) : a.IV = data.Take(16).ToArray()
+            Return Text.Encoding.UTF8.GetString(a.CreateDecryptor().TransformFinalBlock(data, 16, data.Length - 16))
+        End Using
+    End Function
+End Module
+
+' Part 016 (own site: finishing saves new split secrets to web.config, which restarts the site).
+Public Class ReEncryptUpgradeTests
+    Implements IClassFixture(Of SiteFixture)
+
+    Private ReadOnly site As SiteFixture
+
+    Public Sub New(site As SiteFixture)
+        Me.site = site
+        site.Execute("INSERT OR IGNORE INTO [Users] (UserID) VALUES ('TESTDOMAIN\admin')")
+    End Sub
+
+    <Fact>
+    Public Sub ReEncryptProcessesEachTableWithTheNewKeyAndFinishes()
+        Dim list = site.Scalar("INSERT INTO [PasswordLists] (PasswordList) VALUES ('Servers'); SELECT last_insert_rowid()")
+        Dim id = site.Scalar("INSERT INTO [Passwords] (PasswordListID, Title, Password, GenericField1) VALUES (?, 'a', ?, ?); SELECT last_insert_rowid()", list, Encrypt(site, "S3cret"), Encrypt(site, "gf"))
+        site.Execute("UPDATE [EmergencyAccess] SET EA_Password = ?", Encrypt(site, "ea"))
+        Dim oldKey = SiteKey(site)
+        Dim p = site.Get("/upgrades/reencrypt7580/default.aspx")
+        Assert.Contains("<td>Passwords</td><td>1</td>", p.Html)
+        p = site.PostBack(p, "BeginUpgradeButton")
+        Dim n = 1
+        Do While p.Html.Contains("ProcessTable('Table" & n & "Button');")
+            p = site.PostBack(p, "Table" & n & "Button")
+            Assert.Contains("RadGrid1_i" & (n - 1) & "_StatusImage"" src=""../../images/green-tick-16.png""", p.Html)
+            n += 1
+        Loop
+        Assert.Contains(" re-encrypted (" & (n - 1) & " of " & (n - 1) & ").", p.Html)
+        Assert.Contains("FinishProcessing();", p.Html)
+        Assert.Equal("/", site.PostBack(p, "FinishButton").Location)
+        Assert.NotEqual(oldKey, SiteKey(site))
+        Dim row = site.Query("SELECT Password, GenericField1 FROM [Passwords] WHERE PasswordID = ?", id).Rows(0)
+        Assert.Equal({"S3cret", "gf", "ea"}, {Decrypt(site, row(0)), Decrypt(site, row(1)), Decrypt(site, site.Scalar("SELECT EA_Password FROM [EmergencyAccess]"))})
+        Assert.Equal(1L, site.Scalar("SELECT COUNT(*) FROM [UpgradeSteps] WHERE UpgradeStep = 'Re-Encrypt Data 7580'"))
     End Sub
 
 End Class
