@@ -13,6 +13,7 @@ Namespace Passwordstate
             For Each Column As DataColumn In UserRecord.Columns
                 If Column.ColumnName <> "Password" AndAlso Not Column.ColumnName.EndsWith("APIKey") Then Session(Column.ColumnName) = UserRecord.Rows(0)(Column)
             Next
+            UserAccountPolicy.ApplyUserAccountPolicies(UserID)
             If Not QueryRoles Then Exit Sub
             Dim Roles As DataTable = Database.Query("SELECT * FROM [SecurityAdministrators] WHERE (UserSGType = 'User' AND UserSGID = ?) OR (UserSGType = 'SecurityGroup' AND UserSGID IN (SELECT CAST(SecurityGroupID AS TEXT) FROM [SecurityGroupsMembership] WHERE UserID = ?))", UserID, UserID)
             Session("UserIsAdministrator") = Roles.Rows.Count > 0

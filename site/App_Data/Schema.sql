@@ -102,7 +102,34 @@ CREATE TABLE IF NOT EXISTS [Users] (
     ShowAccountTypeLabel BOOLEAN NOT NULL DEFAULT 0,
     UserCultureInfo TEXT NOT NULL DEFAULT '',
     AuthenticateUsingOption TEXT NOT NULL DEFAULT '19',
-    Enabled BOOLEAN NOT NULL DEFAULT 1
+    Enabled BOOLEAN NOT NULL DEFAULT 1,
+    RememberLastPasswordList BOOLEAN NOT NULL DEFAULT 1,
+    CollapseTree BOOLEAN NOT NULL DEFAULT 1,
+    NavTreeNodeLimit TEXT NOT NULL DEFAULT '0',
+    PasswordVisibility BOOLEAN NOT NULL DEFAULT 1,
+    AutoGeneratePasswords BOOLEAN NOT NULL DEFAULT 1,
+    EnableSearchStickiness BOOLEAN NOT NULL DEFAULT 0,
+    ShowActionsToolbar BOOLEAN NOT NULL DEFAULT 1,
+    SortPasswordListGrids TEXT NOT NULL DEFAULT 'Title ASC',
+    SortHomeFolderGrids TEXT NOT NULL DEFAULT 'PasswordList ASC',
+    DefaultPasswordListTemplate INTEGER NOT NULL DEFAULT 0,
+    DefaultPasswordListTemplatePermissions INTEGER NOT NULL DEFAULT 0,
+    UserBaseColor TEXT NOT NULL DEFAULT '',
+    UserBackgroundColor TEXT NOT NULL DEFAULT '',
+    OTPType TEXT NOT NULL DEFAULT 'TOTP',
+    TOTPTimeStep TEXT NOT NULL DEFAULT '30',
+    TOTPClockDrift TEXT NOT NULL DEFAULT '0',
+    HOTPUserCounter TEXT NOT NULL DEFAULT '0',
+    HOTPOTPDigits TEXT NOT NULL DEFAULT '6',
+    OTPSecretKey TEXT NOT NULL DEFAULT '',
+    RADIUSUserName TEXT NOT NULL DEFAULT '',
+    SecurIDUserID TEXT NOT NULL DEFAULT '',
+    AuthAnvilUsername TEXT NOT NULL DEFAULT '',
+    SafeNetUsername TEXT NOT NULL DEFAULT '',
+    MobileMaxRecords TEXT NOT NULL DEFAULT '50',
+    MobileAccessPin TEXT NOT NULL DEFAULT '',
+    BEAutoLogoutAfterClose BOOLEAN NOT NULL DEFAULT 0,
+    BEAutoLogoutIdle TEXT NOT NULL DEFAULT '0'
 );
 
 -- [SecurityGroups] + membership. Read by: 027 (SecurityGroup.QueryIfUserExistsInSecurityGroupsMembership; UserSGID), 017 (ExportSecurityGroupsMemberships_Admin), 009 (bulk permissions), 049 (AD sync)
@@ -338,6 +365,57 @@ CREATE TABLE IF NOT EXISTS [QueuedEmails] (
     Subject TEXT NOT NULL DEFAULT '',
     Body TEXT NOT NULL DEFAULT '',
     QueuedAt TEXT NOT NULL
+);
+
+-- [UserAccountPolicies]: a policy's settings, each column named as the Session key (mostly the [Users] column) it sets; '' = Ignore.
+-- The users a policy applies to ([UserAccountPolicyMembers]: a user, or a security group's members) get its non-Ignore values
+-- in their next session (UserAccountPolicy.ApplyUserAccountPolicies). Read by: 026 (edit), 015/029 (settings a policy has set).
+CREATE TABLE IF NOT EXISTS [UserAccountPolicies] (
+    UserAccountPolicyID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PolicyName TEXT NOT NULL,
+    PolicyDescription TEXT NOT NULL DEFAULT '',
+    PasswordVisibility TEXT NOT NULL DEFAULT '',
+    AutoGeneratePasswords TEXT NOT NULL DEFAULT '',
+    EnableSearchStickiness TEXT NOT NULL DEFAULT '',
+    ShowActionsToolbar TEXT NOT NULL DEFAULT '',
+    ClickToOpenNavMenu TEXT NOT NULL DEFAULT '',
+    UserCultureInfo TEXT NOT NULL DEFAULT '',
+    AuthenticateUsingOption TEXT NOT NULL DEFAULT '',
+    UserNavigationMenuType TEXT NOT NULL DEFAULT '',
+    BaseColor TEXT NOT NULL DEFAULT '',
+    BackgroundColor TEXT NOT NULL DEFAULT '',
+    P_ShowHeader TEXT NOT NULL DEFAULT '',
+    P_ShowFilters TEXT NOT NULL DEFAULT '',
+    RA_ShowHeader TEXT NOT NULL DEFAULT '',
+    RA_Visible TEXT NOT NULL DEFAULT '',
+    PagerStyle TEXT NOT NULL DEFAULT '',
+    Charts_Visible TEXT NOT NULL DEFAULT '',
+    SortPasswordListGrids TEXT NOT NULL DEFAULT '',
+    DockSettings TEXT NOT NULL DEFAULT '',
+    Statistics_Visible TEXT NOT NULL DEFAULT '',
+    StatisticsGraphType TEXT NOT NULL DEFAULT '',
+    StatisticsGraphStacked TEXT NOT NULL DEFAULT '',
+    StatisticsGraphTheme TEXT NOT NULL DEFAULT '',
+    SortHomeFolderGrids TEXT NOT NULL DEFAULT '',
+    MobileHomePage TEXT NOT NULL DEFAULT '',
+    MobileMaxRecords TEXT NOT NULL DEFAULT '',
+    DefaultPasswordListTemplate TEXT NOT NULL DEFAULT '',
+    DefaultPasswordListTemplatePermissions TEXT NOT NULL DEFAULT '',
+    LinkToTemplate TEXT NOT NULL DEFAULT '',
+    DefaultPrivatePasswordListTemplate TEXT NOT NULL DEFAULT '',
+    LinkPrivateToTemplate TEXT NOT NULL DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS [UserAccountPolicyMembers] (
+    UserAccountPolicyID INTEGER NOT NULL REFERENCES [UserAccountPolicies] (UserAccountPolicyID),
+    UserSGType TEXT NOT NULL,
+    UserSGID TEXT NOT NULL COLLATE NOCASE
+);
+
+-- [IgnoredURLs]: the base URLs a user's browser extension does not offer to save logins for (015).
+CREATE TABLE IF NOT EXISTS [IgnoredURLs] (
+    SettingID INTEGER PRIMARY KEY AUTOINCREMENT,
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    URL TEXT NOT NULL
 );
 
 -- [DebugInfo]: Common.AddDebugInfoData(DebugType, DebugInfo, Severity), called by 001, 013, 018, 035, 046 (as already in site/App_Data/Schema.sql).

@@ -105,6 +105,13 @@ namespace Telerik.Web.UI
         public RadTreeNodeCollection(Control owner) : base(owner) { }
     }
 
+    public class RadTreeNodeEventArgs : EventArgs
+    {
+        public RadTreeNodeEventArgs(RadTreeNode node) { Node = node; }
+        public RadTreeNode Node { get; }
+    }
+    public delegate void RadTreeViewEventHandler(object sender, RadTreeNodeEventArgs e);
+
     public class NavigationItemBinding { }
     public class RadTreeNodeBinding : NavigationItemBinding { }
     public class RadTreeNodeBindingCollection : StronglyTypedStateManagedCollection<NavigationItemBinding> { }
@@ -126,9 +133,17 @@ namespace Telerik.Web.UI
         public bool EnableDragAndDropBetweenNodes { get; set; }
         public string OnClientNodeClicking { get; set; }
         public RadTreeNode FindNodeByText(string text) => AllItems().OfType<RadTreeNode>().FirstOrDefault(n => n.Text == text);
+        /// <summary>With a NodeClick handler, a node click posts back: the node becomes the selected one and NodeClick is raised.</summary>
+        public event RadTreeViewEventHandler NodeClick;
+        public RadTreeNode SelectedNode => AllItems().OfType<RadTreeNode>().FirstOrDefault(n => n.Selected);
+        protected override void OnItemPostBack(ControlItem item)
+        {
+            foreach (var n in AllItems().OfType<RadTreeNode>()) n.Selected = n == item;
+            NodeClick?.Invoke(this, new RadTreeNodeEventArgs((RadTreeNode)item));
+        }
 
         protected override void RenderItems(HtmlTextWriter w) =>
-            RenderList(w, Nodes, "rtUL", i => false, i => ((RadTreeNode)i).Selected ? "rtIn rtSelected" : "rtIn", i => ((RadTreeNode)i).ImageUrl);
+            RenderList(w, Nodes, "rtUL", i => NodeClick != null && Enabled, i => ((RadTreeNode)i).Selected ? "rtIn rtSelected" : "rtIn", i => ((RadTreeNode)i).ImageUrl);
     }
 
     // ---------------- Tab strip and multi-page: a tab click posts back and shows the matching page view ----------------
