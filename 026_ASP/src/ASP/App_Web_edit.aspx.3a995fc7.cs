@@ -93,7 +93,7 @@ namespace ASP {
             return helperMethod;
         }
 
-        private void __PageInspector_SetTraceData(object[] parameters) {
+        private void __PageInspector_SetTraceData(params object[] parameters) {
             if ((global::ASP.admin_useraccountpolicies_edit_aspx.__PageInspector_SetTraceDataMethod != null)) {
                 // The helper is static, so it is invoked with a null target. The parameter array
                 // must match the helper's signature, or Invoke throws.

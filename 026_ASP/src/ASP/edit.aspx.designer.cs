@@ -5,7 +5,6 @@ namespace ASP {
     /// <remarks>
     /// Auto-generated class.
     /// </remarks>
-    [global::System.Runtime.CompilerServices.CompilerGlobalScopeAttribute()]
     public partial class admin_useraccountpolicies_edit_aspx : global::admin_useraccountpolicies_edit {
         [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
         private global::Telerik.Web.UI.AjaxUpdatedControl __BuildControl__control63() {
