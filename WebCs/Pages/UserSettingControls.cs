@@ -1,4 +1,5 @@
 using System;
+using System.Collections.Generic;
 using System.Data;
 using System.Globalization;
 using System.Linq;
@@ -72,6 +73,51 @@ public static class UserSettingControls
     {
         control.Enabled = false;
         alert.Visible = true;
+    }
+
+    /// <summary>Shows each setting's value (by its [Users] column), disabling those that a policy sets and showing their alerts.</summary>
+    public static void Show(IEnumerable<(string Column, WebControl Control, Image Alert)> settings, Func<string, object> value, IDictionary<string, string> policy)
+    {
+        foreach (var s in settings)
+        {
+            Set(s.Control, value(s.Column));
+            if (s.Alert != null && policy.ContainsKey(s.Column)) Lock(s.Control, s.Alert);
+        }
+    }
+
+    /// <summary>The values to store (by column) of the settings that no policy sets; a True/False choice as a Boolean.</summary>
+    public static Dictionary<string, object> Values(IEnumerable<(string Column, WebControl Control, Image Alert)> settings, IDictionary<string, string> policy)
+    {
+        var values = new Dictionary<string, object>();
+        foreach (var s in settings.Where(s => !policy.ContainsKey(s.Column)))
+        {
+            string v = Get(s.Control);
+            values[s.Column] = s.Control is ListControl && (v == "True" || v == "False") ? (object)(v == "True") : v;
+        }
+        return values;
+    }
+
+    /// <summary>Shows a colour theme: "Choose My Own" when there is a base colour of one's own, with the pickers (starting from the
+    /// site's default colours) enabled only then.</summary>
+    public static void ShowColorTheme(RadioButtonList choose, RadColorPicker basePicker, RadColorPicker backgroundPicker, string baseColor, string backgroundColor)
+    {
+        choose.SelectedValue = baseColor == "" ? "SystemWide" : "MyOwn";
+        basePicker.SelectedColor = System.Drawing.ColorTranslator.FromHtml(baseColor != "" ? baseColor : "#2A6EBB");
+        backgroundPicker.SelectedColor = System.Drawing.ColorTranslator.FromHtml(backgroundColor != "" ? backgroundColor : "#FFFFFF");
+        EnableColorPickers(choose, basePicker, backgroundPicker);
+    }
+
+    public static void EnableColorPickers(RadioButtonList choose, RadColorPicker basePicker, RadColorPicker backgroundPicker) =>
+        basePicker.Enabled = backgroundPicker.Enabled = choose.Enabled && choose.SelectedValue == "MyOwn";
+
+    /// <summary>Adds the chosen colour theme to the values to store (UserBaseColor/UserBackgroundColor, '' = System Wide), unless a policy sets it.</summary>
+    public static void AddColorTheme(Dictionary<string, object> values, RadioButtonList choose, RadColorPicker basePicker, RadColorPicker backgroundPicker)
+    {
+        if (!choose.Enabled) return;
+        bool own = choose.SelectedValue == "MyOwn";
+        string Hex(System.Drawing.Color c) => own ? $"#{c.R:X2}{c.G:X2}{c.B:X2}" : "";
+        values["UserBaseColor"] = Hex(basePicker.SelectedColor);
+        values["UserBackgroundColor"] = Hex(backgroundPicker.SelectedColor);
     }
 
     /// <summary>Adds the locales (specific cultures: display name, name) after the items a combo already holds.</summary>

@@ -42,23 +42,18 @@ public partial class preferences_default : System.Web.UI.Page
     protected ValidationSummary ValidationSummary1;
 
     /// <summary>The [Users] column each control shows, with the alert that a policy setting turns on (null: none on this page).</summary>
-    private IEnumerable<Tuple<string, WebControl, Image>> Settings() => new[] {
-        Tuple.Create("RememberLastPasswordList", (WebControl)RememberLastPasswordList, (Image)null), Tuple.Create("CollapseTree", (WebControl)CollapseTree, (Image)null),
-        Tuple.Create("HideNodes", (WebControl)HideNodes, (Image)null), Tuple.Create("NavTreeNodeLimit", (WebControl)NavTreeNodeLimit, (Image)null),
-        Tuple.Create("PasswordVisibility", (WebControl)RadioButtonList1, PasswordVisibilityAlert), Tuple.Create("AutoGeneratePasswords", (WebControl)AutoGeneratePasswordsRadio, AutoGeneratePasswordAlert),
-        Tuple.Create("EnableSearchStickiness", (WebControl)EnableSearchStickiness, EnableSearchStickinessAlert), Tuple.Create("ShowActionsToolbar", (WebControl)ShowActionsToolbar, ShowActionsToolbarAlert),
-        Tuple.Create("UserNavigationMenuType", (WebControl)NavigationMenuType, NavigationMenuTypeAlert), Tuple.Create("ClickToOpenNavMenu", (WebControl)ClickToOpenNavMenu, ClickToOpenNavMenuAlert),
-        Tuple.Create("SortPasswordListGrids", (WebControl)SortPasswordListGrids, SortPasswordListGridsAlert), Tuple.Create("SortHomeFolderGrids", (WebControl)SortHomeFolderGrids, SortHomeFolderGridsAlert),
-        Tuple.Create("DefaultPasswordListTemplate", (WebControl)DefaultPasswordListTemplate, DefaultPasswordListTemplateAlert),
-        Tuple.Create("DefaultPasswordListTemplatePermissions", (WebControl)DefaultPasswordListTemplatePermissions, DefaultPasswordListTemplatePermissionsAlert),
-        Tuple.Create("UserCultureInfo", (WebControl)LocaleComboBox, LocaleAlert), Tuple.Create("OTPType", (WebControl)OTPType, (Image)null),
-        Tuple.Create("TOTPTimeStep", (WebControl)TOTPTimeStep, (Image)null), Tuple.Create("TOTPClockDrift", (WebControl)TOTPClockDrift, (Image)null),
-        Tuple.Create("HOTPUserCounter", (WebControl)HOTPUserCounter, (Image)null), Tuple.Create("HOTPOTPDigits", (WebControl)HOTPOTPDigits, (Image)null),
-        Tuple.Create("RADIUSUserName", (WebControl)RADIUSUserName, (Image)null), Tuple.Create("SecurIDUserID", (WebControl)SecurIDUserID, (Image)null),
-        Tuple.Create("AuthAnvilUsername", (WebControl)AuthAnvilUsername, (Image)null), Tuple.Create("DuoUserName", (WebControl)DuoUsername, (Image)null),
-        Tuple.Create("SafeNetUsername", (WebControl)SafeNetUsername, (Image)null), Tuple.Create("MobileMaxRecords", (WebControl)MobileMaxRecords, (Image)null),
-        Tuple.Create("MobileAccessPin", (WebControl)MobileAccessPin, (Image)null), Tuple.Create("BEAutoLogoutAfterClose", (WebControl)BEAutoLogoutAfterClose, (Image)null),
-        Tuple.Create("BEAutoLogoutIdle", (WebControl)BEAutoLogoutIdle, (Image)null) };
+    private (string, WebControl, Image)[] Settings() => new (string, WebControl, Image)[] {
+        ("RememberLastPasswordList", RememberLastPasswordList, null), ("CollapseTree", CollapseTree, null), ("HideNodes", HideNodes, null), ("NavTreeNodeLimit", NavTreeNodeLimit, null),
+        ("PasswordVisibility", RadioButtonList1, PasswordVisibilityAlert), ("AutoGeneratePasswords", AutoGeneratePasswordsRadio, AutoGeneratePasswordAlert),
+        ("EnableSearchStickiness", EnableSearchStickiness, EnableSearchStickinessAlert), ("ShowActionsToolbar", ShowActionsToolbar, ShowActionsToolbarAlert),
+        ("UserNavigationMenuType", NavigationMenuType, NavigationMenuTypeAlert), ("ClickToOpenNavMenu", ClickToOpenNavMenu, ClickToOpenNavMenuAlert),
+        ("SortPasswordListGrids", SortPasswordListGrids, SortPasswordListGridsAlert), ("SortHomeFolderGrids", SortHomeFolderGrids, SortHomeFolderGridsAlert),
+        ("DefaultPasswordListTemplate", DefaultPasswordListTemplate, DefaultPasswordListTemplateAlert),
+        ("DefaultPasswordListTemplatePermissions", DefaultPasswordListTemplatePermissions, DefaultPasswordListTemplatePermissionsAlert),
+        ("UserCultureInfo", LocaleComboBox, LocaleAlert), ("OTPType", OTPType, null), ("TOTPTimeStep", TOTPTimeStep, null), ("TOTPClockDrift", TOTPClockDrift, null),
+        ("HOTPUserCounter", HOTPUserCounter, null), ("HOTPOTPDigits", HOTPOTPDigits, null), ("RADIUSUserName", RADIUSUserName, null), ("SecurIDUserID", SecurIDUserID, null),
+        ("AuthAnvilUsername", AuthAnvilUsername, null), ("DuoUserName", DuoUsername, null), ("SafeNetUsername", SafeNetUsername, null), ("MobileMaxRecords", MobileMaxRecords, null),
+        ("MobileAccessPin", MobileAccessPin, null), ("BEAutoLogoutAfterClose", BEAutoLogoutAfterClose, null), ("BEAutoLogoutIdle", BEAutoLogoutIdle, null) };
 
     private string OTPSecret { get => (string)ViewState["OTPSecret"] ?? ""; set => ViewState["OTPSecret"] = value; }
 
@@ -89,24 +84,12 @@ public partial class preferences_default : System.Web.UI.Page
         C.AddTemplates(DefaultPasswordListTemplatePermissions);
         C.AddLocales(LocaleComboBox);
         var policy = UserAccountPolicy.QueryUserPolicySettings(Session["UserID"]);
-        foreach (var s in Settings())
-        {
-            C.Set(s.Item2, Session[s.Item1]);
-            if (s.Item3 != null && policy.ContainsKey(s.Item1)) C.Lock(s.Item2, s.Item3);
-        }
-        if (policy.ContainsKey("MobileMaxRecords")) MobileMaxRecords.Enabled = false;
+        C.Show(Settings(), column => Session[column], policy);
         DataRow user = Passwordstate.User.QueryUserDetails(Session["UserID"]).Rows[0];
         OTPSecret = user["OTPSecretKey"].ToString();
         RemoteSessionAPIKey.Text = user["RemoteSessionAPIKey"].ToString();
-        string baseColor = Session["UserBaseColor"].ToString();
-        ChooseColorTheme.SelectedValue = baseColor == "" ? "SystemWide" : "MyOwn";
-        if (baseColor != "") BaseColorPicker.SelectedColor = System.Drawing.ColorTranslator.FromHtml(baseColor);
-        if (Session["UserBackgroundColor"].ToString() != "") BackgroundColorPicker.SelectedColor = System.Drawing.ColorTranslator.FromHtml(Session["UserBackgroundColor"].ToString());
-        if (policy.ContainsKey("BaseColor") || policy.ContainsKey("BackgroundColor"))
-        {
-            C.Lock(ChooseColorTheme, ColorThemeAlert1);
-            BaseColorPicker.Enabled = BackgroundColorPicker.Enabled = false;
-        }
+        if (policy.ContainsKey("BaseColor") || policy.ContainsKey("BackgroundColor")) C.Lock(ChooseColorTheme, ColorThemeAlert1);
+        C.ShowColorTheme(ChooseColorTheme, BaseColorPicker, BackgroundColorPicker, Session["UserBaseColor"].ToString(), Session["UserBackgroundColor"].ToString());
         var nodes = Passwordstate.User.QueryUserPasswordListNodes(Session["UserID"]);
         var added = new Dictionary<string, RadTreeNode>();
         foreach (DataRow row in nodes.Rows)
@@ -126,7 +109,7 @@ public partial class preferences_default : System.Web.UI.Page
     {
         RadTreeView1.Enabled = RememberLastPasswordList.SelectedValue == "False";
         NavTreeNodeLimit.Enabled = HideNodes.SelectedValue == "False";
-        BaseColorPicker.Enabled = BackgroundColorPicker.Enabled = ChooseColorTheme.Enabled && ChooseColorTheme.SelectedValue == "MyOwn";
+        C.EnableColorPickers(ChooseColorTheme, BaseColorPicker, BackgroundColorPicker);
     }
 
     private static string NewBase32Secret()
@@ -165,19 +148,10 @@ public partial class preferences_default : System.Web.UI.Page
     private void Save(bool close)
     {
         if (!Page.IsValid) return;
-        var values = new Dictionary<string, object>();
-        foreach (var s in Settings().Where(s => s.Item2.Enabled || s.Item1 == "NavTreeNodeLimit"))
-        {
-            string v = C.Get(s.Item2);
-            values[s.Item1] = s.Item2 is ListControl && (v == "True" || v == "False") ? (object)(v == "True") : v;
-        }
+        var policy = UserAccountPolicy.QueryUserPolicySettings(Session["UserID"]);
+        var values = C.Values(Settings(), policy);
         values["OTPSecretKey"] = OTPSecret;
-        if (ChooseColorTheme.Enabled)
-        {
-            bool own = ChooseColorTheme.SelectedValue == "MyOwn";
-            values["UserBaseColor"] = own ? System.Drawing.ColorTranslator.ToHtml(BaseColorPicker.SelectedColor) : "";
-            values["UserBackgroundColor"] = own ? System.Drawing.ColorTranslator.ToHtml(BackgroundColorPicker.SelectedColor) : "";
-        }
+        C.AddColorTheme(values, ChooseColorTheme, BaseColorPicker, BackgroundColorPicker);
         var start = RadTreeView1.SelectedNode;
         if (RememberLastPasswordList.SelectedValue == "False" && start != null)
         {
