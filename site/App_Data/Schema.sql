@@ -102,7 +102,8 @@ CREATE TABLE IF NOT EXISTS [Users] (
     ShowAccountTypeLabel BOOLEAN NOT NULL DEFAULT 0,
     UserCultureInfo TEXT NOT NULL DEFAULT '',
     AuthenticateUsingOption TEXT NOT NULL DEFAULT '19',
-    Enabled BOOLEAN NOT NULL DEFAULT 1
+    Enabled BOOLEAN NOT NULL DEFAULT 1,
+    NavigationPaneWidth INTEGER NOT NULL DEFAULT 0
 );
 
 -- [SecurityGroups] + membership. Read by: 027 (SecurityGroup.QueryIfUserExistsInSecurityGroupsMembership; UserSGID), 017 (ExportSecurityGroupsMemberships_Admin), 009 (bulk permissions), 049 (AD sync)

@@ -230,10 +230,20 @@ namespace Telerik.Web.UI
         }
     }
 
+    /// <summary>Pane: its width goes to the client in the hidden field "&lt;ClientID&gt;_ClientState" and comes back with a postback (the width the user resized it to).</summary>
     [ParseChildren(false), PersistChildren(true)]
-    public class RadPane : RadWebControl
+    public class RadPane : RadWebControl, IPostBackDataHandler
     {
         public RadPane() : base(HtmlTextWriterTag.Td) { }
+        protected override void OnLoad(EventArgs e) { base.OnLoad(e); Page.RegisterRequiresPostBack(this); }
+        protected override void OnPreRender(EventArgs e) { base.OnPreRender(e); Page.ClientScript.RegisterHiddenField(ClientID + "_ClientState", Width.ToString()); }
+        public bool LoadPostData(string postDataKey, System.Collections.Specialized.NameValueCollection postCollection)
+        {
+            string width = postCollection[ClientID + "_ClientState"];
+            if (!string.IsNullOrEmpty(width)) Width = Unit.Parse(width);
+            return false;
+        }
+        public void RaisePostDataChangedEvent() { }
         public Unit MinWidth { get; set; }
         public string ContentUrl { get; set; }
         public SplitterPaneScrolling Scrolling { get; set; }

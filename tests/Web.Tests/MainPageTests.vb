@@ -1,0 +1,40 @@
+Imports System.Net
+Imports Xunit
+
+''' <summary>The site behind setup, with the host's user TESTDOMAIN\admin known and holding every Security Administrator role.</summary>
+Public Class SignedInSiteFixture
+    Inherits SiteFixture
+
+    Public Sub New()
+        Execute("INSERT INTO [Users] (UserID, FirstName, Surname) VALUES ('TESTDOMAIN\admin', 'Ada', 'Admin')")
+        Execute("INSERT INTO [SecurityAdministrators] (UserSGType, UserSGID, Role_SecurityAdministrators, Role_SystemSettings, Role_UserAccounts) VALUES ('User', 'TESTDOMAIN\admin', 1, 1, 1)")
+    End Sub
+
+    ''' <summary>A new session: Session_Start signs the user in again with the rows as they are now.</summary>
+    Public Sub NewSession()
+        Cookies = New CookieContainer()
+    End Sub
+End Class
+
+' Part 023: the main shell frame keeps the user's navigation pane width.
+Public Class MainShellTests
+    Implements IClassFixture(Of SignedInSiteFixture)
+
+    Private ReadOnly site As SignedInSiteFixture
+
+    Public Sub New(site As SignedInSiteFixture)
+        Me.site = site
+        site.NewSession()
+    End Sub
+
+    <Fact>
+    Public Sub SavesTheNavigationPaneWidthForTheUser()
+        Dim p = site.Get("/defaultshell.aspx")
+        Assert.Contains("id=""navigationPane""", p.Html)
+        Assert.Contains("width:250px", p.Html)
+        site.PostBack(p, "", New Dictionary(Of String, String) From {{"navigationPane_ClientState", "320px"}, {"SaveRadSplitterBarButton", "Continue"}})
+        Assert.Equal(320L, site.Scalar("SELECT NavigationPaneWidth FROM [Users] WHERE UserID = 'TESTDOMAIN\admin'"))
+        site.NewSession()
+        Assert.Contains("width:320px", site.Get("/defaultshell.aspx").Html)
+    End Sub
+End Class
