@@ -38,3 +38,23 @@ Public Class MainShellTests
         Assert.Contains("width:320px", site.Get("/defaultshell.aspx").Html)
     End Sub
 End Class
+
+' Part 034: the navigation shell hands the deep links to its script.
+Public Class NavigationShellTests
+    Implements IClassFixture(Of SignedInSiteFixture)
+
+    Private ReadOnly site As SignedInSiteFixture
+
+    Public Sub New(site As SignedInSiteFixture)
+        Me.site = site
+        site.NewSession()
+    End Sub
+
+    <Fact>
+    Public Sub RendersThePaneAndTheDeepLink()
+        Dim p = site.Get("/navshell.aspx?ViewPassword=12")
+        Assert.Equal(200, p.Status)
+        Assert.Contains("id=""topLeftPane""", p.Html)
+        Assert.Contains("var viewPasswordLink = '12';", p.Html)
+    End Sub
+End Class
