@@ -67,7 +67,9 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     MailServer TEXT NOT NULL DEFAULT '127.0.0.1',
     MailServerPort INTEGER NOT NULL DEFAULT 25,
     FromEmailAddress TEXT NOT NULL DEFAULT 'passwords@localhost',
-    MB_Password TEXT NOT NULL DEFAULT ''
+    MB_Password TEXT NOT NULL DEFAULT '',
+    BrowserBuildNo TEXT NOT NULL DEFAULT '',
+    MobileBuildNo TEXT NOT NULL DEFAULT ''
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
 

@@ -58,3 +58,66 @@ Public Class NavigationShellTests
         Assert.Contains("var viewPasswordLink = '12';", p.Html)
     End Sub
 End Class
+
+' Part 022: the administration home page.
+Public Class AdminHomeTests
+    Implements IClassFixture(Of SignedInSiteFixture)
+
+    Private ReadOnly site As SignedInSiteFixture
+
+    Public Sub New(site As SignedInSiteFixture)
+        Me.site = site
+        site.NewSession()
+    End Sub
+
+    <Fact>
+    Public Sub ShowsTheStatisticsCountedFromTheDatabase()
+        Dim listID = site.Scalar("INSERT INTO [PasswordLists] (PasswordList) VALUES ('Shared'); SELECT last_insert_rowid()")
+        site.Execute("INSERT INTO [PasswordLists] (PasswordList, PrivatePasswordList) VALUES ('Mine', 1)")
+        site.Execute("INSERT INTO [Passwords] (PasswordListID, Title, ExpiryDate) VALUES (?, 'a', '2001-01-01 00:00:00'), (?, 'b', NULL)", listID, listID)
+        site.Execute("INSERT INTO [Auditing] (AuditDate, Activity) VALUES ('2020-01-01 00:00:00', 'Reporting')")
+        Dim p = site.Get("/admin/default.aspx")
+        Assert.Contains("id=""SharedPasswordListsLabel"">1<", p.Html)
+        Assert.Contains("id=""SharedPasswordsLabel"">2<", p.Html)
+        Assert.Contains("id=""ExpiredSharedPasswordsLabel"">1<", p.Html)
+        Assert.Contains("id=""AuditEventsLabel"">1<", p.Html)
+        Assert.Contains("id=""UsersLabel"">1<", p.Html)
+        Assert.DoesNotContain("id=""SpeedTestButton""", p.Html)
+    End Sub
+
+    <Fact>
+    Public Sub SpeedTestSendsBackTheDatabaseTimes()
+        Dim p = site.Get("/admin/default.aspx?SpeedTest=true")
+        Dim r = site.PostBack(p, "SpeedTestButton")
+        Assert.Matches("roundTripFinished\('\d\d/\d\d/\d{4} [^']+', '\d\d/\d\d/\d{4} [^']+'\);", r.Html)
+    End Sub
+
+    <Fact>
+    Public Sub MaintenanceModeIsTurnedOff()
+        site.Execute("UPDATE [SystemSettings] SET MaintenanceModeUserID = 'TESTDOMAIN\admin'")
+        Dim p = site.Get("/admin/default.aspx")
+        Assert.Contains("id=""MaintenanceModeDiv""", p.Html)
+        Assert.DoesNotContain("id=""EnableMaintenanceModeDiv""", p.Html)
+        Dim r = site.PostBack(p, "MaintenanceModeButton")
+        Assert.Equal("", site.Scalar("SELECT MaintenanceModeUserID FROM [SystemSettings]"))
+        Assert.Contains("disableMainenanceMode();", r.Html)
+        Assert.Contains("id=""EnableMaintenanceModeDiv""", r.Html)
+        Assert.DoesNotContain("id=""MaintenanceModeDiv""", r.Html)
+    End Sub
+
+    <Fact>
+    Public Sub EnablingNeedsTheSecurityAdministratorRole()
+        Dim p = site.Get("/admin/default.aspx")
+        Assert.DoesNotContain("id=""MissingRoleDiv""", p.Html)
+        Assert.Equal("/admin/maintenancemode.aspx", site.PostBack(p, "EnableMaintenanceButton").Location)
+        site.Execute("UPDATE [SecurityAdministrators] SET Role_SecurityAdministrators = 0")
+        Try
+            site.NewSession()
+            p = site.Get("/admin/default.aspx")
+            Assert.Contains("id=""MissingRoleDiv""", p.Html)
+            Assert.Contains("id=""EnableMaintenanceButton"" class=""aspNetDisabled", p.Html)
+        Finally
+            site.Execute("UPDATE [SecurityAdministrators] SET Role_SecurityAdministrators = 1")
+        End Try
+    End Sub
+End Class
