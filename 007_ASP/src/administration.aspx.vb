@@ -41,7 +41,7 @@ Partial Class navigation_administration
         If e.Argument = "RefreshAdminTree" Then
             ' Node text must match the tree markup exactly; if no node has this text,
             ' FindNodeByText returns null and this line throws.
-            RadTreeView1.FindNodeByText("Administration").Selected = True
+            RadTreeView1.FindNodeByText("Administration Home").Selected = True
             ' Adds the tree to the AJAX settings so the new selection is sent back in this
             ' response.
             RadAjaxManager1.AjaxSettings.AddAjaxSetting(RadAjaxManager1, RadTreeView1)

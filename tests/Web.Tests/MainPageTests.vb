@@ -1,4 +1,5 @@
 Imports System.Net
+Imports System.Text.RegularExpressions
 Imports Xunit
 
 ''' <summary>The site behind setup, with the host's user TESTDOMAIN\admin known and holding every Security Administrator role.</summary>
@@ -119,5 +120,70 @@ Public Class AdminHomeTests
         Finally
             site.Execute("UPDATE [SecurityAdministrators] SET Role_SecurityAdministrators = 1")
         End Try
+    End Sub
+End Class
+
+' Part 007: the administration tree greys out what the user's roles don't allow.
+Public Class AdminTreeTests
+    Implements IClassFixture(Of SignedInSiteFixture)
+
+    Private ReadOnly site As SignedInSiteFixture
+
+    Public Sub New(site As SignedInSiteFixture)
+        Me.site = site
+        site.NewSession()
+    End Sub
+
+    Friend Shared Function NodeIsDisabled(html As String, text As String) As Boolean
+        Dim m = Regex.Match(html, "<li([^>]*)><a[^>]*><img[^>]*><span>" & text & "</span>")
+        Assert.True(m.Success, text)
+        Return m.Groups(1).Value.Contains("disabled=""disabled""")
+    End Function
+
+    <Fact>
+    Public Sub NodesOfMissingRolesAreDisabled()
+        Dim p = site.Get("/navigation/administration.aspx")
+        Assert.False(NodeIsDisabled(p.Html, "Security Administrators"))
+        Assert.False(NodeIsDisabled(p.Html, "User Account Policies"))
+        Assert.True(NodeIsDisabled(p.Html, "Auditing"))
+        Assert.True(NodeIsDisabled(p.Html, "License Information"))
+    End Sub
+
+    <Fact>
+    Public Sub RefreshRequestSelectsTheRoot()
+        Dim p = site.Get("/navigation/administration.aspx")
+        Dim r = site.PostBack(p, "RadAjaxManager1", New Dictionary(Of String, String) From {{"__EVENTARGUMENT", "RefreshAdminTree"}})
+        Assert.Equal(200, r.Status)
+        Assert.Contains("class=""rtIn rtSelected""><span>Administration Home<", Regex.Replace(r.Html, "<img[^>]*>", "").Replace("href=""#"" ", ""))
+        Assert.True(NodeIsDisabled(r.Html, "Auditing"))
+    End Sub
+End Class
+
+''' <summary>A site whose Windows user is the emergency access account.</summary>
+Public Class EmergencyAccessSiteFixture
+    Inherits TestSite
+
+    Public Sub New()
+        MyBase.New("Passwordstate\EmergencyAccess")
+        [Get]("/help/tips/tip2.aspx")
+        Execute("INSERT INTO [Users] (UserID) VALUES ('Passwordstate\EmergencyAccess')")
+        Cookies = New CookieContainer()
+    End Sub
+End Class
+
+Public Class EmergencyAccessAdminTreeTests
+    Implements IClassFixture(Of EmergencyAccessSiteFixture)
+
+    Private ReadOnly site As EmergencyAccessSiteFixture
+
+    Public Sub New(site As EmergencyAccessSiteFixture)
+        Me.site = site
+    End Sub
+
+    <Fact>
+    Public Sub EmergencyAccessAccountSeesEveryNode()
+        Dim p = site.Get("/navigation/administration.aspx")
+        Assert.False(AdminTreeTests.NodeIsDisabled(p.Html, "Auditing"))
+        Assert.DoesNotContain("disabled=""disabled""", p.Html)
     End Sub
 End Class
