@@ -6,6 +6,7 @@ Namespace ASP
 
         Protected Sub Application_Start(sender As Object, e As EventArgs)
             Passwordstate.Database.ApplySchema(Server.MapPath("~/App_Data/Schema.sql"))
+            Application("ActiveUsers") = New List(Of String)
         End Sub
 
         ''' <summary>
@@ -23,10 +24,16 @@ Namespace ASP
                 Passwordstate.Authenticate.QueryADAuthenticationDetails(Session("UserID"), False, True)
                 If Session("AuthenticateUsingOption") = "19" Then
                     Session("Authenticated") = "True"
+                    Application("ActiveUsers").Add(Session("UserID"))
                 ElseIf Session("AuthenticateUsingOption") = "13" Then
                     Response.Redirect("/logins/duoad.aspx", False)
                 End If
             End If
+        End Sub
+
+        ''' <summary>The user of an ended session is no longer active.</summary>
+        Protected Sub Session_End(sender As Object, e As EventArgs)
+            Application("ActiveUsers").Remove(Session("UserID"))
         End Sub
 
     End Class

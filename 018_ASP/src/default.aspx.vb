@@ -374,7 +374,7 @@ Partial Class _default
                 End If
             End If
 
-            req = WebRequest.Create("http://www.vendor-updates.example/NewBuildInfo.xml")
+            req = WebRequest.Create(Session("NewBuildInfoURL").ToString())
             req.Method = "GET"
             req.Timeout = 10000
 

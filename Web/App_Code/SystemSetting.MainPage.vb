@@ -2,16 +2,16 @@ Namespace Passwordstate
 
     Partial Public Class SystemSetting
 
-        ''' <summary>Reads whether maintenance mode is on: Application("MaintenanceModeUserID") is the user who turned it on, "" when off.</summary>
-        Public Shared Sub CheckMaintenanceModeStatus(FromMainPage As Boolean)
-            HttpContext.Current.Application("MaintenanceModeUserID") = Database.Scalar("SELECT MaintenanceModeUserID FROM [SystemSettings]")
-        End Sub
-
         ''' <summary>Turns maintenance mode off.</summary>
         Public Shared Sub DisableMaintenanceMode()
             Database.Execute("UPDATE [SystemSettings] SET MaintenanceModeUserID = ''")
             HttpContext.Current.Application("MaintenanceModeUserID") = ""
         End Sub
+
+        ''' <summary>The usage tracking snippet (HTML) that the main page adds at Session("TrackingCodePosition").</summary>
+        Public Shared Function QueryUsageTrackingCode() As String
+            Return Database.Scalar("SELECT UsageTrackingCode FROM [SystemSettings]")
+        End Function
 
     End Class
 

@@ -8,6 +8,11 @@ Namespace Passwordstate
             HttpContext.Current.Session("NavigationPaneWidth") = Width
         End Sub
 
+        ''' <summary>Stores the user's API key.</summary>
+        Public Shared Sub UpdateUsersAPIKey(UserID As Object, APIKey As String)
+            Database.Execute("UPDATE [Users] SET APIKey = ? WHERE UserID = ?", APIKey, "" & UserID)
+        End Sub
+
     End Class
 
 End Namespace

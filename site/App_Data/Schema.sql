@@ -69,7 +69,11 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     FromEmailAddress TEXT NOT NULL DEFAULT 'passwords@localhost',
     MB_Password TEXT NOT NULL DEFAULT '',
     BrowserBuildNo TEXT NOT NULL DEFAULT '',
-    MobileBuildNo TEXT NOT NULL DEFAULT ''
+    MobileBuildNo TEXT NOT NULL DEFAULT '',
+    InstallDate TEXT NOT NULL DEFAULT (datetime('now', 'localtime')),
+    NewBuildInfoURL TEXT NOT NULL DEFAULT 'http://127.0.0.1:9/NewBuildInfo.xml',
+    UsageTrackingCode TEXT NOT NULL DEFAULT '',
+    AllowBrowserExtension BOOLEAN NOT NULL DEFAULT 1
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
 
@@ -299,6 +303,8 @@ CREATE TABLE IF NOT EXISTS [PasswordGenerators] (
     PrefixAppend TEXT NOT NULL DEFAULT 'P',
     SeparateWords TEXT NOT NULL DEFAULT 'D'
 );
+-- The generator policy a new site starts with (the main page's generator list must not be empty).
+INSERT OR IGNORE INTO [PasswordGenerators] (PasswordGeneratorID, GeneratorName, GeneratorDescription) VALUES (1, 'Default Password Generator', 'Upper and lower case letters and numbers, 12 characters.');
 
 -- [PasswordListTemplates]: the 29 values PasswordListTemplate.AddPasswordListTemplate writes (002), in its argument order; 028 edits them,
 -- 026 lists them (DefaultPasswordListTemplate combos).
@@ -351,4 +357,20 @@ CREATE TABLE IF NOT EXISTS [DebugInfo] (
     Severity TEXT,
     UserID TEXT,
     DateTime TEXT
+);
+
+-- [FeaturePermissions]: who may use a feature (menu entry, option; 018 / 033 feature names): a feature without rows is open to everyone,
+-- otherwise to the user (UserID) or security group (SecurityGroupID) each row names. Read by: 002 (FeaturePermission.QueryFeaturesAccess)
+CREATE TABLE IF NOT EXISTS [FeaturePermissions] (
+    FeaturePermissionID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Feature TEXT NOT NULL,
+    UserID TEXT COLLATE NOCASE,
+    SecurityGroupID INTEGER
+);
+
+-- [HandshakeRequests]: outstanding handshake approvals and their two approvers. Read by: 018 (Handshake.QueryHandshakeRequest)
+CREATE TABLE IF NOT EXISTS [HandshakeRequests] (
+    HandshakeRequestID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Approver1UserID TEXT NOT NULL DEFAULT '' COLLATE NOCASE,
+    Approver2UserID TEXT NOT NULL DEFAULT '' COLLATE NOCASE
 );

@@ -10,42 +10,6 @@ Namespace ASP
 Partial Public Class default_aspx
     Inherits Global._default
 
-    '''<summary>
-    '''PasswordGeneratorEnabled control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents PasswordGeneratorEnabled As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''AuditingEnabled control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AuditingEnabled As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''HostsEnabled control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents HostsEnabled As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''AdministrationEnabled control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents AdministrationEnabled As Global.System.Web.UI.WebControls.TextBox
-
     <DebuggerNonUserCode>
     Private Function __BuildControl__control394() As LinkButton
         Dim button As New LinkButton()

@@ -1,0 +1,33 @@
+Namespace Passwordstate
+
+    Partial Public Class FeaturePermission
+
+        ''' <summary>The features whose use [FeaturePermissions] can restrict (the main page's menu entries).</summary>
+        Private Shared ReadOnly Features As String() = {"Add Folder", "Add Private Password List", "Add Shared Password List", "Administer Bulk Permissions",
+            "Expiring Passwords Calendar", "Password List Templates", "Request Access to Password Lists", "Request Access to Passwords",
+            "Toggle All Password Lists Visibility", "Tools Menu", "Password Generator", "Remote Session Launcher", "Self Destruct Message", "Resets Menu",
+            "Hosts", "Hosts and Account Discovery", "Scripts - Password Reset", "Scripts - Password Validation", "Scripts - Account Discovery",
+            "Queued Password Resets", "Reports Menu", "Auditing", "Auditing Graphs", "Scheduled Reports", "Preferences Menu", "Preferences",
+            "Email Notifications", "Remote Session Credentials", "Help Menu", "User Manual", "Guided Tour", "Mobile Client Manual",
+            "Security Administrators Manual", "Web API Documentation", "Online Help", "Remote Session Launcher Help", "Whats New", "Browser Extension Manual"}
+
+        ''' <summary>
+        ''' The features (column Feature) the signed-in user may use: those without [FeaturePermissions] rows, and those whose rows name
+        ''' the user or one of the user's security groups.
+        ''' </summary>
+        Public Shared Function QueryAllFeaturesAccess() As DataTable
+            Dim UserID As String = "" & HttpContext.Current.Session("UserID")
+            Dim Restricted As DataTable = Database.Query("SELECT Feature, MAX(UserID = ? OR SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?)) AS Allowed " &
+                "FROM [FeaturePermissions] GROUP BY Feature", UserID, UserID)
+            Dim Result As New DataTable()
+            Result.Columns.Add("Feature")
+            For Each Feature As String In Features
+                Dim Rows As DataRow() = Restricted.Select("Feature = '" & Feature & "'")
+                If Rows.Length = 0 OrElse Val("" & Rows(0)("Allowed")) = 1 Then Result.Rows.Add(Feature)
+            Next
+            Return Result
+        End Function
+
+    End Class
+
+End Namespace
