@@ -159,7 +159,7 @@ Public Class AdminTreeTests
     End Sub
 End Class
 
-''' <summary>A site whose Windows user is the emergency access account.</summary>
+''' <summary>A site not yet set up, whose Windows user is the emergency access account.</summary>
 Public Class EmergencyAccessSiteFixture
     Inherits TestSite
 
@@ -185,5 +185,128 @@ Public Class EmergencyAccessAdminTreeTests
         Dim p = site.Get("/navigation/administration.aspx")
         Assert.False(AdminTreeTests.NodeIsDisabled(p.Html, "Auditing"))
         Assert.DoesNotContain("disabled=""disabled""", p.Html)
+    End Sub
+
+    <Fact>
+    Public Sub MainPageSendsASiteNotSetUpToSetup()
+        Assert.Equal("/setup/", site.Get("/default.aspx").Location)
+    End Sub
+End Class
+
+' Part 018: the main page.
+Public Class MainPageTests
+    Implements IClassFixture(Of SignedInSiteFixture)
+
+    Private ReadOnly site As SignedInSiteFixture
+
+    Public Sub New(site As SignedInSiteFixture)
+        Me.site = site
+        site.NewSession()
+    End Sub
+
+    ''' <summary>Runs the SQL, then a new session's main page through check, then the restoring SQL.</summary>
+    Private Function MainPageWith(sql As String, restore As String, check As Action(Of Page)) As Page
+        site.Execute(sql)
+        Try
+            site.NewSession()
+            Dim p = site.Get("/default.aspx")
+            check(p)
+            Return p
+        Finally
+            site.Execute(restore)
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub ShowsTheAdministratorsMainPage()
+        site.Execute("INSERT INTO [QueuedEmails] (ToAddress, QueuedAt) VALUES ('a@b.c', '2020-01-01 00:00:00')")
+        site.Execute("INSERT INTO [HandshakeRequests] (HandshakeRequestID, Approver1UserID) VALUES (7, 'TESTDOMAIN\admin')")
+        Dim p = site.Get("/default.aspx")
+        Assert.Equal(200, p.Status)
+        Assert.Contains("<span id=""UserName"">Ada Admin</span>", p.Html)
+        Assert.Contains(">Default Password Generator</option>", p.Html)
+        Assert.Contains("Switching to 5 User Version in 30 Days", p.Html)
+        Assert.Matches("parent.updateEmailUserAccount\('1', '[1-9]\d*'\);", p.Html)
+        Assert.Contains("var outstandingHandshakeRequests = '7", p.Html)
+        Assert.Contains("onclick=""navMenuClicked(&#39;Administration&#39;);""", p.Html)
+        Assert.DoesNotContain("id=""ImpersonatingUserDIV""", p.Html)
+        ' a user without an API key gets one, and with the browser extension allowed its URL is on the page
+        Dim key As String = site.Scalar("SELECT APIKey FROM [Users] WHERE UserID = 'TESTDOMAIN\admin'")
+        Assert.Matches("^[0-9a-f]{32}$", key)
+        Assert.Contains("id=""PasswordstateBrowserExtensionURL""", p.Html)
+    End Sub
+
+    <Fact>
+    Public Sub SessionNotSignedInGoesToLoggedOut()
+        MainPageWith("UPDATE [Users] SET Enabled = 0", "UPDATE [Users] SET Enabled = 1", Sub(p) Assert.Equal("/loggedout.aspx", p.Location))
+        MainPageWith("UPDATE [Users] SET Enabled = 0; UPDATE [SystemSettings] SET BruteForceAttempts = 0", "UPDATE [Users] SET Enabled = 1; UPDATE [SystemSettings] SET BruteForceAttempts = 5",
+                     Sub(p) Assert.Equal("/error/bruteforcelockout.aspx", p.Location))
+    End Sub
+
+    <Fact>
+    Public Sub NonAdministratorLosesAdministration()
+        MainPageWith("UPDATE [SecurityAdministrators] SET UserSGID = 'other'", "UPDATE [SecurityAdministrators] SET UserSGID = 'TESTDOMAIN\admin'",
+            Sub(p)
+                Assert.DoesNotContain("navMenuClicked(&#39;Administration&#39;)", p.Html)
+                Assert.Contains("value=""False"" name=""AdministrationEnabled""", p.Html)
+                Assert.DoesNotContain("id=""ActiveUsersDiv""", p.Html)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeniedFeatureIsGreyedOrHidden()
+        site.Execute("INSERT INTO [FeaturePermissions] (Feature, UserID) VALUES ('Add Folder', 'someone'), ('Tools Menu', 'someone')")
+        Try
+            MainPageWith("UPDATE [SystemSettings] SET DisableMenusWithNoAccess = 1", "UPDATE [SystemSettings] SET DisableMenusWithNoAccess = 0",
+                Sub(p)
+                    Assert.Contains("<a id=""AddFolderButton"" title=""This feature is not enabled for your account."" class=""aspNetDisabled NaviationLinkButton_Disabled"">", p.Html)
+                    Assert.DoesNotContain("nav-tools-black.png", p.Html)
+                End Sub)
+            site.NewSession()
+            Assert.DoesNotContain("id=""AddFolderButton""", site.Get("/default.aspx").Html)
+            MainPageWith("UPDATE [Users] SET UserNavigationMenuType = 'V'; UPDATE [SystemSettings] SET DisableMenusWithNoAccess = 1",
+                         "UPDATE [Users] SET UserNavigationMenuType = ''; UPDATE [SystemSettings] SET DisableMenusWithNoAccess = 0",
+                Sub(p)
+                    Assert.Contains("<a id=""AddFolderButton2"" title=""This feature is not enabled for your account."" class=""aspNetDisabled vPopOutMenuItem_Disabled""", p.Html)
+                    Assert.DoesNotContain("id=""PopOutMenu_Tools""", p.Html)
+                    Assert.DoesNotMatch("id=""VerticalMenu"" style=""[^""]*display:none", p.Html)
+                End Sub)
+        Finally
+            site.Execute("DELETE FROM [FeaturePermissions]")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MaintenanceModeShowsItsBanner()
+        Assert.Contains("display:none;"">(<a id=""A5""", site.Get("/default.aspx").Html)
+        MainPageWith("UPDATE [SystemSettings] SET MaintenanceModeUserID = 'TESTDOMAIN\admin'", "UPDATE [SystemSettings] SET MaintenanceModeUserID = ''",
+                     Sub(p) Assert.Contains("display:block;"">(<a id=""A5""", p.Html))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateCheckRecordsTheNewBuildOrGoesToTheErrorPage()
+        Dim listener As New HttpListener()
+        Dim port As Integer = New Random().Next(20000, 30000)
+        listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        listener.Start()
+        Dim server As New Threading.Thread(Sub()
+                                               Dim ctx = listener.GetContext()
+                                               Dim body = Text.Encoding.UTF8.GetBytes("<NewBuildInfo><VersionNo>8</VersionNo><BuildNo>9000</BuildNo></NewBuildInfo>")
+                                               ctx.Response.OutputStream.Write(body, 0, body.Length)
+                                               ctx.Response.Close()
+                                           End Sub)
+        server.Start()
+        Try
+            MainPageWith("UPDATE [SystemSettings] SET CheckForNewUpdates = 7, NewBuildInfoURL = 'http://127.0.0.1:" & port & "/NewBuildInfo.xml'",
+                         "UPDATE [SystemSettings] SET CheckForNewUpdates = 0",
+                         Sub(p) Assert.Contains("<span id=""NewBuildLabel"">New Version Available (V8 Build 9000)</span>", p.Html))
+            Assert.Equal("9000", site.Scalar("SELECT NewBuildNo FROM [SystemSettings]"))
+            ' the feed unreachable: the page sends the administrator to its error page
+            MainPageWith("UPDATE [SystemSettings] SET CheckForNewUpdates = 7, LastUpdateCheck = '', NewBuildInfoURL = 'http://127.0.0.1:9/NewBuildInfo.xml'",
+                         "UPDATE [SystemSettings] SET CheckForNewUpdates = 0",
+                         Sub(p) Assert.StartsWith("/error/httprequesttimeout.aspx?ErrorCode=", p.Location))
+        Finally
+            listener.Close()
+        End Try
     End Sub
 End Class
