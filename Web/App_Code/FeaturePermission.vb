@@ -11,19 +11,16 @@ Namespace Passwordstate
             "Email Notifications", "Remote Session Credentials", "Help Menu", "User Manual", "Guided Tour", "Mobile Client Manual",
             "Security Administrators Manual", "Web API Documentation", "Online Help", "Remote Session Launcher Help", "Whats New", "Browser Extension Manual"}
 
-        ''' <summary>
-        ''' The features (column Feature) the signed-in user may use: those without [FeaturePermissions] rows, and those whose rows name
-        ''' the user or one of the user's security groups.
-        ''' </summary>
+        ''' <summary>The features (column Feature) the signed-in user may use: each as FeaturePermission.QueryFeaturesAccess finds it.</summary>
         Public Shared Function QueryAllFeaturesAccess() As DataTable
             Dim UserID As String = "" & HttpContext.Current.Session("UserID")
-            Dim Restricted As DataTable = Database.Query("SELECT Feature, MAX(UserID = ? OR SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?)) AS Allowed " &
-                "FROM [FeaturePermissions] GROUP BY Feature", UserID, UserID)
+            Dim Allowed As DataTable = Database.Query("SELECT Feature, MAX(UserSGType = 'All Users' OR (UserSGType = 'User' AND UserSGID = ? COLLATE NOCASE) OR (UserSGType = 'SecurityGroup' AND UserSGID IN " &
+                "(SELECT CAST(SecurityGroupID AS TEXT) FROM [SecurityGroupsMembership] WHERE UserID = ?))) AS Allowed FROM [FeaturePermissions] GROUP BY Feature", UserID, UserID)
             Dim Result As New DataTable()
             Result.Columns.Add("Feature")
             For Each Feature As String In Features
-                Dim Rows As DataRow() = Restricted.Select("Feature = '" & Feature & "'")
-                If Rows.Length = 0 OrElse Val("" & Rows(0)("Allowed")) = 1 Then Result.Rows.Add(Feature)
+                Dim Rows As DataRow() = Allowed.Select("Feature = '" & Feature & "'")
+                If Rows.Length = 0 OrElse Rows(0)("Allowed") = 1 Then Result.Rows.Add(Feature)
             Next
             Return Result
         End Function

@@ -255,7 +255,7 @@ Public Class MainPageTests
 
     <Fact>
     Public Sub DeniedFeatureIsGreyedOrHidden()
-        site.Execute("INSERT INTO [FeaturePermissions] (Feature, UserID) VALUES ('Add Folder', 'someone'), ('Tools Menu', 'someone')")
+        site.Execute("INSERT INTO [FeaturePermissions] (Feature, UserSGType, UserSGID) VALUES ('Add Folder', 'User', 'someone'), ('Tools Menu', 'None', '')")
         Try
             MainPageWith("UPDATE [SystemSettings] SET DisableMenusWithNoAccess = 1", "UPDATE [SystemSettings] SET DisableMenusWithNoAccess = 0",
                 Sub(p)
