@@ -67,7 +67,13 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     MailServer TEXT NOT NULL DEFAULT '127.0.0.1',
     MailServerPort INTEGER NOT NULL DEFAULT 25,
     FromEmailAddress TEXT NOT NULL DEFAULT 'passwords@localhost',
-    MB_Password TEXT NOT NULL DEFAULT ''
+    MB_Password TEXT NOT NULL DEFAULT '',
+    BrowserBuildNo TEXT NOT NULL DEFAULT '',
+    MobileBuildNo TEXT NOT NULL DEFAULT '',
+    InstallDate TEXT NOT NULL DEFAULT (datetime('now', 'localtime')),
+    NewBuildInfoURL TEXT NOT NULL DEFAULT 'http://127.0.0.1:9/NewBuildInfo.xml',
+    UsageTrackingCode TEXT NOT NULL DEFAULT '',
+    AllowBrowserExtension BOOLEAN NOT NULL DEFAULT 1
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
 
@@ -129,7 +135,8 @@ CREATE TABLE IF NOT EXISTS [Users] (
     MobileMaxRecords TEXT NOT NULL DEFAULT '50',
     MobileAccessPin TEXT NOT NULL DEFAULT '',
     BEAutoLogoutAfterClose BOOLEAN NOT NULL DEFAULT 0,
-    BEAutoLogoutIdle TEXT NOT NULL DEFAULT '0'
+    BEAutoLogoutIdle TEXT NOT NULL DEFAULT '0',
+    NavigationPaneWidth INTEGER NOT NULL DEFAULT 0
 );
 
 -- [SecurityGroups] + membership. Read by: 027 (SecurityGroup.QueryIfUserExistsInSecurityGroupsMembership; UserSGID), 017 (ExportSecurityGroupsMemberships_Admin), 009 (bulk permissions), 049 (AD sync)
@@ -326,6 +333,8 @@ CREATE TABLE IF NOT EXISTS [PasswordGenerators] (
     PrefixAppend TEXT NOT NULL DEFAULT 'P',
     SeparateWords TEXT NOT NULL DEFAULT 'D'
 );
+-- The generator policy a new site starts with (the main page's generator list must not be empty).
+INSERT OR IGNORE INTO [PasswordGenerators] (PasswordGeneratorID, GeneratorName, GeneratorDescription) VALUES (1, 'Default Password Generator', 'Upper and lower case letters and numbers, 12 characters.');
 
 -- [PasswordListTemplates]: the 29 values PasswordListTemplate.AddPasswordListTemplate writes (002), in its argument order; 028 edits them,
 -- 026 lists them (DefaultPasswordListTemplate combos).
@@ -560,4 +569,11 @@ CREATE TABLE IF NOT EXISTS [FeaturePermissions] (
     Feature TEXT NOT NULL,
     UserSGType TEXT NOT NULL,
     UserSGID TEXT NOT NULL DEFAULT ''
+);
+
+-- [HandshakeRequests]: outstanding handshake approvals and their two approvers. Read by: 018 (Handshake.QueryHandshakeRequest)
+CREATE TABLE IF NOT EXISTS [HandshakeRequests] (
+    HandshakeRequestID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Approver1UserID TEXT NOT NULL DEFAULT '' COLLATE NOCASE,
+    Approver2UserID TEXT NOT NULL DEFAULT '' COLLATE NOCASE
 );
