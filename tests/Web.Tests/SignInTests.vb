@@ -126,6 +126,17 @@ Public Class SessionStartTests
             site.Execute("UPDATE [SystemSettings] SET PolicyAlertOption = ''")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub UnauthenticatedSessionIsSentToTheStart()
+        site.Execute("UPDATE [Users] SET AuthenticateUsingOption = '8'")
+        Try
+            Start()
+            Assert.Equal("/", site.Get("/passwords/shared/requestaccess.aspx").Location)
+        Finally
+            site.Execute("UPDATE [Users] SET AuthenticateUsingOption = '19'")
+        End Try
+    End Sub
 End Class
 
 ' Part 043: a web server whose GUID1 is not registered is registered with the Emergency Access password.
