@@ -8,6 +8,7 @@ Namespace ASP
 
         Protected Sub Application_Start(sender As Object, e As EventArgs)
             Passwordstate.Database.ApplySchema(Server.MapPath("~/App_Data/Schema.sql"))
+            Application("ActiveUsers") = New List(Of String)
         End Sub
 
         ''' <summary>
@@ -40,6 +41,7 @@ Namespace ASP
                 End If
                 If Session("AuthenticateUsingOption") = "19" Then
                     Session("Authenticated") = "True"
+                    Application("ActiveUsers").Add(Session("UserID"))
                     If Session("PolicyAlertOption") <> "" AndAlso Session("UAPAccepted") = False Then HandTo("/uapnotconfirmed.aspx")
                 ElseIf Session("AuthenticateUsingOption") = "13" Then
                     HandTo("/logins/duoad.aspx")
@@ -51,6 +53,11 @@ Namespace ASP
         Private Sub HandTo(Url As String)
             Response.Redirect(Url, False)
             CompleteRequest()
+        End Sub
+
+        ''' <summary>The user of an ended session is no longer active.</summary>
+        Protected Sub Session_End(sender As Object, e As EventArgs)
+            Application("ActiveUsers").Remove(Session("UserID"))
         End Sub
 
     End Class

@@ -67,7 +67,13 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     MailServer TEXT NOT NULL DEFAULT '127.0.0.1',
     MailServerPort INTEGER NOT NULL DEFAULT 25,
     FromEmailAddress TEXT NOT NULL DEFAULT 'passwords@localhost',
-    MB_Password TEXT NOT NULL DEFAULT ''
+    MB_Password TEXT NOT NULL DEFAULT '',
+    BrowserBuildNo TEXT NOT NULL DEFAULT '',
+    MobileBuildNo TEXT NOT NULL DEFAULT '',
+    InstallDate TEXT NOT NULL DEFAULT (datetime('now', 'localtime')),
+    NewBuildInfoURL TEXT NOT NULL DEFAULT 'http://127.0.0.1:9/NewBuildInfo.xml',
+    UsageTrackingCode TEXT NOT NULL DEFAULT '',
+    AllowBrowserExtension BOOLEAN NOT NULL DEFAULT 1
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
 
@@ -102,7 +108,35 @@ CREATE TABLE IF NOT EXISTS [Users] (
     ShowAccountTypeLabel BOOLEAN NOT NULL DEFAULT 0,
     UserCultureInfo TEXT NOT NULL DEFAULT '',
     AuthenticateUsingOption TEXT NOT NULL DEFAULT '19',
-    Enabled BOOLEAN NOT NULL DEFAULT 1
+    Enabled BOOLEAN NOT NULL DEFAULT 1,
+    RememberLastPasswordList BOOLEAN NOT NULL DEFAULT 1,
+    CollapseTree BOOLEAN NOT NULL DEFAULT 1,
+    NavTreeNodeLimit TEXT NOT NULL DEFAULT '0',
+    PasswordVisibility BOOLEAN NOT NULL DEFAULT 1,
+    AutoGeneratePasswords BOOLEAN NOT NULL DEFAULT 1,
+    EnableSearchStickiness BOOLEAN NOT NULL DEFAULT 0,
+    ShowActionsToolbar BOOLEAN NOT NULL DEFAULT 1,
+    SortPasswordListGrids TEXT NOT NULL DEFAULT 'Title ASC',
+    SortHomeFolderGrids TEXT NOT NULL DEFAULT 'PasswordList ASC',
+    DefaultPasswordListTemplate INTEGER NOT NULL DEFAULT 0,
+    DefaultPasswordListTemplatePermissions INTEGER NOT NULL DEFAULT 0,
+    UserBaseColor TEXT NOT NULL DEFAULT '',
+    UserBackgroundColor TEXT NOT NULL DEFAULT '',
+    OTPType TEXT NOT NULL DEFAULT 'TOTP',
+    TOTPTimeStep TEXT NOT NULL DEFAULT '30',
+    TOTPClockDrift TEXT NOT NULL DEFAULT '0',
+    HOTPUserCounter TEXT NOT NULL DEFAULT '0',
+    HOTPOTPDigits TEXT NOT NULL DEFAULT '6',
+    OTPSecretKey TEXT NOT NULL DEFAULT '',
+    RADIUSUserName TEXT NOT NULL DEFAULT '',
+    SecurIDUserID TEXT NOT NULL DEFAULT '',
+    AuthAnvilUsername TEXT NOT NULL DEFAULT '',
+    SafeNetUsername TEXT NOT NULL DEFAULT '',
+    MobileMaxRecords TEXT NOT NULL DEFAULT '50',
+    MobileAccessPin TEXT NOT NULL DEFAULT '',
+    BEAutoLogoutAfterClose BOOLEAN NOT NULL DEFAULT 0,
+    BEAutoLogoutIdle TEXT NOT NULL DEFAULT '0',
+    NavigationPaneWidth INTEGER NOT NULL DEFAULT 0
 );
 
 -- [SecurityGroups] + membership. Read by: 027 (SecurityGroup.QueryIfUserExistsInSecurityGroupsMembership; UserSGID), 017 (ExportSecurityGroupsMemberships_Admin), 009 (bulk permissions), 049 (AD sync)
@@ -145,6 +179,8 @@ CREATE TABLE IF NOT EXISTS [SecurityAdministrators] (
 -- a folder is a row with IsFolder = 1. ParentID = PasswordListID of the parent folder (0 = root). TreePath = path of the parent
 -- folders, '\' at the root, '\IT\Web' below (full path = TreePath & '\' & PasswordList, see 038 ReturnTreePath / 014 ReturnFullTreePath).
 -- Read by: 001 (given SQL: PasswordListID, PasswordList; fid permalink), 035 (given SQL join), 003, 004, 006, 011, 014, 031, 032, 034, 038, 042
+-- Added for 004/006/031: ManualPermissions (folders), the list options of the details and API Key tabs (named as their controls), and the
+-- Customize Fields settings <Field>_Visible / <Field>_Required (standard and generic fields), GenericFieldN_Label, GenericFieldNFieldType (1 = Text).
 CREATE TABLE IF NOT EXISTS [PasswordLists] (
     PasswordListID INTEGER PRIMARY KEY AUTOINCREMENT,
     PasswordList TEXT NOT NULL,
@@ -162,7 +198,88 @@ CREATE TABLE IF NOT EXISTS [PasswordLists] (
     PasswordGeneratorID INTEGER NOT NULL DEFAULT 0,
     ProvideAccessReason BOOLEAN NOT NULL DEFAULT 0,
     HidePasswords BOOLEAN NOT NULL DEFAULT 0,
-    PasswordResetEnabled BOOLEAN NOT NULL DEFAULT 0
+    PasswordResetEnabled BOOLEAN NOT NULL DEFAULT 0,
+    ManualPermissions BOOLEAN NOT NULL DEFAULT 0,
+    AllowExport BOOLEAN NOT NULL DEFAULT 0,
+    TimeBasedAccessRequired BOOLEAN NOT NULL DEFAULT 0,
+    HandshakeApprovalRequired BOOLEAN NOT NULL DEFAULT 0,
+    CodePage TEXT NOT NULL DEFAULT '',
+    PreventPasswordReuse INTEGER NOT NULL DEFAULT 0,
+    AuthenticationType INTEGER NOT NULL DEFAULT 0,
+    AuthenticationPerSession BOOLEAN NOT NULL DEFAULT 0,
+    ForcePasswordGenerator BOOLEAN NOT NULL DEFAULT 0,
+    PreventBadPasswordUse BOOLEAN NOT NULL DEFAULT 0,
+    PreventExpiryDateModification BOOLEAN NOT NULL DEFAULT 0,
+    SetExpiryDate INTEGER NOT NULL DEFAULT 0,
+    ResetExpiryDate INTEGER NOT NULL DEFAULT 0,
+    ShowActiveDirectoryActions BOOLEAN NOT NULL DEFAULT 0,
+    EnablePasswordResetSchedule BOOLEAN NOT NULL DEFAULT 0,
+    PasswordResetTime TEXT NOT NULL DEFAULT '00:00',
+    AddDaysToExpiryDate INTEGER NOT NULL DEFAULT 90,
+    APIKey TEXT NOT NULL DEFAULT '',
+    API_RetrievePasswords BOOLEAN NOT NULL DEFAULT 1,
+    API_UpdatePasswords BOOLEAN NOT NULL DEFAULT 1,
+    API_AddPasswords BOOLEAN NOT NULL DEFAULT 1,
+    API_RetrieveHistory BOOLEAN NOT NULL DEFAULT 1,
+    API_ReturnBlankPasswords BOOLEAN NOT NULL DEFAULT 0,
+    API_ReturnBlankPasswordsGenericFields BOOLEAN NOT NULL DEFAULT 0,
+    APIAllowedIPRanges TEXT NOT NULL DEFAULT '',
+    UserName_Visible BOOLEAN NOT NULL DEFAULT 1,
+    UserName_Required BOOLEAN NOT NULL DEFAULT 0,
+    Description_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Description_Required BOOLEAN NOT NULL DEFAULT 0,
+    AccountType_Visible BOOLEAN NOT NULL DEFAULT 1,
+    AccountType_Required BOOLEAN NOT NULL DEFAULT 0,
+    URL_Visible BOOLEAN NOT NULL DEFAULT 1,
+    URL_Required BOOLEAN NOT NULL DEFAULT 0,
+    Password_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Password_Required BOOLEAN NOT NULL DEFAULT 0,
+    PasswordStrength_Visible BOOLEAN NOT NULL DEFAULT 1,
+    PasswordStrength_Required BOOLEAN NOT NULL DEFAULT 0,
+    ExpiryDate_Visible BOOLEAN NOT NULL DEFAULT 1,
+    ExpiryDate_Required BOOLEAN NOT NULL DEFAULT 0,
+    Notes_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Notes_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Label TEXT NOT NULL DEFAULT 'Generic Field 1',
+    GenericField1FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField2_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField2_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField2_Label TEXT NOT NULL DEFAULT 'Generic Field 2',
+    GenericField2FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField3_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField3_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField3_Label TEXT NOT NULL DEFAULT 'Generic Field 3',
+    GenericField3FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField4_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField4_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField4_Label TEXT NOT NULL DEFAULT 'Generic Field 4',
+    GenericField4FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField5_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField5_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField5_Label TEXT NOT NULL DEFAULT 'Generic Field 5',
+    GenericField5FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField6_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField6_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField6_Label TEXT NOT NULL DEFAULT 'Generic Field 6',
+    GenericField6FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField7_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField7_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField7_Label TEXT NOT NULL DEFAULT 'Generic Field 7',
+    GenericField7FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField8_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField8_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField8_Label TEXT NOT NULL DEFAULT 'Generic Field 8',
+    GenericField8FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField9_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField9_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField9_Label TEXT NOT NULL DEFAULT 'Generic Field 9',
+    GenericField9FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField10_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField10_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField10_Label TEXT NOT NULL DEFAULT 'Generic Field 10',
+    GenericField10FieldType INTEGER NOT NULL DEFAULT 1
 );
 
 -- [Passwords]. Password and the GenericFieldN flagged encrypted are stored encrypted (see datamodel.md); queries hand them back decrypted.
@@ -299,6 +416,8 @@ CREATE TABLE IF NOT EXISTS [PasswordGenerators] (
     PrefixAppend TEXT NOT NULL DEFAULT 'P',
     SeparateWords TEXT NOT NULL DEFAULT 'D'
 );
+-- The generator policy a new site starts with (the main page's generator list must not be empty).
+INSERT OR IGNORE INTO [PasswordGenerators] (PasswordGeneratorID, GeneratorName, GeneratorDescription) VALUES (1, 'Default Password Generator', 'Upper and lower case letters and numbers, 12 characters.');
 
 -- [PasswordListTemplates]: the 29 values PasswordListTemplate.AddPasswordListTemplate writes (002), in its argument order; 028 edits them,
 -- 026 lists them (DefaultPasswordListTemplate combos).
@@ -451,6 +570,57 @@ CREATE TABLE IF NOT EXISTS [QueuedEmails] (
     QueuedAt TEXT NOT NULL
 );
 
+-- [UserAccountPolicies]: a policy's settings, each column named as the Session key (mostly the [Users] column) it sets; '' = Ignore.
+-- The users a policy applies to ([UserAccountPolicyMembers]: a user, or a security group's members) get its non-Ignore values
+-- in their next session (UserAccountPolicy.ApplyUserAccountPolicies). Read by: 026 (edit), 015/029 (settings a policy has set).
+CREATE TABLE IF NOT EXISTS [UserAccountPolicies] (
+    UserAccountPolicyID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PolicyName TEXT NOT NULL,
+    PolicyDescription TEXT NOT NULL DEFAULT '',
+    PasswordVisibility TEXT NOT NULL DEFAULT '',
+    AutoGeneratePasswords TEXT NOT NULL DEFAULT '',
+    EnableSearchStickiness TEXT NOT NULL DEFAULT '',
+    ShowActionsToolbar TEXT NOT NULL DEFAULT '',
+    ClickToOpenNavMenu TEXT NOT NULL DEFAULT '',
+    UserCultureInfo TEXT NOT NULL DEFAULT '',
+    AuthenticateUsingOption TEXT NOT NULL DEFAULT '',
+    UserNavigationMenuType TEXT NOT NULL DEFAULT '',
+    BaseColor TEXT NOT NULL DEFAULT '',
+    BackgroundColor TEXT NOT NULL DEFAULT '',
+    P_ShowHeader TEXT NOT NULL DEFAULT '',
+    P_ShowFilters TEXT NOT NULL DEFAULT '',
+    RA_ShowHeader TEXT NOT NULL DEFAULT '',
+    RA_Visible TEXT NOT NULL DEFAULT '',
+    PagerStyle TEXT NOT NULL DEFAULT '',
+    Charts_Visible TEXT NOT NULL DEFAULT '',
+    SortPasswordListGrids TEXT NOT NULL DEFAULT '',
+    DockSettings TEXT NOT NULL DEFAULT '',
+    Statistics_Visible TEXT NOT NULL DEFAULT '',
+    StatisticsGraphType TEXT NOT NULL DEFAULT '',
+    StatisticsGraphStacked TEXT NOT NULL DEFAULT '',
+    StatisticsGraphTheme TEXT NOT NULL DEFAULT '',
+    SortHomeFolderGrids TEXT NOT NULL DEFAULT '',
+    MobileHomePage TEXT NOT NULL DEFAULT '',
+    MobileMaxRecords TEXT NOT NULL DEFAULT '',
+    DefaultPasswordListTemplate TEXT NOT NULL DEFAULT '',
+    DefaultPasswordListTemplatePermissions TEXT NOT NULL DEFAULT '',
+    LinkToTemplate TEXT NOT NULL DEFAULT '',
+    DefaultPrivatePasswordListTemplate TEXT NOT NULL DEFAULT '',
+    LinkPrivateToTemplate TEXT NOT NULL DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS [UserAccountPolicyMembers] (
+    UserAccountPolicyID INTEGER NOT NULL REFERENCES [UserAccountPolicies] (UserAccountPolicyID),
+    UserSGType TEXT NOT NULL,
+    UserSGID TEXT NOT NULL COLLATE NOCASE
+);
+
+-- [IgnoredURLs]: the base URLs a user's browser extension does not offer to save logins for (015).
+CREATE TABLE IF NOT EXISTS [IgnoredURLs] (
+    SettingID INTEGER PRIMARY KEY AUTOINCREMENT,
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    URL TEXT NOT NULL
+);
+
 -- [DebugInfo]: Common.AddDebugInfoData(DebugType, DebugInfo, Severity), called by 001, 013, 018, 035, 046 (as already in site/App_Data/Schema.sql).
 CREATE TABLE IF NOT EXISTS [DebugInfo] (
     DebugInfoID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -482,6 +652,74 @@ CREATE TABLE IF NOT EXISTS [FeaturePermissions] (
     Feature TEXT NOT NULL,
     UserSGType TEXT NOT NULL,
     UserSGID TEXT NOT NULL DEFAULT ''
+);
+
+-- [HandshakeRequests]: outstanding handshake approvals and their two approvers. Read by: 018 (Handshake.QueryHandshakeRequest)
+CREATE TABLE IF NOT EXISTS [HandshakeRequests] (
+    HandshakeRequestID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Approver1UserID TEXT NOT NULL DEFAULT '' COLLATE NOCASE,
+    Approver2UserID TEXT NOT NULL DEFAULT '' COLLATE NOCASE
+);
+
+-- [GridSettings]: a user's page size of a grid (0 = no paging) at a screen resolution (GridSetting.Load/SaveGridSettings: 019, 035, 038, 042).
+CREATE TABLE IF NOT EXISTS [GridSettings] (
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    GridName TEXT NOT NULL,
+    ScreenResolution TEXT NOT NULL DEFAULT '',
+    PageSize INTEGER NOT NULL,
+    PRIMARY KEY (UserID, GridName, ScreenResolution)
+);
+
+-- [PasswordValidationScripts]: PowerShell scripts that validate a password against its host (Passwords.ValidationScriptID).
+-- Read by: 045 (ValidationScript.QueryValidationScript / UpdateValidationScript)
+CREATE TABLE IF NOT EXISTS [PasswordValidationScripts] (
+    ValidationScriptID INTEGER PRIMARY KEY AUTOINCREMENT,
+    ScriptName TEXT NOT NULL,
+    Script TEXT NOT NULL DEFAULT ''
+);
+
+-- [Hosts]: the hosts that remote sessions are launched to. Read by: 032 (Host.QueryHostsForRemoteSessionLaunch: CombinedHostName = HostName
+-- with its OperatingSystem, HostID; Host.QueryHosts: HostName, RemoteConnectionType RDP/SSH/Telnet/VNC, RemoteConnectionPortNumber, RemoteConnectionParameters)
+CREATE TABLE IF NOT EXISTS [Hosts] (
+    HostID INTEGER PRIMARY KEY AUTOINCREMENT,
+    HostName TEXT NOT NULL,
+    HostType TEXT NOT NULL DEFAULT '',
+    OperatingSystem TEXT NOT NULL DEFAULT '',
+    Tag TEXT NOT NULL DEFAULT '',
+    RemoteConnectionType TEXT NOT NULL DEFAULT 'RDP',
+    RemoteConnectionPortNumber TEXT NOT NULL DEFAULT '3389',
+    RemoteConnectionParameters TEXT NOT NULL DEFAULT ''
+);
+
+-- [EmailTemplates]: the HTML bodies of the e-mails and messages the site composes, one a category. Read by: 013 (EmailTemplate.QueryEmailTemplateByCategory:
+-- "Self Destruct Message Content", its placeholders [Title] [Description] [UserName] [Updated When Message Sent - Do Not Alter])
+CREATE TABLE IF NOT EXISTS [EmailTemplates] (
+    EmailTemplateID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Category TEXT NOT NULL,
+    EmailBody TEXT NOT NULL DEFAULT ''
+);
+INSERT OR IGNORE INTO [EmailTemplates] (EmailTemplateID, Category, EmailBody) VALUES (1, 'Self Destruct Message Content',
+    '<p>Title: [Title]</p><p>Description: [Description]</p><p>UserName: [UserName]</p><p>Password: [Updated When Message Sent - Do Not Alter]</p>');
+
+-- [SelfDestructMessages]: messages readable through their URL GUID until ExpiresAt or for NoViews views; Message is stored encrypted.
+-- Written by: 013 (SelfDestruct.AddSelfDestructMessage; PasswordID/PasswordListID 0 when the message shares no password record)
+CREATE TABLE IF NOT EXISTS [SelfDestructMessages] (
+    SelfDestructID INTEGER PRIMARY KEY AUTOINCREMENT,
+    URLGuid TEXT NOT NULL,
+    Message TEXT NOT NULL DEFAULT '',
+    ExpiresAt TEXT NOT NULL,
+    NoViews INTEGER NOT NULL DEFAULT 1,
+    PasswordID INTEGER NOT NULL DEFAULT 0,
+    PasswordListID INTEGER NOT NULL DEFAULT 0,
+    Reason TEXT NOT NULL DEFAULT '',
+    UserID TEXT NOT NULL DEFAULT '',
+    DateCreated TEXT NOT NULL
+);
+
+-- [UpgradeSteps]: the upgrade steps done. Written by: 016 (Upgrade.CompleteReEncryption, step "Re-Encrypt Data 7580")
+CREATE TABLE IF NOT EXISTS [UpgradeSteps] (
+    UpgradeStep TEXT PRIMARY KEY,
+    CompletedAt TEXT NOT NULL
 );
 
 -- [Documents]: files attached to a password record (035: Document.QueryPasswordDocuments / QueryPasswordDocument / DeleteDocument).
