@@ -55,6 +55,15 @@ Public Class PasswordsHomeTests
         Assert.DoesNotContain("Router", found)
     End Sub
 
+    <Fact>
+    Public Sub HostSearchListsTheMatchingHosts()
+        site.Execute("INSERT INTO [Hosts] (HostName, OperatingSystem) VALUES ('web01', 'Linux'), ('db01', 'Windows')")
+        Dim p = site.PostBack(site.Get(Home), "", New Dictionary(Of String, String) From {{"SearchHostsTextbox", "linux"}, {"SearchButton2.x", "1"}, {"SearchButton2.y", "1"}})
+        Dim found = Grid(p, "SearchHostsGrid")
+        Assert.Contains("web01", found)
+        Assert.DoesNotContain("db01", found)
+    End Sub
+
     ' The row menu's "Copy or Move" keeps the password in Session for the dialog; the dialog's tree offers the user's lists.
     Private Function OpenCopyMove(title As String) As Page
         ClickMenu(Search(title), 0, 2)
@@ -64,7 +73,8 @@ Public Class PasswordsHomeTests
     <Fact>
     Public Sub MoveTakesThePasswordOutOfItsListAndAudits()
         Dim p = OpenCopyMove("Web admin")
-        Assert.DoesNotContain("HR", p.Html)
+        Assert.DoesNotContain("<span>HR</span>", p.Html)
+        Assert.Contains("<span>Servers</span>", p.Html)
         p = site.PostBack(p, "RadTreeView1", New Dictionary(Of String, String) From {{"__EVENTARGUMENT", "1"}})
         p = site.PostBack(p, "SaveButton", New Dictionary(Of String, String) From {{"CopyMoveRadioList", "Move"}})
         Assert.Contains("refreshHomePageGrids('Password successfully copied or moved.'); GetRadWindow().close(""Confirmed"");", p.Html)

@@ -218,7 +218,27 @@ Partial Public Class passwords_shared_default
         PasswordMenu_ItemClick(sender, e)
     End Sub
 
-    ''' <summary>Host rows come from the remote session launcher's hosts, which this site does not hold: the host grids stay empty.</summary>
+    ' ---------------- Hosts ----------------
+
+    Protected Sub SearchHosts(sender As Object, e As EventArgs) Handles SearchButton2.Click, SearchHostsTextbox.TextChanged
+        SearchHostsGrid.CurrentPageIndex = 0
+        SearchHostsGrid.Rebind()
+    End Sub
+
+    Protected Sub EraseButton2_Click(sender As Object, e As ImageClickEventArgs) Handles EraseButton2.Click
+        SearchHostsTextbox.Text = ""
+        SearchHosts(sender, e)
+    End Sub
+
+    Protected Sub SearchHostsGrid_NeedDataSource(sender As Object, e As GridNeedDataSourceEventArgs) Handles SearchHostsGrid.NeedDataSource
+        SearchHostsGrid.DataSource = Host.SearchHosts(SearchHostsTextbox.Text)
+    End Sub
+
+    Protected Sub RecentHostsGrid_NeedDataSource(sender As Object, e As GridNeedDataSourceEventArgs) Handles RecentHostsGrid.NeedDataSource
+        RecentHostsGrid.DataSource = Host.QueryRecentHosts()
+    End Sub
+
+    ''' <summary>The launch of a host with manually entered credentials goes through a page that this site does not hold: nothing to open.</summary>
     Protected Sub SearchHostsRadMenu_ItemClick(sender As Object, e As RadMenuEventArgs)
     End Sub
 
