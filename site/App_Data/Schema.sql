@@ -67,7 +67,26 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     MailServer TEXT NOT NULL DEFAULT '127.0.0.1',
     MailServerPort INTEGER NOT NULL DEFAULT 25,
     FromEmailAddress TEXT NOT NULL DEFAULT 'passwords@localhost',
-    MB_Password TEXT NOT NULL DEFAULT ''
+    MB_Password TEXT NOT NULL DEFAULT '',
+    BackupsEnabled BOOLEAN NOT NULL DEFAULT 0,
+    BackupStartTime TEXT NOT NULL DEFAULT '',
+    BackupInterval INTEGER NOT NULL DEFAULT 1,
+    BackupFilePath TEXT NOT NULL DEFAULT '',
+    BackupsToKeep INTEGER NOT NULL DEFAULT 7,
+    BackupStatus TEXT NOT NULL DEFAULT '',
+    BackupFileName TEXT NOT NULL DEFAULT '',
+    BackupSuccess BOOLEAN NOT NULL DEFAULT 1,
+    BackupFailure BOOLEAN NOT NULL DEFAULT 1,
+    EnableADSync BOOLEAN NOT NULL DEFAULT 0,
+    ADSyncInterval INTEGER NOT NULL DEFAULT 60,
+    ADSyncAutoAddUsers BOOLEAN NOT NULL DEFAULT 0,
+    SyncADEnabledStatus BOOLEAN NOT NULL DEFAULT 0,
+    DelayPasswordResetTasks INTEGER NOT NULL DEFAULT 0,
+    PasswordResetResults BOOLEAN NOT NULL DEFAULT 1,
+    DiscoveryJobResults BOOLEAN NOT NULL DEFAULT 1,
+    HBPingRequests INTEGER NOT NULL DEFAULT 2,
+    HBPingTimeout INTEGER NOT NULL DEFAULT 1000,
+    HBOpenPortTimeout INTEGER NOT NULL DEFAULT 1000
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
 
@@ -202,7 +221,8 @@ CREATE TABLE IF NOT EXISTS [Passwords] (
     RequiresCheckOut BOOLEAN NOT NULL DEFAULT 0,
     CheckOutUserID TEXT NOT NULL DEFAULT '',
     CheckInAt TEXT NOT NULL DEFAULT '',
-    ChangeOnCheckin BOOLEAN NOT NULL DEFAULT 0
+    ChangeOnCheckin BOOLEAN NOT NULL DEFAULT 0,
+    HeartbeatStatus TEXT NOT NULL DEFAULT ''
 );
 
 -- [Permissions]: rights on a tree node (list or folder: PasswordListID) or on one password (PasswordID > 0; its PermissionID is the grids'
@@ -482,4 +502,66 @@ CREATE TABLE IF NOT EXISTS [FeaturePermissions] (
     Feature TEXT NOT NULL,
     UserSGType TEXT NOT NULL,
     UserSGID TEXT NOT NULL DEFAULT ''
+);
+
+-- [PasswordValidationScripts]: PowerShell scripts that validate a password against its host (Passwords.ValidationScriptID).
+-- Read by: 045 (ValidationScript.QueryValidationScript / UpdateValidationScript)
+CREATE TABLE IF NOT EXISTS [PasswordValidationScripts] (
+    ValidationScriptID INTEGER PRIMARY KEY AUTOINCREMENT,
+    ScriptName TEXT NOT NULL,
+    Script TEXT NOT NULL DEFAULT ''
+);
+
+-- The service's jobs (049). The backup, AD sync, reset, heartbeat and notification settings are [SystemSettings] columns above
+-- (BackupsEnabled ... HBOpenPortTimeout); an account heartbeat's outcome is [Passwords].HeartbeatStatus.
+-- [ScheduledReports]: the reports that 003 stores, run when NextRunDate ('yyyy-MM-dd HH:mm:ss', '' = not again) is reached and
+-- e-mailed to the owner (UserID) and CCEmailAddresses. ReportID = 003's report value; Interval 0 one time, 1 daily, 2 weekly, 3 monthly;
+-- EmailReportAs 'CSV' (attachment FileName[_yyyy-MM-dd].csv) or 'HTML'; PasswordListID 0 = all lists.
+CREATE TABLE IF NOT EXISTS [ScheduledReports] (
+    ScheduledReportID INTEGER PRIMARY KEY AUTOINCREMENT,
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    ReportName TEXT NOT NULL,
+    ReportID INTEGER NOT NULL,
+    CCEmailAddresses TEXT NOT NULL DEFAULT '',
+    EmailReportAs TEXT NOT NULL DEFAULT 'CSV',
+    FileName TEXT NOT NULL DEFAULT 'Report',
+    AppendDate BOOLEAN NOT NULL DEFAULT 1,
+    DoNotSendEmailNoResults BOOLEAN NOT NULL DEFAULT 1,
+    Interval INTEGER NOT NULL DEFAULT 0,
+    NextRunDate TEXT NOT NULL DEFAULT '',
+    PasswordListID INTEGER NOT NULL DEFAULT 0,
+    ExpiringPasswordsPeriod INTEGER NOT NULL DEFAULT 30,
+    QueryExpiredPasswords BOOLEAN NOT NULL DEFAULT 1
+);
+
+-- [Hosts]: the service pings each host and checks its RemoteConnectionPortNumber (049 HostHeartbeat).
+CREATE TABLE IF NOT EXISTS [Hosts] (
+    HostID INTEGER PRIMARY KEY AUTOINCREMENT,
+    HostName TEXT NOT NULL,
+    RemoteConnectionPortNumber INTEGER NOT NULL DEFAULT 0,
+    HeartbeatStatus TEXT NOT NULL DEFAULT '',
+    LastHeartbeat TEXT NOT NULL DEFAULT ''
+);
+
+-- [PasswordResetQueue] / [PasswordResetScripts]: resets of password records waiting for the service, and the PowerShell scripts
+-- (Passwords.ScriptID) that change the account's password (parameters HostName, UserName, Title, OldPassword, NewPassword).
+CREATE TABLE IF NOT EXISTS [PasswordResetQueue] (
+    PasswordResetQueueID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordID INTEGER NOT NULL,
+    QueuedAt TEXT NOT NULL
+);
+CREATE TABLE IF NOT EXISTS [PasswordResetScripts] (
+    ScriptID INTEGER PRIMARY KEY AUTOINCREMENT,
+    ScriptName TEXT NOT NULL,
+    Script TEXT NOT NULL DEFAULT ''
+);
+
+-- [DiscoveryJobs]: PowerShell discovery scripts the service runs when NextRunDate is reached (Interval as [ScheduledReports]).
+CREATE TABLE IF NOT EXISTS [DiscoveryJobs] (
+    DiscoveryJobID INTEGER PRIMARY KEY AUTOINCREMENT,
+    JobName TEXT NOT NULL,
+    Script TEXT NOT NULL DEFAULT '',
+    Interval INTEGER NOT NULL DEFAULT 1,
+    NextRunDate TEXT NOT NULL DEFAULT '',
+    LastResult TEXT NOT NULL DEFAULT ''
 );
