@@ -157,4 +157,22 @@ public class ServiceJobsTests : IDisposable
         service.FolderPermissionsTimer_Elapsed(null, null);
         Assert.Equal(2L, service.Scalar("SELECT COUNT(*) FROM [PasswordLists] WHERE PropagatePermissions = 1 AND ParentID <> 0"));
     }
+
+    [Fact]
+    public void AccountHeartbeatRunsTheValidationScript()
+    {
+        service.Execute("INSERT INTO [PasswordValidationScripts] (ValidationScriptID, ScriptName, Script) VALUES (1, 'Check', 'Write-Output \"True\"')");
+        service.Execute("INSERT INTO [Passwords] (PasswordListID, Title, Password, ValidationScriptID, HeartbeatEnabled) VALUES (1, 'Web', ?, 1, 1)", service.Encrypt("Pass1"));
+        service.AccountHeartbeatTimer_Elapsed(null, null);
+        Assert.Equal("In Sync", service.Scalar("SELECT HeartbeatStatus FROM [Passwords]"));
+    }
+
+    [Fact]
+    public void DueDiscoveryJobRunsAndMailsItsResults()
+    {
+        service.Execute("INSERT INTO [DiscoveryJobs] (JobName, Script, NextRunDate) VALUES ('Servers', 'Write-Output \"Found web1\"', '2000-01-01 00:00:00')");
+        service.DiscoveryTimer_Elapsed(null, null);
+        Assert.Equal("Found web1\r\n", service.Scalar("SELECT LastResult FROM [DiscoveryJobs]"));
+        Assert.Contains("Subject: Discovery Job Results: Servers", smtp.Messages.Single());
+    }
 }
