@@ -73,7 +73,26 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     InstallDate TEXT NOT NULL DEFAULT (datetime('now', 'localtime')),
     NewBuildInfoURL TEXT NOT NULL DEFAULT 'http://127.0.0.1:9/NewBuildInfo.xml',
     UsageTrackingCode TEXT NOT NULL DEFAULT '',
-    AllowBrowserExtension BOOLEAN NOT NULL DEFAULT 1
+    AllowBrowserExtension BOOLEAN NOT NULL DEFAULT 1,
+    BackupsEnabled BOOLEAN NOT NULL DEFAULT 0,
+    BackupStartTime TEXT NOT NULL DEFAULT '',
+    BackupInterval INTEGER NOT NULL DEFAULT 1,
+    BackupFilePath TEXT NOT NULL DEFAULT '',
+    BackupsToKeep INTEGER NOT NULL DEFAULT 7,
+    BackupStatus TEXT NOT NULL DEFAULT '',
+    BackupFileName TEXT NOT NULL DEFAULT '',
+    BackupSuccess BOOLEAN NOT NULL DEFAULT 1,
+    BackupFailure BOOLEAN NOT NULL DEFAULT 1,
+    EnableADSync BOOLEAN NOT NULL DEFAULT 0,
+    ADSyncInterval INTEGER NOT NULL DEFAULT 60,
+    ADSyncAutoAddUsers BOOLEAN NOT NULL DEFAULT 0,
+    SyncADEnabledStatus BOOLEAN NOT NULL DEFAULT 0,
+    DelayPasswordResetTasks INTEGER NOT NULL DEFAULT 0,
+    PasswordResetResults BOOLEAN NOT NULL DEFAULT 1,
+    DiscoveryJobResults BOOLEAN NOT NULL DEFAULT 1,
+    HBPingRequests INTEGER NOT NULL DEFAULT 2,
+    HBPingTimeout INTEGER NOT NULL DEFAULT 1000,
+    HBOpenPortTimeout INTEGER NOT NULL DEFAULT 1000
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
 
@@ -319,7 +338,8 @@ CREATE TABLE IF NOT EXISTS [Passwords] (
     RequiresCheckOut BOOLEAN NOT NULL DEFAULT 0,
     CheckOutUserID TEXT NOT NULL DEFAULT '',
     CheckInAt TEXT NOT NULL DEFAULT '',
-    ChangeOnCheckin BOOLEAN NOT NULL DEFAULT 0
+    ChangeOnCheckin BOOLEAN NOT NULL DEFAULT 0,
+    HeartbeatStatus TEXT NOT NULL DEFAULT ''
 );
 
 -- [Permissions]: rights on a tree node (list or folder: PasswordListID) or on one password (PasswordID > 0; its PermissionID is the grids'
@@ -688,7 +708,9 @@ CREATE TABLE IF NOT EXISTS [Hosts] (
     Tag TEXT NOT NULL DEFAULT '',
     RemoteConnectionType TEXT NOT NULL DEFAULT 'RDP',
     RemoteConnectionPortNumber TEXT NOT NULL DEFAULT '3389',
-    RemoteConnectionParameters TEXT NOT NULL DEFAULT ''
+    RemoteConnectionParameters TEXT NOT NULL DEFAULT '',
+    HeartbeatStatus TEXT NOT NULL DEFAULT '',
+    LastHeartbeat TEXT NOT NULL DEFAULT ''
 );
 
 -- [EmailTemplates]: the HTML bodies of the e-mails and messages the site composes, one a category. Read by: 013 (EmailTemplate.QueryEmailTemplateByCategory:
@@ -720,4 +742,50 @@ CREATE TABLE IF NOT EXISTS [SelfDestructMessages] (
 CREATE TABLE IF NOT EXISTS [UpgradeSteps] (
     UpgradeStep TEXT PRIMARY KEY,
     CompletedAt TEXT NOT NULL
+);
+
+-- The service's jobs (049). The backup, AD sync, reset, heartbeat and notification settings are [SystemSettings] columns above
+-- (BackupsEnabled ... HBOpenPortTimeout); an account heartbeat's outcome is [Passwords].HeartbeatStatus, a host's
+-- [Hosts].HeartbeatStatus / LastHeartbeat (the service pings it and checks its RemoteConnectionPortNumber).
+-- [ScheduledReports]: the reports that 003 stores, run when NextRunDate ('yyyy-MM-dd HH:mm:ss', '' = not again) is reached and
+-- e-mailed to the owner (UserID) and CCEmailAddresses. ReportID = 003's report value; Interval 0 one time, 1 daily, 2 weekly, 3 monthly;
+-- EmailReportAs 'CSV' (attachment FileName[_yyyy-MM-dd].csv) or 'HTML'; PasswordListID 0 = all lists.
+CREATE TABLE IF NOT EXISTS [ScheduledReports] (
+    ScheduledReportID INTEGER PRIMARY KEY AUTOINCREMENT,
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    ReportName TEXT NOT NULL,
+    ReportID INTEGER NOT NULL,
+    CCEmailAddresses TEXT NOT NULL DEFAULT '',
+    EmailReportAs TEXT NOT NULL DEFAULT 'CSV',
+    FileName TEXT NOT NULL DEFAULT 'Report',
+    AppendDate BOOLEAN NOT NULL DEFAULT 1,
+    DoNotSendEmailNoResults BOOLEAN NOT NULL DEFAULT 1,
+    Interval INTEGER NOT NULL DEFAULT 0,
+    NextRunDate TEXT NOT NULL DEFAULT '',
+    PasswordListID INTEGER NOT NULL DEFAULT 0,
+    ExpiringPasswordsPeriod INTEGER NOT NULL DEFAULT 30,
+    QueryExpiredPasswords BOOLEAN NOT NULL DEFAULT 1
+);
+
+-- [PasswordResetQueue] / [PasswordResetScripts]: resets of password records waiting for the service, and the PowerShell scripts
+-- (Passwords.ScriptID) that change the account's password (parameters HostName, UserName, Title, OldPassword, NewPassword).
+CREATE TABLE IF NOT EXISTS [PasswordResetQueue] (
+    PasswordResetQueueID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordID INTEGER NOT NULL,
+    QueuedAt TEXT NOT NULL
+);
+CREATE TABLE IF NOT EXISTS [PasswordResetScripts] (
+    ScriptID INTEGER PRIMARY KEY AUTOINCREMENT,
+    ScriptName TEXT NOT NULL,
+    Script TEXT NOT NULL DEFAULT ''
+);
+
+-- [DiscoveryJobs]: PowerShell discovery scripts the service runs when NextRunDate is reached (Interval as [ScheduledReports]).
+CREATE TABLE IF NOT EXISTS [DiscoveryJobs] (
+    DiscoveryJobID INTEGER PRIMARY KEY AUTOINCREMENT,
+    JobName TEXT NOT NULL,
+    Script TEXT NOT NULL DEFAULT '',
+    Interval INTEGER NOT NULL DEFAULT 1,
+    NextRunDate TEXT NOT NULL DEFAULT '',
+    LastResult TEXT NOT NULL DEFAULT ''
 );
