@@ -408,6 +408,7 @@ CREATE TABLE IF NOT EXISTS [PasswordStrengthPolicies] (
     RequiresUpperAndLowerCase BOOLEAN NOT NULL DEFAULT 0,
     CalculationWeightings TEXT NOT NULL DEFAULT ''
 );
+INSERT OR IGNORE INTO [PasswordStrengthPolicies] (PasswordStrengthPolicyID, PolicyName, PolicyDescription) VALUES (1, 'Default Policy', 'The policy of lists that name no other.');
 
 -- [PasswordGenerators]. Read by: 018/021 (QueryPasswordGenerators: GeneratorName, PasswordGeneratorID, GeneratorDescription),
 -- 036 (policy view; option columns named as its controls), 030 (GeneratePassword by generator ID)
