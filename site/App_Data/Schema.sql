@@ -349,3 +349,12 @@ CREATE TABLE IF NOT EXISTS [DebugInfo] (
     UserID TEXT,
     DateTime TEXT
 );
+
+-- [GridSettings]: a user's page size of a grid per screen resolution (GridSetting.Load/SaveGridSettings; 0 = paging off). Read by: 019, 035, 038
+CREATE TABLE IF NOT EXISTS [GridSettings] (
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    GridName TEXT NOT NULL,
+    ScreenResolution TEXT NOT NULL DEFAULT '',
+    PageSize INTEGER NOT NULL,
+    PRIMARY KEY (UserID, GridName, ScreenResolution)
+);

@@ -82,6 +82,11 @@ namespace Telerik.Web.UI
         public RadMenuItem FindItemByText(string text) => AllItems().OfType<RadMenuItem>().FirstOrDefault(i => i.Text == text);
         public RadMenuItem FindItemByValue(string value) => AllItems().OfType<RadMenuItem>().FirstOrDefault(i => i.Value == value);
         protected override void OnItemPostBack(ControlItem item) => ItemClick?.Invoke(this, new RadMenuEventArgs((RadMenuItem)item));
+        protected override void PerformDataBinding(IEnumerable data)
+        {
+            Items.Clear();
+            foreach (var row in data) Items.Add(new RadMenuItem { Text = Util.Eval(row, DataTextField), Value = Util.Eval(row, DataValueField ?? DataTextField) });
+        }
         protected override void RenderItems(HtmlTextWriter w) =>
             RenderList(w, Items, Flow == ItemFlow.Vertical ? "rmRootGroup rmVertical" : "rmRootGroup rmHorizontal",
                 i => ((RadMenuItem)i).PostBack && ItemClick != null, i => "rmLink", i => ((RadMenuItem)i).ImageUrl);
