@@ -1,6 +1,7 @@
 Imports System.Net.Mail
 Imports System.Data.SqlClient
 Imports Telerik.Web.UI
+Imports System.Web.UI.WebControls
 Imports System.IO
 
 

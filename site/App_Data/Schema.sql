@@ -350,7 +350,7 @@ CREATE TABLE IF NOT EXISTS [DebugInfo] (
     DateTime TEXT
 );
 
--- [GridSettings]: a user's page size of a grid per screen resolution (GridSetting.Load/SaveGridSettings; 0 = paging off). Read by: 019, 035, 038
+-- [GridSettings]: a user's page size of a grid (0 = no paging) at a screen resolution (GridSetting.Load/SaveGridSettings: 019, 035, 038, 042).
 CREATE TABLE IF NOT EXISTS [GridSettings] (
     UserID TEXT NOT NULL COLLATE NOCASE,
     GridName TEXT NOT NULL,
