@@ -358,3 +358,12 @@ CREATE TABLE IF NOT EXISTS [GridSettings] (
     PageSize INTEGER NOT NULL,
     PRIMARY KEY (UserID, GridName, ScreenResolution)
 );
+
+-- [FeaturePermissions]: who may use a menu feature (033 menu access; FeaturePermission.QueryFeaturesAccess: 002, 018, 038). A feature without
+-- rows is open to all users; otherwise UserSGType 'All Users', 'User' (UserSGID = UserID), 'SecurityGroup' (UserSGID = SecurityGroupID) or 'None'.
+CREATE TABLE IF NOT EXISTS [FeaturePermissions] (
+    FeaturePermissionID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Feature TEXT NOT NULL,
+    UserSGType TEXT NOT NULL,
+    UserSGID TEXT NOT NULL DEFAULT ''
+);
