@@ -158,7 +158,7 @@ Partial Public Class admin_systemsettings_default
             End If
 
             ' If AD Anonymous Connectivity set, disable the options that won't work
-            If Session("ADAnonymousEnabled") = True Then
+            If Session("ADAnonymousEnabled") = True And HttpContext.Current.Session("FormsBasedAuthentication") <> True Then
 
                 ' With anonymous AD connectivity, the options that depend on the signed-in Windows
                 ' identity are disabled. Their "Manual AD" counterparts, where the user types AD
@@ -339,7 +339,7 @@ Partial Public Class admin_systemsettings_default
 
         Dim rowCount As Integer = 0
         ' Items are not cleared first, so this is only called once, on first load.
-        Dim _cultures As Globalization.CultureInfo() = Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.SpecificCultures Or Globalization.CultureTypes.InstalledWin32Cultures)
+        Dim _cultures As System.Globalization.CultureInfo() = System.Globalization.CultureInfo.GetCultures(System.Globalization.CultureTypes.SpecificCultures Or System.Globalization.CultureTypes.InstalledWin32Cultures)
 
         For Each _cultureInfo In _cultures
 

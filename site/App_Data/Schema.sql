@@ -26,8 +26,8 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     DialogTitle TEXT NOT NULL DEFAULT '',
     DialogLogoFileName TEXT NOT NULL DEFAULT '',
     CustomLogoFileName TEXT NOT NULL DEFAULT '',
-    BaseColor TEXT NOT NULL DEFAULT '',
-    BackgroundColor TEXT NOT NULL DEFAULT '',
+    BaseColor TEXT NOT NULL DEFAULT '#2A6EBB',
+    BackgroundColor TEXT NOT NULL DEFAULT '#FFFFFF',
     NavigationMenuType TEXT NOT NULL DEFAULT 'H',
     DisableMenusWithNoAccess BOOLEAN NOT NULL DEFAULT 0,
     TrackingCodePosition INTEGER NOT NULL DEFAULT 0,
@@ -67,7 +67,12 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     MailServer TEXT NOT NULL DEFAULT '127.0.0.1',
     MailServerPort INTEGER NOT NULL DEFAULT 25,
     FromEmailAddress TEXT NOT NULL DEFAULT 'passwords@localhost',
-    MB_Password TEXT NOT NULL DEFAULT ''
+    MB_Password TEXT NOT NULL DEFAULT '',
+    AuthenticationOption TEXT NOT NULL DEFAULT '0',
+    DeniedIPAuthOption TEXT NOT NULL DEFAULT '0',
+    MobileAuthenticationOption TEXT NOT NULL DEFAULT '0',
+    UseMailboxtoSend BOOLEAN NOT NULL DEFAULT 0,
+    MobileLogoFileName TEXT NOT NULL DEFAULT ''
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
 

@@ -434,8 +434,19 @@ namespace Telerik.Web.UI
         public void SaveAs(string fileName) => file.SaveAs(fileName);
     }
 
-    public class RadAsyncUpload : RadWebControl
+    public class FileUploadedEventArgs : EventArgs
     {
+        public FileUploadedEventArgs(UploadedFile file) { File = file; }
+        public UploadedFile File { get; }
+    }
+    public delegate void FileUploadedEventHandler(object sender, FileUploadedEventArgs e);
+
+    /// <summary>Upload: FileUploaded is raised for each file posted with the form.</summary>
+    public class RadAsyncUpload : RadWebControl, IPostBackDataHandler
+    {
+        public event FileUploadedEventHandler FileUploaded;
+        public bool LoadPostData(string postDataKey, NameValueCollection post) => FileUploaded != null && UploadedFiles.Count > 0;
+        public void RaisePostDataChangedEvent() { foreach (var f in UploadedFiles) FileUploaded(this, new FileUploadedEventArgs(f)); }
         public IList<UploadedFile> UploadedFiles
         {
             get
@@ -448,6 +459,7 @@ namespace Telerik.Web.UI
         protected override void OnPreRender(EventArgs e)
         {
             base.OnPreRender(e);
+            Page.RegisterRequiresPostBack(this);
             if (Page.Form != null) Page.Form.Enctype = "multipart/form-data";
         }
         protected override void RenderContents(HtmlTextWriter w)
