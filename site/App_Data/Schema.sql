@@ -13,8 +13,8 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     NewVersionNo TEXT NOT NULL DEFAULT '',
     NewBuildNo TEXT NOT NULL DEFAULT '',
     LastUpdateCheck TEXT NOT NULL DEFAULT '',
-    Version TEXT NOT NULL DEFAULT '',
-    BuildNo INTEGER NOT NULL DEFAULT 0,
+    Version TEXT NOT NULL DEFAULT '7',
+    BuildNo TEXT NOT NULL DEFAULT '7721',
     ProposedBuildNo TEXT NOT NULL DEFAULT '',
     ShowBuilNoToAllUsers BOOLEAN NOT NULL DEFAULT 1,
     CheckForNewUpdates INTEGER NOT NULL DEFAULT 0,
@@ -304,6 +304,8 @@ CREATE TABLE IF NOT EXISTS [PasswordGenerators] (
 
 -- [PasswordListTemplates]: the 29 values PasswordListTemplate.AddPasswordListTemplate writes (002), in its argument order; 028 edits them,
 -- 026 lists them (DefaultPasswordListTemplate combos).
+-- Added for 002/028: the Customize Fields settings, named as in [PasswordLists] (<Field>_Visible / <Field>_Required, GenericFieldN_Label,
+-- GenericFieldNFieldType 1-7), and per generic field _Encrypt, its own strength policy / generator ('' = the list's) and select / radio values.
 CREATE TABLE IF NOT EXISTS [PasswordListTemplates] (
     PasswordListTemplateID INTEGER PRIMARY KEY AUTOINCREMENT,
     PasswordList TEXT NOT NULL,
@@ -333,7 +335,113 @@ CREATE TABLE IF NOT EXISTS [PasswordListTemplates] (
     PasswordResetEnabled BOOLEAN NOT NULL DEFAULT 0,
     ForcePasswordGenerator BOOLEAN NOT NULL DEFAULT 0,
     HidePasswords BOOLEAN NOT NULL DEFAULT 0,
-    ShowGuide BOOLEAN NOT NULL DEFAULT 0
+    ShowGuide BOOLEAN NOT NULL DEFAULT 0,
+    UserName_Visible BOOLEAN NOT NULL DEFAULT 1,
+    UserName_Required BOOLEAN NOT NULL DEFAULT 0,
+    Description_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Description_Required BOOLEAN NOT NULL DEFAULT 0,
+    AccountType_Visible BOOLEAN NOT NULL DEFAULT 1,
+    AccountType_Required BOOLEAN NOT NULL DEFAULT 0,
+    URL_Visible BOOLEAN NOT NULL DEFAULT 1,
+    URL_Required BOOLEAN NOT NULL DEFAULT 0,
+    Password_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Password_Required BOOLEAN NOT NULL DEFAULT 0,
+    PasswordStrength_Visible BOOLEAN NOT NULL DEFAULT 1,
+    PasswordStrength_Required BOOLEAN NOT NULL DEFAULT 0,
+    ExpiryDate_Visible BOOLEAN NOT NULL DEFAULT 1,
+    ExpiryDate_Required BOOLEAN NOT NULL DEFAULT 0,
+    Notes_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Notes_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Label TEXT NOT NULL DEFAULT 'Generic Field 1',
+    GenericField1FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField1_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField1_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField1_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField1_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField2_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField2_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField2_Label TEXT NOT NULL DEFAULT 'Generic Field 2',
+    GenericField2FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField2_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField2_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField2_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField2_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField2_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField3_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField3_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField3_Label TEXT NOT NULL DEFAULT 'Generic Field 3',
+    GenericField3FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField3_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField3_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField3_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField3_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField3_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField4_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField4_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField4_Label TEXT NOT NULL DEFAULT 'Generic Field 4',
+    GenericField4FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField4_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField4_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField4_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField4_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField4_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField5_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField5_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField5_Label TEXT NOT NULL DEFAULT 'Generic Field 5',
+    GenericField5FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField5_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField5_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField5_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField5_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField5_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField6_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField6_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField6_Label TEXT NOT NULL DEFAULT 'Generic Field 6',
+    GenericField6FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField6_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField6_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField6_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField6_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField6_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField7_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField7_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField7_Label TEXT NOT NULL DEFAULT 'Generic Field 7',
+    GenericField7FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField7_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField7_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField7_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField7_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField7_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField8_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField8_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField8_Label TEXT NOT NULL DEFAULT 'Generic Field 8',
+    GenericField8FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField8_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField8_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField8_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField8_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField8_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField9_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField9_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField9_Label TEXT NOT NULL DEFAULT 'Generic Field 9',
+    GenericField9FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField9_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField9_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField9_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField9_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField9_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField10_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField10_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField10_Label TEXT NOT NULL DEFAULT 'Generic Field 10',
+    GenericField10FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField10_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField10_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField10_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField10_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField10_RadioValues TEXT NOT NULL DEFAULT ''
 );
 
 -- [QueuedEmails]: e-mails that could not be sent yet; the service sends them (Email.SendEmail queues on failure).
@@ -354,6 +462,20 @@ CREATE TABLE IF NOT EXISTS [DebugInfo] (
     UserID TEXT,
     DateTime TEXT
 );
+
+-- [EmergencyAccess]: one row; the Emergency Access password, encrypted ('' = not set). Read by: 043 (EmergencyAccess.QueryEmergencyAccessPassword, decrypted)
+CREATE TABLE IF NOT EXISTS [EmergencyAccess] (
+    EmergencyAccessID INTEGER PRIMARY KEY,
+    EA_Password TEXT NOT NULL DEFAULT ''
+);
+INSERT OR IGNORE INTO [EmergencyAccess] (EmergencyAccessID) VALUES (1);
+
+-- [AuthorizedWebServers]: the GUID1 values (web.config appSettings) of the registered web servers; the session start sends a server whose
+-- GUID1 is not here to 043, which registers it (WebServer.WriteGUID1ToWebConfigFile). The row below registers the GUID1 of the site as shipped.
+CREATE TABLE IF NOT EXISTS [AuthorizedWebServers] (
+    GUID1 TEXT PRIMARY KEY
+);
+INSERT OR IGNORE INTO [AuthorizedWebServers] (GUID1) VALUES ('30800fd3-96e0-4c0a-b6cd-100b7485980b');
 
 -- [GridSettings]: a user's page size of a grid (0 = no paging) at a screen resolution (GridSetting.Load/SaveGridSettings: 019, 035, 038, 042).
 CREATE TABLE IF NOT EXISTS [GridSettings] (
