@@ -221,6 +221,7 @@ namespace Telerik.Web.UI
         public GridGroupByExpressionCollection GroupByExpressions { get; } = new GridGroupByExpressionCollection();
         public GridColumn GetColumn(string uniqueName) => Columns.FindByUniqueName(uniqueName);
         public GridItem[] GetItems(GridItemType itemType) => Rows.OfType<GridItem>().Where(i => i.ItemType == itemType).ToArray();
+        public GridDataItem[] Items => Rows.OfType<GridDataItem>().ToArray();
 
         internal void Build(IList data)
         {
