@@ -494,3 +494,29 @@ CREATE TABLE IF NOT EXISTS [FeaturePermissions] (
     UserSGType TEXT NOT NULL,
     UserSGID TEXT NOT NULL DEFAULT ''
 );
+
+-- [ScheduledReports]: reports that the service runs and e-mails on a schedule (003 ScheduledReport.AddScheduledReport). ReportID = the report's
+-- value on 003 (0 Expiring Passwords, 1/2 Custom Auditing, 3..14 the administrators' reports); Interval 'OneTime'/'Daily'/'Weekly'/'Monthly'.
+CREATE TABLE IF NOT EXISTS [ScheduledReports] (
+    ScheduledReportID INTEGER PRIMARY KEY AUTOINCREMENT,
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    ReportName TEXT NOT NULL,
+    ReportDescription TEXT NOT NULL DEFAULT '',
+    ReportID INTEGER NOT NULL,
+    CCEmailAddresses TEXT NOT NULL DEFAULT '',
+    EmailReportAs TEXT NOT NULL DEFAULT 'HTML',
+    FileName TEXT NOT NULL DEFAULT '',
+    AppendDate BOOLEAN NOT NULL DEFAULT 1,
+    DoNotSendEmailNoResults BOOLEAN NOT NULL DEFAULT 1,
+    ReportTime TEXT NOT NULL DEFAULT '00:00',
+    Interval TEXT NOT NULL DEFAULT 'Daily',
+    ReportDate TEXT NOT NULL DEFAULT '',
+    DaysOfWeek TEXT NOT NULL DEFAULT '',
+    DayOfMonth TEXT NOT NULL DEFAULT '',
+    ExpiringPasswordsPeriod INTEGER NOT NULL DEFAULT 30,
+    QueryExpiredPasswords BOOLEAN NOT NULL DEFAULT 1,
+    Platform TEXT NOT NULL DEFAULT 'All Platforms',
+    Instance TEXT NOT NULL DEFAULT '0',
+    PasswordListID INTEGER NOT NULL DEFAULT 0,
+    ActivityType TEXT NOT NULL DEFAULT 'All Activities'
+);

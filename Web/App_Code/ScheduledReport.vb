@@ -1,0 +1,20 @@
+Namespace Passwordstate
+
+    Public Class ScheduledReport
+
+        ''' <summary>Stores a scheduled report of the signed-in user: each key is a [ScheduledReports] column (named by the calling code). Returns its ID.</summary>
+        Public Shared Function AddScheduledReport(Report As Dictionary(Of String, Object)) As Integer
+            Report("UserID") = HttpContext.Current.Session("UserID")
+            Return Database.Scalar("INSERT INTO [ScheduledReports] (" & String.Join(", ", Report.Keys) & ") VALUES (" & String.Join(", ", Report.Keys.Select(Function(k) "?")) &
+                                   "); SELECT last_insert_rowid()", Report.Values.ToArray())
+        End Function
+
+        ''' <summary>The password lists (not folders) a user has permissions on, directly or through a security group, to filter an auditing report by.</summary>
+        Public Shared Function QueryReportPasswordLists(UserID As Object) As DataTable
+            Return Database.Query("SELECT PasswordListID, PasswordList FROM [PasswordLists] WHERE IsFolder = 0 AND PasswordListID IN (SELECT PasswordListID FROM [Permissions] " &
+                                  "WHERE UserID = ? OR SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?)) ORDER BY PasswordList", UserID, UserID)
+        End Function
+
+    End Class
+
+End Namespace
