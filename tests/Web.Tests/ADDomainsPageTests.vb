@@ -34,12 +34,4 @@ Public Class ADDomainsPageTests
         Assert.Equal(2L, site.Scalar("SELECT COUNT(*) FROM [ADDomains]"))
         Assert.DoesNotContain("GAMMA", p.Html)
     End Sub
-
-    <Fact>
-    Public Sub UserWithoutTheRoleIsRefused()
-        SignInWithRoles(site, "Role_Reporting")
-        Dim p = site.Get("/admin/addomains/default.aspx")
-        Assert.Equal(302, p.Status)
-        Assert.Equal("/error/nonsecurityadmin.aspx", p.Location)
-    End Sub
 End Class

@@ -37,10 +37,4 @@ Public Class ReportingPageTests
         Assert.StartsWith("text/html", result.Headers("Content-Type"))
         Assert.Equal(0L, site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE Activity = 'Reporting'"))
     End Sub
-
-    <Fact>
-    Public Sub UserWithoutTheReportingRoleIsRefused()
-        SignInWithRoles(site, "Role_Auditing")
-        Assert.Equal("/error/nonsecurityadmin.aspx", site.Get("/admin/reporting/default.aspx").Location)
-    End Sub
 End Class

@@ -51,4 +51,11 @@ public class AuditingPageTests : IClassFixture<SiteFixture>
         Assert.Equal(1L, site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE Description = 'viewed root'"));
         Assert.Equal(1L, site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE Activity = 'Auditing Records Purged'"));
     }
+
+    [Fact]
+    public void UserWithoutTheAuditingRoleIsRefused()
+    {
+        AdminSignIn.SignInWithRoles(site, "Role_Reporting");
+        Assert.Equal("/error/nonsecurityadmin.aspx", site.Get("/admin/auditing/default.aspx").Location);
+    }
 }
