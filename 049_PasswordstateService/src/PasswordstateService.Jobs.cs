@@ -210,17 +210,17 @@ namespace PasswordstateService
                             new Attachment(new MemoryStream(Encoding.UTF8.GetBytes(csv)), fileName, "text/csv"));
                     }
                 }
-                Execute("UPDATE [ScheduledReports] SET NextRunDate = ? WHERE ScheduledReportID = ?", NextRun((string)r["NextRunDate"], Convert.ToInt32(r["Interval"])), r["ScheduledReportID"]);
+                Execute("UPDATE [ScheduledReports] SET NextRunDate = ? WHERE ScheduledReportID = ?", NextRun((string)r["NextRunDate"], (string)r["Interval"]), r["ScheduledReportID"]);
             }
         }
 
-        // Interval 0 = one time (no next run), 1 = daily, 2 = weekly, 3 = monthly.
-        private static string NextRun(string last, int interval)
+        // Interval 'OneTime' (no next run), 'Daily', 'Weekly' or 'Monthly'.
+        private static string NextRun(string last, string interval)
         {
             DateTime next = DateTime.Parse(last);
-            while (interval > 0 && next <= DateTime.Now)
-                next = interval == 3 ? next.AddMonths(1) : next.AddDays(interval == 2 ? 7 : 1);
-            return interval == 0 ? "" : next.ToString("yyyy-MM-dd HH:mm:ss");
+            while (interval != "OneTime" && next <= DateTime.Now)
+                next = interval == "Monthly" ? next.AddMonths(1) : next.AddDays(interval == "Weekly" ? 7 : 1);
+            return interval == "OneTime" ? "" : next.ToString("yyyy-MM-dd HH:mm:ss");
         }
 
         // A folder that propagates its permissions makes every node nested in it inherit them (PropagatePermissions; the site
@@ -308,7 +308,7 @@ namespace PasswordstateService
             foreach (DataRow j in Query("SELECT * FROM [DiscoveryJobs] WHERE NextRunDate <> '' AND NextRunDate <= ?", Now()).Rows)
             {
                 string result = RunScript((string)j["Script"], null);
-                Execute("UPDATE [DiscoveryJobs] SET LastResult = ?, NextRunDate = ? WHERE DiscoveryJobID = ?", result, NextRun((string)j["NextRunDate"], Convert.ToInt32(j["Interval"])), j["DiscoveryJobID"]);
+                Execute("UPDATE [DiscoveryJobs] SET LastResult = ?, NextRunDate = ? WHERE DiscoveryJobID = ?", result, NextRun((string)j["NextRunDate"], (string)j["Interval"]), j["DiscoveryJobID"]);
                 if (boolDiscoveryJobResults)
                     Notify("Discovery Job Results: " + j["JobName"], "<pre>" + WebUtility.HtmlEncode(result) + "</pre>");
             }

@@ -26,8 +26,8 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     DialogTitle TEXT NOT NULL DEFAULT '',
     DialogLogoFileName TEXT NOT NULL DEFAULT '',
     CustomLogoFileName TEXT NOT NULL DEFAULT '',
-    BaseColor TEXT NOT NULL DEFAULT '',
-    BackgroundColor TEXT NOT NULL DEFAULT '',
+    BaseColor TEXT NOT NULL DEFAULT '#2A6EBB',
+    BackgroundColor TEXT NOT NULL DEFAULT '#FFFFFF',
     NavigationMenuType TEXT NOT NULL DEFAULT 'H',
     DisableMenusWithNoAccess BOOLEAN NOT NULL DEFAULT 0,
     TrackingCodePosition INTEGER NOT NULL DEFAULT 0,
@@ -92,7 +92,12 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     DiscoveryJobResults BOOLEAN NOT NULL DEFAULT 1,
     HBPingRequests INTEGER NOT NULL DEFAULT 2,
     HBPingTimeout INTEGER NOT NULL DEFAULT 1000,
-    HBOpenPortTimeout INTEGER NOT NULL DEFAULT 1000
+    HBOpenPortTimeout INTEGER NOT NULL DEFAULT 1000,
+    AuthenticationOption TEXT NOT NULL DEFAULT '0',
+    DeniedIPAuthOption TEXT NOT NULL DEFAULT '0',
+    MobileAuthenticationOption TEXT NOT NULL DEFAULT '0',
+    UseMailboxtoSend BOOLEAN NOT NULL DEFAULT 0,
+    MobileLogoFileName TEXT NOT NULL DEFAULT ''
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
 
@@ -748,24 +753,32 @@ CREATE TABLE IF NOT EXISTS [UpgradeSteps] (
 -- The service's jobs (049). The backup, AD sync, reset, heartbeat and notification settings are [SystemSettings] columns above
 -- (BackupsEnabled ... HBOpenPortTimeout); an account heartbeat's outcome is [Passwords].HeartbeatStatus, a host's
 -- [Hosts].HeartbeatStatus / LastHeartbeat (the service pings it and checks its RemoteConnectionPortNumber).
--- [ScheduledReports]: the reports that 003 stores, run when NextRunDate ('yyyy-MM-dd HH:mm:ss', '' = not again) is reached and
--- e-mailed to the owner (UserID) and CCEmailAddresses. ReportID = 003's report value; Interval 0 one time, 1 daily, 2 weekly, 3 monthly;
--- EmailReportAs 'CSV' (attachment FileName[_yyyy-MM-dd].csv) or 'HTML'; PasswordListID 0 = all lists.
+-- [ScheduledReports]: reports that the service runs and e-mails on a schedule (003 ScheduledReport.AddScheduledReport). ReportID = the report's
+-- value on 003 (0 Expiring Passwords, 1/2 Custom Auditing, 3..14 the administrators' reports); Interval 'OneTime'/'Daily'/'Weekly'/'Monthly'. The service runs a report when NextRunDate
+-- ('yyyy-MM-dd HH:mm:ss', set from ReportDate/ReportTime when stored; '' = not again) is reached, e-mails it and moves NextRunDate on by its Interval.
 CREATE TABLE IF NOT EXISTS [ScheduledReports] (
     ScheduledReportID INTEGER PRIMARY KEY AUTOINCREMENT,
     UserID TEXT NOT NULL COLLATE NOCASE,
     ReportName TEXT NOT NULL,
+    ReportDescription TEXT NOT NULL DEFAULT '',
     ReportID INTEGER NOT NULL,
     CCEmailAddresses TEXT NOT NULL DEFAULT '',
-    EmailReportAs TEXT NOT NULL DEFAULT 'CSV',
-    FileName TEXT NOT NULL DEFAULT 'Report',
+    EmailReportAs TEXT NOT NULL DEFAULT 'HTML',
+    FileName TEXT NOT NULL DEFAULT '',
     AppendDate BOOLEAN NOT NULL DEFAULT 1,
     DoNotSendEmailNoResults BOOLEAN NOT NULL DEFAULT 1,
-    Interval INTEGER NOT NULL DEFAULT 0,
-    NextRunDate TEXT NOT NULL DEFAULT '',
-    PasswordListID INTEGER NOT NULL DEFAULT 0,
+    ReportTime TEXT NOT NULL DEFAULT '00:00',
+    Interval TEXT NOT NULL DEFAULT 'Daily',
+    ReportDate TEXT NOT NULL DEFAULT '',
+    DaysOfWeek TEXT NOT NULL DEFAULT '',
+    DayOfMonth TEXT NOT NULL DEFAULT '',
     ExpiringPasswordsPeriod INTEGER NOT NULL DEFAULT 30,
-    QueryExpiredPasswords BOOLEAN NOT NULL DEFAULT 1
+    QueryExpiredPasswords BOOLEAN NOT NULL DEFAULT 1,
+    Platform TEXT NOT NULL DEFAULT 'All Platforms',
+    Instance TEXT NOT NULL DEFAULT '0',
+    PasswordListID INTEGER NOT NULL DEFAULT 0,
+    ActivityType TEXT NOT NULL DEFAULT 'All Activities',
+    NextRunDate TEXT NOT NULL DEFAULT ''
 );
 
 -- [PasswordResetQueue] / [PasswordResetScripts]: resets of password records waiting for the service, and the PowerShell scripts
@@ -786,7 +799,7 @@ CREATE TABLE IF NOT EXISTS [DiscoveryJobs] (
     DiscoveryJobID INTEGER PRIMARY KEY AUTOINCREMENT,
     JobName TEXT NOT NULL,
     Script TEXT NOT NULL DEFAULT '',
-    Interval INTEGER NOT NULL DEFAULT 1,
+    Interval TEXT NOT NULL DEFAULT 'Daily',
     NextRunDate TEXT NOT NULL DEFAULT '',
     LastResult TEXT NOT NULL DEFAULT ''
 );

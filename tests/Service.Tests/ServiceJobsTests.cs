@@ -86,7 +86,7 @@ public class ServiceJobsTests : IDisposable
     [Fact]
     public void DueScheduledReportIsMailedAsCsv()
     {
-        service.Execute("INSERT INTO [ScheduledReports] (UserID, ReportName, ReportID, FileName, AppendDate, NextRunDate) VALUES ('TESTDOMAIN\\admin', 'All Users', 11, 'Users', 0, '2000-01-01 00:00:00')");
+        service.Execute("INSERT INTO [ScheduledReports] (UserID, ReportName, ReportID, EmailReportAs, FileName, AppendDate, Interval, NextRunDate) VALUES ('TESTDOMAIN\\admin', 'All Users', 11, 'CSV', 'Users', 0, 'OneTime', '2000-01-01 00:00:00')");
         service.ScheduledReportsTimer_Elapsed(null, null);
         string message = smtp.Messages.Single();
         Assert.Contains("Subject: All Users", message);
