@@ -349,3 +349,21 @@ CREATE TABLE IF NOT EXISTS [DebugInfo] (
     UserID TEXT,
     DateTime TEXT
 );
+
+-- [Documents]: files attached to a password record (035: Document.QueryPasswordDocuments / QueryPasswordDocument / DeleteDocument).
+CREATE TABLE IF NOT EXISTS [Documents] (
+    DocumentID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordID INTEGER NOT NULL,
+    DocumentName TEXT NOT NULL,
+    DocumentContent TEXT NOT NULL DEFAULT '',
+    Modified DATETIME NOT NULL
+);
+
+-- [GridSettings]: a user's page size of a grid (0 = no paging) at a screen resolution (GridSetting.Load/SaveGridSettings: 019, 035, 038, 042).
+CREATE TABLE IF NOT EXISTS [GridSettings] (
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    GridName TEXT NOT NULL,
+    ScreenResolution TEXT NOT NULL DEFAULT '',
+    PageSize INTEGER NOT NULL,
+    PRIMARY KEY (UserID, GridName, ScreenResolution)
+);
