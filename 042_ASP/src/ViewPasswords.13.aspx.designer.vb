@@ -10,6 +10,7 @@ Namespace ASP
 Partial Public Class passwords_shared_viewpasswords_aspx
     Inherits Global.passwords_Shared_viewpasswords
 
+#If False Then ' the designer fields of the older markup (Shared/ViewPasswords.aspx): they would hide the code-behind's PasswordListTitle
     '''<summary>
     '''ViewPasswordsRadWindowManager control.
     '''</summary>
@@ -945,6 +946,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
     Protected WithEvents refreshFolderList As Global.System.Web.UI.WebControls.HiddenField
+#End If
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control409() As LiteralControl

@@ -2,6 +2,21 @@ Namespace Passwordstate
 
     Public Class Password
 
+        ''' <summary>The secret columns of a password record, stored encrypted (Crypto.Encrypt) and handed back decrypted.</summary>
+        Friend Shared ReadOnly EncryptedColumns As String() = {"Password", "GenericField1", "GenericField2", "GenericField3", "GenericField4", "GenericField5",
+                                                               "GenericField6", "GenericField7", "GenericField8", "GenericField9", "GenericField10"}
+
+        Private Shared ReadOnly Property Session As SessionState.HttpSessionState
+            Get
+                Return HttpContext.Current.Session
+            End Get
+        End Property
+
+        ''' <summary>"First Surname (UserID)" of the signed-in user, as the audit descriptions name the user.</summary>
+        Friend Shared Function UserText() As String
+            Return Session("FirstName") & " " & Session("Surname") & " (" & Session("UserID") & ")"
+        End Function
+
         ''' <summary>The title of a password record.</summary>
         Public Shared Function QueryPasswordTitle(PasswordID As Object) As String
             Return "" & Database.Scalar("SELECT Title FROM [Passwords] WHERE PasswordID = ?", Val("" & PasswordID))
@@ -12,12 +27,128 @@ Namespace Passwordstate
         ''' unexpired [Permissions] rows of the user or the user's security groups, on the list or on that password.
         ''' </summary>
         Public Shared Function ReturnPermissions(PasswordListID As Object, Optional PasswordID As Object = 0) As String
-            Dim UserID As String = "" & HttpContext.Current.Session("UserID")
+            Dim UserID As String = "" & Session("UserID")
             Return "" & Database.Scalar("SELECT Permissions FROM [Permissions] WHERE PasswordListID = ? AND PasswordID IN (0, ?) " &
                 "AND (UserID = ? OR SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?)) " &
                 "AND (IFNULL(AccessExpiresAt, '') = '' OR AccessExpiresAt > ?) ORDER BY instr('VMA', Permissions) DESC LIMIT 1",
                 Val("" & PasswordListID), Val("" & PasswordID), UserID, UserID, Now.ToString("yyyy-MM-dd HH:mm:ss"))
         End Function
+
+        ''' <summary>A password list's settings row with the options of its password strength policy (0 where it has none).</summary>
+        Public Shared Function QueryPasswordListSettings(PasswordListID As Object) As DataTable
+            Return Database.Query("SELECT l.*, IFNULL(s.PreferredPasswordLength, 0) AS PreferredPasswordLength, IFNULL(s.MinimumLowerCaseCharacters, 0) AS MinimumLowerCaseCharacters, " &
+                "IFNULL(s.MinimumUpperCaseCharacters, 0) AS MinimumUpperCaseCharacters, IFNULL(s.MinimumNumericCharacters, 0) AS MinimumNumericCharacters, " &
+                "IFNULL(s.MinimumSymbolCharacters, 0) AS MinimumSymbolCharacters, IFNULL(s.RequiresUpperAndLowerCase, 0) AS RequiresUpperAndLowerCase, " &
+                "IFNULL(s.CalculationWeightings, '') AS CalculationWeightings FROM [PasswordLists] l " &
+                "LEFT JOIN [PasswordStrengthPolicies] s ON s.PasswordStrengthPolicyID = l.PasswordStrengthPolicyID WHERE l.PasswordListID = ?", Val("" & PasswordListID))
+        End Function
+
+        ''' <summary>A strength score of a password: 4 a character and 10 for each kind of character used (lower, upper, digit, symbol).</summary>
+        Public Shared Function PasswordStrength(Text As String) As Integer
+            Text = "" & Text
+            Dim Kinds As Integer = {Text.Any(AddressOf Char.IsLower), Text.Any(AddressOf Char.IsUpper), Text.Any(AddressOf Char.IsDigit),
+                                    Text.Any(Function(c) Not Char.IsLetterOrDigit(c))}.Count(Function(b) b)
+            Return Text.Length * 4 + Kinds * 10
+        End Function
+
+        ''' <summary>Decrypts the secret columns of the rows in place.</summary>
+        Private Shared Function Decrypted(Rows As DataTable) As DataTable
+            For Each Column As DataColumn In Rows.Columns
+                Column.ReadOnly = False
+            Next
+            For Each Row As DataRow In Rows.Rows
+                For Each Column As String In EncryptedColumns
+                    If Rows.Columns.Contains(Column) Then Row(Column) = Crypto.Decrypt("" & Row(Column))
+                Next
+            Next
+            Return Rows
+        End Function
+
+        ''' <summary>
+        ''' The live passwords of a list for its grid (secrets decrypted), with the signed-in user's right on each, favourite, document,
+        ''' per-password permission and checked-out marks; those with SearchText in a shown field when it is not "".
+        ''' </summary>
+        Public Shared Function QueryPasswords(PasswordListID As Object, SearchText As String) As DataTable
+            Dim Rows As DataTable = Decrypted(Database.Query("SELECT p.PasswordID, p.PasswordListID, p.Title, l.PasswordList, l.TreePath, '' AS Permissions, " &
+                "IFNULL((SELECT MIN(f.PasswordID) FROM [FavoritePasswords] f WHERE f.PasswordID = p.PasswordID AND f.UserID = ?), '') AS FavoritePasswordID, " &
+                "IFNULL((SELECT MIN(pm.PermissionID) FROM [Permissions] pm WHERE pm.PasswordID = p.PasswordID), '') AS PasswordACLID, " &
+                "IFNULL((SELECT MIN(d.DocumentID) FROM [Documents] d WHERE d.PasswordID = p.PasswordID), '') AS DocumentID, IFNULL(p.LinkID, '') AS LinkID, " &
+                "p.Notes, p.DomainOrHost, IFNULL(p.ADDomainID, '') AS ADDomainID, p.UserName, p.Description, p.GenericField1, p.GenericField2, p.GenericField3, " &
+                "p.GenericField4, p.GenericField5, p.GenericField6, p.GenericField7, p.GenericField8, p.GenericField9, p.GenericField10, '' AS AccountType, " &
+                "'' AS ImageFileName, p.URL, p.Password, 0 AS PasswordStrength, p.LastUpdated, '' AS ResetImage, '' AS ResetTooltip, '' AS HeartbeatImage, " &
+                "'' AS HeartbeatTooltip, '' AS Dependencies, CASE p.PasswordResetEnabled WHEN 1 THEN 'True' ELSE 'False' END AS PasswordResetEnabled, p.ExpiryDate, " &
+                "p.ValidationScriptID, p.CheckInAt, p.RequiresCheckOut, p.CheckOutUserID, IFNULL(u.FirstName || ' ' || u.Surname, '') AS CheckOutUserName, " &
+                "p.ChangeOnCheckin, l.PropagatePermissions, p.HostID, '' AS QueuedAt, p.Unmanaged, p.HeartbeatEnabled FROM [Passwords] p " &
+                "JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID LEFT JOIN [Users] u ON u.UserID = p.CheckOutUserID " &
+                "WHERE p.PasswordListID = ? AND p.Deleted = 0 ORDER BY p.Title", "" & Session("UserID"), Val("" & PasswordListID)))
+            For Each Row As DataRow In Rows.Rows.Cast(Of DataRow).ToList()
+                Dim Fields As String() = {"Title", "UserName", "Description", "URL", "Notes", "DomainOrHost"}.Concat(EncryptedColumns.Skip(1)).ToArray()
+                If SearchText <> "" AndAlso Not Fields.Any(Function(f) ("" & Row(f)).IndexOf(SearchText, StringComparison.CurrentCultureIgnoreCase) >= 0) Then
+                    Rows.Rows.Remove(Row)
+                Else
+                    Row("Permissions") = ReturnPermissions(PasswordListID, Row("PasswordID"))
+                    Row("PasswordStrength") = PasswordStrength(Row("Password"))
+                End If
+            Next
+            Return Rows
+        End Function
+
+        ''' <summary>
+        ''' A password record of a list (Values: PasswordListID, PasswordID) with its secrets decrypted, and its list's PasswordList,
+        ''' TreePath and ProvideAccessReason; no row when the list holds no such live record.
+        ''' </summary>
+        Public Shared Function QueryPassword(ParamArray Values As String()) As DataTable
+            Return Decrypted(Database.Query("SELECT p.*, l.PasswordList, l.TreePath, l.ProvideAccessReason FROM [Passwords] p JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID " &
+                                            "WHERE p.PasswordListID = ? AND p.PasswordID = ? AND p.Deleted = 0", Val(Values(0)), Val(Values(1))))
+        End Function
+
+        ''' <summary>The password records of a list with their secrets, for the CSV export.</summary>
+        Public Shared Function ExportPasswords(PasswordListID As Object) As DataTable
+            Return Decrypted(Database.Query("SELECT PasswordID, Title, UserName, Description, URL, Password, Notes, DomainOrHost, GenericField1, GenericField2, GenericField3, " &
+                "GenericField4, GenericField5, GenericField6, GenericField7, GenericField8, GenericField9, GenericField10, ExpiryDate, LastUpdated " &
+                "FROM [Passwords] WHERE PasswordListID = ? AND Deleted = 0 ORDER BY Title", Val("" & PasswordListID)))
+        End Function
+
+        ''' <summary>The history of changes of the password records of a list (the values before each change), for the CSV export.</summary>
+        Public Shared Function ExportPasswordHistory(PasswordListID As Object) As DataTable
+            Return Decrypted(Database.Query("SELECT h.PasswordID, h.Title, h.UserName, h.Description, h.URL, h.Password, h.Notes, h.UpdatedBy, h.DateChanged " &
+                "FROM [PasswordHistory] h JOIN [Passwords] p ON p.PasswordID = h.PasswordID WHERE p.PasswordListID = ? ORDER BY h.PasswordID, h.DateChanged", Val("" & PasswordListID)))
+        End Function
+
+        ''' <summary>Runs a change on one password record and audits it ("&lt;user&gt; &lt;did&gt; the password record 'Title'").</summary>
+        Private Shared Sub Change(PasswordID As Object, SQL As String, Activity As String, Did As String, ParamArray Values As Object())
+            Dim Record As DataTable = Database.Query("SELECT p.Title, p.PasswordListID, l.PasswordList FROM [Passwords] p JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID WHERE p.PasswordID = ?", Val("" & PasswordID))
+            If Record.Rows.Count = 0 Then Exit Sub
+            Database.Execute(SQL, Values.Concat({CObj(Val("" & PasswordID))}).ToArray())
+            Audit.AddAuditing(Activity, UserText() & " " & Did & " the password record '" & Record.Rows(0)("Title") & "' (" & Record.Rows(0)("PasswordList") & ").", Record.Rows(0)("PasswordListID"), PasswordID)
+        End Sub
+
+        ''' <summary>Moves a password record to the recycle bin (Deleted), audited.</summary>
+        Public Shared Sub DeletePassword(PasswordID As Object)
+            Change(PasswordID, "UPDATE [Passwords] SET Deleted = 1 WHERE PasswordID = ?", "Password Deleted", "deleted")
+        End Sub
+
+        ''' <summary>Checks a checked-out password record in again, audited.</summary>
+        Public Shared Sub CheckInPassword(PasswordID As Object)
+            Change(PasswordID, "UPDATE [Passwords] SET CheckOutUserID = '', CheckInAt = '' WHERE PasswordID = ?", "Password Checked In", "checked in")
+        End Sub
+
+        ''' <summary>Sets a password record's expiry date to today, audited.</summary>
+        Public Shared Sub ExpirePassword(PasswordID As Object)
+            Change(PasswordID, "UPDATE [Passwords] SET ExpiryDate = ? WHERE PasswordID = ?", "Password Expired", "expired", Today.ToString("yyyy-MM-dd"))
+        End Sub
+
+        ''' <summary>Unlinks a password record from the records it was linked with, audited.</summary>
+        Public Shared Sub UnlinkPassword(PasswordID As Object)
+            Change(PasswordID, "UPDATE [Passwords] SET LinkID = NULL WHERE PasswordID = ?", "Password Unlinked", "unlinked")
+        End Sub
+
+        ''' <summary>Marks a password record as a favourite of the signed-in user, or unmarks it.</summary>
+        Public Shared Sub ToggleFavoritePassword(PasswordID As Object)
+            If Database.Execute("DELETE FROM [FavoritePasswords] WHERE UserID = ? AND PasswordID = ?", "" & Session("UserID"), Val("" & PasswordID)) = 0 Then
+                Database.Execute("INSERT INTO [FavoritePasswords] (UserID, PasswordID) VALUES (?, ?)", "" & Session("UserID"), Val("" & PasswordID))
+            End If
+        End Sub
 
     End Class
 

@@ -145,6 +145,8 @@ CREATE TABLE IF NOT EXISTS [SecurityAdministrators] (
 -- a folder is a row with IsFolder = 1. ParentID = PasswordListID of the parent folder (0 = root). TreePath = path of the parent
 -- folders, '\' at the root, '\IT\Web' below (full path = TreePath & '\' & PasswordList, see 038 ReturnTreePath / 014 ReturnFullTreePath).
 -- Read by: 001 (given SQL: PasswordListID, PasswordList; fid permalink), 035 (given SQL join), 003, 004, 006, 011, 014, 031, 032, 034, 038, 042
+-- Added for 004/006/031: ManualPermissions (folders), the list options of the details and API Key tabs (named as their controls), and the
+-- Customize Fields settings <Field>_Visible / <Field>_Required (standard and generic fields), GenericFieldN_Label, GenericFieldNFieldType (1 = Text).
 CREATE TABLE IF NOT EXISTS [PasswordLists] (
     PasswordListID INTEGER PRIMARY KEY AUTOINCREMENT,
     PasswordList TEXT NOT NULL,
@@ -162,7 +164,88 @@ CREATE TABLE IF NOT EXISTS [PasswordLists] (
     PasswordGeneratorID INTEGER NOT NULL DEFAULT 0,
     ProvideAccessReason BOOLEAN NOT NULL DEFAULT 0,
     HidePasswords BOOLEAN NOT NULL DEFAULT 0,
-    PasswordResetEnabled BOOLEAN NOT NULL DEFAULT 0
+    PasswordResetEnabled BOOLEAN NOT NULL DEFAULT 0,
+    ManualPermissions BOOLEAN NOT NULL DEFAULT 0,
+    AllowExport BOOLEAN NOT NULL DEFAULT 0,
+    TimeBasedAccessRequired BOOLEAN NOT NULL DEFAULT 0,
+    HandshakeApprovalRequired BOOLEAN NOT NULL DEFAULT 0,
+    CodePage TEXT NOT NULL DEFAULT '',
+    PreventPasswordReuse INTEGER NOT NULL DEFAULT 0,
+    AuthenticationType INTEGER NOT NULL DEFAULT 0,
+    AuthenticationPerSession BOOLEAN NOT NULL DEFAULT 0,
+    ForcePasswordGenerator BOOLEAN NOT NULL DEFAULT 0,
+    PreventBadPasswordUse BOOLEAN NOT NULL DEFAULT 0,
+    PreventExpiryDateModification BOOLEAN NOT NULL DEFAULT 0,
+    SetExpiryDate INTEGER NOT NULL DEFAULT 0,
+    ResetExpiryDate INTEGER NOT NULL DEFAULT 0,
+    ShowActiveDirectoryActions BOOLEAN NOT NULL DEFAULT 0,
+    EnablePasswordResetSchedule BOOLEAN NOT NULL DEFAULT 0,
+    PasswordResetTime TEXT NOT NULL DEFAULT '00:00',
+    AddDaysToExpiryDate INTEGER NOT NULL DEFAULT 90,
+    APIKey TEXT NOT NULL DEFAULT '',
+    API_RetrievePasswords BOOLEAN NOT NULL DEFAULT 1,
+    API_UpdatePasswords BOOLEAN NOT NULL DEFAULT 1,
+    API_AddPasswords BOOLEAN NOT NULL DEFAULT 1,
+    API_RetrieveHistory BOOLEAN NOT NULL DEFAULT 1,
+    API_ReturnBlankPasswords BOOLEAN NOT NULL DEFAULT 0,
+    API_ReturnBlankPasswordsGenericFields BOOLEAN NOT NULL DEFAULT 0,
+    APIAllowedIPRanges TEXT NOT NULL DEFAULT '',
+    UserName_Visible BOOLEAN NOT NULL DEFAULT 1,
+    UserName_Required BOOLEAN NOT NULL DEFAULT 0,
+    Description_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Description_Required BOOLEAN NOT NULL DEFAULT 0,
+    AccountType_Visible BOOLEAN NOT NULL DEFAULT 1,
+    AccountType_Required BOOLEAN NOT NULL DEFAULT 0,
+    URL_Visible BOOLEAN NOT NULL DEFAULT 1,
+    URL_Required BOOLEAN NOT NULL DEFAULT 0,
+    Password_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Password_Required BOOLEAN NOT NULL DEFAULT 0,
+    PasswordStrength_Visible BOOLEAN NOT NULL DEFAULT 1,
+    PasswordStrength_Required BOOLEAN NOT NULL DEFAULT 0,
+    ExpiryDate_Visible BOOLEAN NOT NULL DEFAULT 1,
+    ExpiryDate_Required BOOLEAN NOT NULL DEFAULT 0,
+    Notes_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Notes_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Label TEXT NOT NULL DEFAULT 'Generic Field 1',
+    GenericField1FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField2_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField2_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField2_Label TEXT NOT NULL DEFAULT 'Generic Field 2',
+    GenericField2FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField3_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField3_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField3_Label TEXT NOT NULL DEFAULT 'Generic Field 3',
+    GenericField3FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField4_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField4_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField4_Label TEXT NOT NULL DEFAULT 'Generic Field 4',
+    GenericField4FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField5_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField5_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField5_Label TEXT NOT NULL DEFAULT 'Generic Field 5',
+    GenericField5FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField6_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField6_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField6_Label TEXT NOT NULL DEFAULT 'Generic Field 6',
+    GenericField6FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField7_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField7_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField7_Label TEXT NOT NULL DEFAULT 'Generic Field 7',
+    GenericField7FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField8_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField8_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField8_Label TEXT NOT NULL DEFAULT 'Generic Field 8',
+    GenericField8FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField9_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField9_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField9_Label TEXT NOT NULL DEFAULT 'Generic Field 9',
+    GenericField9FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField10_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField10_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField10_Label TEXT NOT NULL DEFAULT 'Generic Field 10',
+    GenericField10FieldType INTEGER NOT NULL DEFAULT 1
 );
 
 -- [Passwords]. Password and the GenericFieldN flagged encrypted are stored encrypted (see datamodel.md); queries hand them back decrypted.
@@ -366,4 +449,30 @@ CREATE TABLE IF NOT EXISTS [GridSettings] (
     ScreenResolution TEXT NOT NULL DEFAULT '',
     PageSize INTEGER NOT NULL,
     PRIMARY KEY (UserID, GridName, ScreenResolution)
+);
+
+-- [PasswordHistory]: the values of a password record before each change (030 save; 042 history export). Password is stored encrypted.
+CREATE TABLE IF NOT EXISTS [PasswordHistory] (
+    PasswordHistoryID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordID INTEGER NOT NULL,
+    Title TEXT NOT NULL DEFAULT '',
+    UserName TEXT NOT NULL DEFAULT '',
+    Description TEXT NOT NULL DEFAULT '',
+    URL TEXT NOT NULL DEFAULT '',
+    Password TEXT NOT NULL DEFAULT '',
+    Notes TEXT NOT NULL DEFAULT '',
+    UpdatedBy TEXT NOT NULL DEFAULT '',
+    DateChanged TEXT NOT NULL
+);
+
+-- [FavoritePasswords] / [FavoritePasswordLists]: the signed-in user's favourites (042 toggles them; the grids' FavoritePasswordID).
+CREATE TABLE IF NOT EXISTS [FavoritePasswords] (
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    PasswordID INTEGER NOT NULL,
+    PRIMARY KEY (UserID, PasswordID)
+);
+CREATE TABLE IF NOT EXISTS [FavoritePasswordLists] (
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    PasswordListID INTEGER NOT NULL,
+    PRIMARY KEY (UserID, PasswordListID)
 );
