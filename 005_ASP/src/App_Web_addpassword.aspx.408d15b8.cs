@@ -28,7 +28,7 @@ namespace ASP {
                 global::ASP.passwords_shared_addpassword_aspx.@__stringResource = this.ReadStringResource();
                 // Both the markup file and the code-behind are registered, so a change to either
                 // one invalidates this page.
-                global::ASP.passwords_shared_addpassword_aspx.@__fileDependencies = ASP.passwords_shared_addpassword_aspx.GetWrappedFileDependencies(new string[] {
+                global::ASP.passwords_shared_addpassword_aspx.@__fileDependencies = this.GetWrappedFileDependencies(new string[] {
                             "~/passwords/shared/addpassword.aspx",
                             "~/passwords/shared/addpassword.aspx.vb"});
                 global::ASP.passwords_shared_addpassword_aspx.@__initialized = true;
@@ -79,7 +79,7 @@ namespace ASP {
         /// The invoke happens only when the helper method was found, so page rendering never
         /// depends on the tracing assembly.
         /// </summary>
-        private void __PageInspector_SetTraceData(object[] parameters) {
+        private void __PageInspector_SetTraceData(params object[] parameters) {
             if ((global::ASP.passwords_shared_addpassword_aspx.__PageInspector_SetTraceDataMethod != null)) {
                 global::ASP.passwords_shared_addpassword_aspx.__PageInspector_SetTraceDataMethod.Invoke(null, parameters);
             }

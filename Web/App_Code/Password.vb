@@ -102,6 +102,42 @@ Namespace Passwordstate
                                             "WHERE p.PasswordListID = ? AND p.PasswordID = ? AND p.Deleted = 0", Val(Values(0)), Val(Values(1))))
         End Function
 
+        ''' <summary>
+        ''' Adds a password record to a list with the given column values (secrets encrypted), audited; returns its PasswordID.
+        ''' </summary>
+        Public Shared Function AddPassword(PasswordListID As Object, Values As IDictionary(Of String, Object)) As Integer
+            Dim Row As New Dictionary(Of String, Object)(Values)
+            For Each Column As String In EncryptedColumns.Where(AddressOf Row.ContainsKey)
+                Row(Column) = Crypto.Encrypt("" & Row(Column))
+            Next
+            Row("PasswordListID") = CInt(Val("" & PasswordListID))
+            Row("LastUpdated") = Now.ToString("yyyy-MM-dd HH:mm:ss")
+            Dim PasswordID As Integer = Database.Scalar("INSERT INTO [Passwords] ([" & String.Join("], [", Row.Keys) & "]) VALUES (" &
+                                                        String.Join(", ", Row.Keys.Select(Function(k) "?")) & "); SELECT last_insert_rowid()", Row.Values.ToArray())
+            Audit.AddAuditing("Password Added", UserText() & " added the password record '" & Values("Title") & "' to the Password List '" &
+                              PasswordList.ReturnPasswordListNameWithoutPermissionCheck(PasswordListID) & "'.", PasswordListID, PasswordID)
+            Return PasswordID
+        End Function
+
+        ''' <summary>"" when a password meets the strength policy of the list (its minimum length and counts of character kinds), else why not.</summary>
+        Public Shared Function CheckPasswordPolicy(PasswordListID As Object, Text As String) As String
+            Dim Policy As DataRow = QueryPasswordListSettings(PasswordListID).Rows(0)
+            Dim Lower As Integer = Text.Count(AddressOf Char.IsLower), Upper As Integer = Text.Count(AddressOf Char.IsUpper), Numeric As Integer = Text.Count(AddressOf Char.IsDigit)
+            Dim Symbol As Integer = Text.Length - Lower - Upper - Numeric
+            If Text = "" OrElse (Text.Length >= Policy("PreferredPasswordLength") AndAlso Lower >= Policy("MinimumLowerCaseCharacters") AndAlso
+                Upper >= Policy("MinimumUpperCaseCharacters") AndAlso Numeric >= Policy("MinimumNumericCharacters") AndAlso Symbol >= Policy("MinimumSymbolCharacters") AndAlso
+                (Policy("RequiresUpperAndLowerCase") = False OrElse (Lower > 0 AndAlso Upper > 0))) Then Return ""
+            Return String.Format("The password does not meet the Password Strength Policy: at least {0} characters, {1} lower case, {2} upper case, {3} numeric and {4} symbol characters.",
+                                 Policy("PreferredPasswordLength"), Policy("MinimumLowerCaseCharacters"), Policy("MinimumUpperCaseCharacters"), Policy("MinimumNumericCharacters"), Policy("MinimumSymbolCharacters"))
+        End Function
+
+        ''' <summary>Whether a password is one of the bad passwords (each matched as a regular expression when UseRegExMatchingBadPasswords, else as the whole text, case ignored).</summary>
+        Public Shared Function IsBadPassword(Text As String) As Boolean
+            Dim UseRegEx As Boolean = HttpContext.Current.Session("UseRegExMatchingBadPasswords") = True
+            Return Database.Query("SELECT BadPassword FROM [BadPasswords]").Rows.Cast(Of DataRow).Any(Function(Bad) If(UseRegEx,
+                System.Text.RegularExpressions.Regex.IsMatch(Text, Bad(0), System.Text.RegularExpressions.RegexOptions.IgnoreCase), String.Equals(Text, Bad(0), StringComparison.OrdinalIgnoreCase)))
+        End Function
+
         ''' <summary>The password records of a list with their secrets, for the CSV export.</summary>
         Public Shared Function ExportPasswords(PasswordListID As Object) As DataTable
             Return Decrypted(Database.Query("SELECT PasswordID, Title, UserName, Description, URL, Password, Notes, DomainOrHost, GenericField1, GenericField2, GenericField3, " &

@@ -476,3 +476,8 @@ CREATE TABLE IF NOT EXISTS [FavoritePasswordLists] (
     PasswordListID INTEGER NOT NULL,
     PRIMARY KEY (UserID, PasswordListID)
 );
+
+-- [BadPasswords]: passwords a list may refuse (PreventBadPasswordUse; matched as regular expressions when UseRegExMatchingBadPasswords). Read by 005.
+CREATE TABLE IF NOT EXISTS [BadPasswords] (
+    BadPassword TEXT NOT NULL PRIMARY KEY
+);

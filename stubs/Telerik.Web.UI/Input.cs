@@ -382,6 +382,7 @@ namespace Telerik.Web.UI
     }
     public class EditorCssFileCollection : List<EditorCssFile> { }
 
+    [ValidationProperty("Content")]
     public class RadEditor : RadWebControl, IPostBackDataHandler
     {
         public string Content { get => Util.Str(ViewState, "Content"); set => ViewState["Content"] = value; }
