@@ -13,8 +13,8 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     NewVersionNo TEXT NOT NULL DEFAULT '',
     NewBuildNo TEXT NOT NULL DEFAULT '',
     LastUpdateCheck TEXT NOT NULL DEFAULT '',
-    Version TEXT NOT NULL DEFAULT '',
-    BuildNo INTEGER NOT NULL DEFAULT 0,
+    Version TEXT NOT NULL DEFAULT '7',
+    BuildNo TEXT NOT NULL DEFAULT '7721',
     ProposedBuildNo TEXT NOT NULL DEFAULT '',
     ShowBuilNoToAllUsers BOOLEAN NOT NULL DEFAULT 1,
     CheckForNewUpdates INTEGER NOT NULL DEFAULT 0,
@@ -67,7 +67,13 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     MailServer TEXT NOT NULL DEFAULT '127.0.0.1',
     MailServerPort INTEGER NOT NULL DEFAULT 25,
     FromEmailAddress TEXT NOT NULL DEFAULT 'passwords@localhost',
-    MB_Password TEXT NOT NULL DEFAULT ''
+    MB_Password TEXT NOT NULL DEFAULT '',
+    BrowserBuildNo TEXT NOT NULL DEFAULT '',
+    MobileBuildNo TEXT NOT NULL DEFAULT '',
+    InstallDate TEXT NOT NULL DEFAULT (datetime('now', 'localtime')),
+    NewBuildInfoURL TEXT NOT NULL DEFAULT 'http://127.0.0.1:9/NewBuildInfo.xml',
+    UsageTrackingCode TEXT NOT NULL DEFAULT '',
+    AllowBrowserExtension BOOLEAN NOT NULL DEFAULT 1
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
 
@@ -102,7 +108,35 @@ CREATE TABLE IF NOT EXISTS [Users] (
     ShowAccountTypeLabel BOOLEAN NOT NULL DEFAULT 0,
     UserCultureInfo TEXT NOT NULL DEFAULT '',
     AuthenticateUsingOption TEXT NOT NULL DEFAULT '19',
-    Enabled BOOLEAN NOT NULL DEFAULT 1
+    Enabled BOOLEAN NOT NULL DEFAULT 1,
+    RememberLastPasswordList BOOLEAN NOT NULL DEFAULT 1,
+    CollapseTree BOOLEAN NOT NULL DEFAULT 1,
+    NavTreeNodeLimit TEXT NOT NULL DEFAULT '0',
+    PasswordVisibility BOOLEAN NOT NULL DEFAULT 1,
+    AutoGeneratePasswords BOOLEAN NOT NULL DEFAULT 1,
+    EnableSearchStickiness BOOLEAN NOT NULL DEFAULT 0,
+    ShowActionsToolbar BOOLEAN NOT NULL DEFAULT 1,
+    SortPasswordListGrids TEXT NOT NULL DEFAULT 'Title ASC',
+    SortHomeFolderGrids TEXT NOT NULL DEFAULT 'PasswordList ASC',
+    DefaultPasswordListTemplate INTEGER NOT NULL DEFAULT 0,
+    DefaultPasswordListTemplatePermissions INTEGER NOT NULL DEFAULT 0,
+    UserBaseColor TEXT NOT NULL DEFAULT '',
+    UserBackgroundColor TEXT NOT NULL DEFAULT '',
+    OTPType TEXT NOT NULL DEFAULT 'TOTP',
+    TOTPTimeStep TEXT NOT NULL DEFAULT '30',
+    TOTPClockDrift TEXT NOT NULL DEFAULT '0',
+    HOTPUserCounter TEXT NOT NULL DEFAULT '0',
+    HOTPOTPDigits TEXT NOT NULL DEFAULT '6',
+    OTPSecretKey TEXT NOT NULL DEFAULT '',
+    RADIUSUserName TEXT NOT NULL DEFAULT '',
+    SecurIDUserID TEXT NOT NULL DEFAULT '',
+    AuthAnvilUsername TEXT NOT NULL DEFAULT '',
+    SafeNetUsername TEXT NOT NULL DEFAULT '',
+    MobileMaxRecords TEXT NOT NULL DEFAULT '50',
+    MobileAccessPin TEXT NOT NULL DEFAULT '',
+    BEAutoLogoutAfterClose BOOLEAN NOT NULL DEFAULT 0,
+    BEAutoLogoutIdle TEXT NOT NULL DEFAULT '0',
+    NavigationPaneWidth INTEGER NOT NULL DEFAULT 0
 );
 
 -- [SecurityGroups] + membership. Read by: 027 (SecurityGroup.QueryIfUserExistsInSecurityGroupsMembership; UserSGID), 017 (ExportSecurityGroupsMemberships_Admin), 009 (bulk permissions), 049 (AD sync)
@@ -330,11 +364,14 @@ CREATE TABLE IF NOT EXISTS [AccessRequests] (
 
 -- [ADDomains]: given SQL in 025 (SELECT * ... WHERE ADDomainNetBIOS = ? ORDER BY DefaultDomain ASC, reads ADDomainLDAP).
 -- Read by: 025, 019 (ActiveDirectory.QueryADDomains / ToggleDefaultDomain / DomainInUse / DeleteADDomain), 008 (setup), 042 (Passwords.ADDomainID)
+-- ADReadUserID / ADReadPassword (encrypted): the domain's "Read" account that queries AD users and groups (008 setup).
 CREATE TABLE IF NOT EXISTS [ADDomains] (
     ADDomainID INTEGER PRIMARY KEY AUTOINCREMENT,
     ADDomainNetBIOS TEXT NOT NULL COLLATE NOCASE,
     ADDomainLDAP TEXT NOT NULL DEFAULT '',
-    DefaultDomain BOOLEAN NOT NULL DEFAULT 0
+    DefaultDomain BOOLEAN NOT NULL DEFAULT 0,
+    ADReadUserID TEXT NOT NULL DEFAULT '',
+    ADReadPassword TEXT NOT NULL DEFAULT ''
 );
 
 -- [PasswordStrengthPolicies]. Read by: 002 (QueryPasswordStrengthPolicy: PolicyName, PasswordStrengthPolicyID, PolicyDescription),
@@ -379,9 +416,13 @@ CREATE TABLE IF NOT EXISTS [PasswordGenerators] (
     PrefixAppend TEXT NOT NULL DEFAULT 'P',
     SeparateWords TEXT NOT NULL DEFAULT 'D'
 );
+-- The generator policy a new site starts with (the main page's generator list must not be empty).
+INSERT OR IGNORE INTO [PasswordGenerators] (PasswordGeneratorID, GeneratorName, GeneratorDescription) VALUES (1, 'Default Password Generator', 'Upper and lower case letters and numbers, 12 characters.');
 
 -- [PasswordListTemplates]: the 29 values PasswordListTemplate.AddPasswordListTemplate writes (002), in its argument order; 028 edits them,
 -- 026 lists them (DefaultPasswordListTemplate combos).
+-- Added for 002/028: the Customize Fields settings, named as in [PasswordLists] (<Field>_Visible / <Field>_Required, GenericFieldN_Label,
+-- GenericFieldNFieldType 1-7), and per generic field _Encrypt, its own strength policy / generator ('' = the list's) and select / radio values.
 CREATE TABLE IF NOT EXISTS [PasswordListTemplates] (
     PasswordListTemplateID INTEGER PRIMARY KEY AUTOINCREMENT,
     PasswordList TEXT NOT NULL,
@@ -411,7 +452,113 @@ CREATE TABLE IF NOT EXISTS [PasswordListTemplates] (
     PasswordResetEnabled BOOLEAN NOT NULL DEFAULT 0,
     ForcePasswordGenerator BOOLEAN NOT NULL DEFAULT 0,
     HidePasswords BOOLEAN NOT NULL DEFAULT 0,
-    ShowGuide BOOLEAN NOT NULL DEFAULT 0
+    ShowGuide BOOLEAN NOT NULL DEFAULT 0,
+    UserName_Visible BOOLEAN NOT NULL DEFAULT 1,
+    UserName_Required BOOLEAN NOT NULL DEFAULT 0,
+    Description_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Description_Required BOOLEAN NOT NULL DEFAULT 0,
+    AccountType_Visible BOOLEAN NOT NULL DEFAULT 1,
+    AccountType_Required BOOLEAN NOT NULL DEFAULT 0,
+    URL_Visible BOOLEAN NOT NULL DEFAULT 1,
+    URL_Required BOOLEAN NOT NULL DEFAULT 0,
+    Password_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Password_Required BOOLEAN NOT NULL DEFAULT 0,
+    PasswordStrength_Visible BOOLEAN NOT NULL DEFAULT 1,
+    PasswordStrength_Required BOOLEAN NOT NULL DEFAULT 0,
+    ExpiryDate_Visible BOOLEAN NOT NULL DEFAULT 1,
+    ExpiryDate_Required BOOLEAN NOT NULL DEFAULT 0,
+    Notes_Visible BOOLEAN NOT NULL DEFAULT 1,
+    Notes_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_Label TEXT NOT NULL DEFAULT 'Generic Field 1',
+    GenericField1FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField1_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField1_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField1_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField1_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField1_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField2_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField2_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField2_Label TEXT NOT NULL DEFAULT 'Generic Field 2',
+    GenericField2FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField2_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField2_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField2_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField2_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField2_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField3_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField3_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField3_Label TEXT NOT NULL DEFAULT 'Generic Field 3',
+    GenericField3FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField3_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField3_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField3_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField3_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField3_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField4_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField4_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField4_Label TEXT NOT NULL DEFAULT 'Generic Field 4',
+    GenericField4FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField4_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField4_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField4_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField4_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField4_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField5_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField5_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField5_Label TEXT NOT NULL DEFAULT 'Generic Field 5',
+    GenericField5FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField5_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField5_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField5_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField5_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField5_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField6_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField6_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField6_Label TEXT NOT NULL DEFAULT 'Generic Field 6',
+    GenericField6FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField6_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField6_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField6_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField6_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField6_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField7_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField7_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField7_Label TEXT NOT NULL DEFAULT 'Generic Field 7',
+    GenericField7FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField7_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField7_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField7_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField7_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField7_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField8_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField8_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField8_Label TEXT NOT NULL DEFAULT 'Generic Field 8',
+    GenericField8FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField8_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField8_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField8_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField8_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField8_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField9_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField9_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField9_Label TEXT NOT NULL DEFAULT 'Generic Field 9',
+    GenericField9FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField9_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField9_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField9_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField9_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField9_RadioValues TEXT NOT NULL DEFAULT '',
+    GenericField10_Visible BOOLEAN NOT NULL DEFAULT 0,
+    GenericField10_Required BOOLEAN NOT NULL DEFAULT 0,
+    GenericField10_Label TEXT NOT NULL DEFAULT 'Generic Field 10',
+    GenericField10FieldType INTEGER NOT NULL DEFAULT 1,
+    GenericField10_Encrypt BOOLEAN NOT NULL DEFAULT 0,
+    GenericField10_PasswordStrengthPolicy TEXT NOT NULL DEFAULT '',
+    GenericField10_PasswordGenerator TEXT NOT NULL DEFAULT '',
+    GenericField10_SelectValues TEXT NOT NULL DEFAULT '',
+    GenericField10_RadioValues TEXT NOT NULL DEFAULT ''
 );
 
 -- [QueuedEmails]: e-mails that could not be sent yet; the service sends them (Email.SendEmail queues on failure).
@@ -423,6 +570,57 @@ CREATE TABLE IF NOT EXISTS [QueuedEmails] (
     QueuedAt TEXT NOT NULL
 );
 
+-- [UserAccountPolicies]: a policy's settings, each column named as the Session key (mostly the [Users] column) it sets; '' = Ignore.
+-- The users a policy applies to ([UserAccountPolicyMembers]: a user, or a security group's members) get its non-Ignore values
+-- in their next session (UserAccountPolicy.ApplyUserAccountPolicies). Read by: 026 (edit), 015/029 (settings a policy has set).
+CREATE TABLE IF NOT EXISTS [UserAccountPolicies] (
+    UserAccountPolicyID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PolicyName TEXT NOT NULL,
+    PolicyDescription TEXT NOT NULL DEFAULT '',
+    PasswordVisibility TEXT NOT NULL DEFAULT '',
+    AutoGeneratePasswords TEXT NOT NULL DEFAULT '',
+    EnableSearchStickiness TEXT NOT NULL DEFAULT '',
+    ShowActionsToolbar TEXT NOT NULL DEFAULT '',
+    ClickToOpenNavMenu TEXT NOT NULL DEFAULT '',
+    UserCultureInfo TEXT NOT NULL DEFAULT '',
+    AuthenticateUsingOption TEXT NOT NULL DEFAULT '',
+    UserNavigationMenuType TEXT NOT NULL DEFAULT '',
+    BaseColor TEXT NOT NULL DEFAULT '',
+    BackgroundColor TEXT NOT NULL DEFAULT '',
+    P_ShowHeader TEXT NOT NULL DEFAULT '',
+    P_ShowFilters TEXT NOT NULL DEFAULT '',
+    RA_ShowHeader TEXT NOT NULL DEFAULT '',
+    RA_Visible TEXT NOT NULL DEFAULT '',
+    PagerStyle TEXT NOT NULL DEFAULT '',
+    Charts_Visible TEXT NOT NULL DEFAULT '',
+    SortPasswordListGrids TEXT NOT NULL DEFAULT '',
+    DockSettings TEXT NOT NULL DEFAULT '',
+    Statistics_Visible TEXT NOT NULL DEFAULT '',
+    StatisticsGraphType TEXT NOT NULL DEFAULT '',
+    StatisticsGraphStacked TEXT NOT NULL DEFAULT '',
+    StatisticsGraphTheme TEXT NOT NULL DEFAULT '',
+    SortHomeFolderGrids TEXT NOT NULL DEFAULT '',
+    MobileHomePage TEXT NOT NULL DEFAULT '',
+    MobileMaxRecords TEXT NOT NULL DEFAULT '',
+    DefaultPasswordListTemplate TEXT NOT NULL DEFAULT '',
+    DefaultPasswordListTemplatePermissions TEXT NOT NULL DEFAULT '',
+    LinkToTemplate TEXT NOT NULL DEFAULT '',
+    DefaultPrivatePasswordListTemplate TEXT NOT NULL DEFAULT '',
+    LinkPrivateToTemplate TEXT NOT NULL DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS [UserAccountPolicyMembers] (
+    UserAccountPolicyID INTEGER NOT NULL REFERENCES [UserAccountPolicies] (UserAccountPolicyID),
+    UserSGType TEXT NOT NULL,
+    UserSGID TEXT NOT NULL COLLATE NOCASE
+);
+
+-- [IgnoredURLs]: the base URLs a user's browser extension does not offer to save logins for (015).
+CREATE TABLE IF NOT EXISTS [IgnoredURLs] (
+    SettingID INTEGER PRIMARY KEY AUTOINCREMENT,
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    URL TEXT NOT NULL
+);
+
 -- [DebugInfo]: Common.AddDebugInfoData(DebugType, DebugInfo, Severity), called by 001, 013, 018, 035, 046 (as already in site/App_Data/Schema.sql).
 CREATE TABLE IF NOT EXISTS [DebugInfo] (
     DebugInfoID INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -431,6 +629,36 @@ CREATE TABLE IF NOT EXISTS [DebugInfo] (
     Severity TEXT,
     UserID TEXT,
     DateTime TEXT
+);
+
+-- [EmergencyAccess]: one row; the Emergency Access password, encrypted ('' = not set). Read by: 043 (EmergencyAccess.QueryEmergencyAccessPassword, decrypted)
+CREATE TABLE IF NOT EXISTS [EmergencyAccess] (
+    EmergencyAccessID INTEGER PRIMARY KEY,
+    EA_Password TEXT NOT NULL DEFAULT ''
+);
+INSERT OR IGNORE INTO [EmergencyAccess] (EmergencyAccessID) VALUES (1);
+
+-- [AuthorizedWebServers]: the GUID1 values (web.config appSettings) of the registered web servers; the session start sends a server whose
+-- GUID1 is not here to 043, which registers it (WebServer.WriteGUID1ToWebConfigFile). The row below registers the GUID1 of the site as shipped.
+CREATE TABLE IF NOT EXISTS [AuthorizedWebServers] (
+    GUID1 TEXT PRIMARY KEY
+);
+INSERT OR IGNORE INTO [AuthorizedWebServers] (GUID1) VALUES ('30800fd3-96e0-4c0a-b6cd-100b7485980b');
+
+-- [FeaturePermissions]: who may use a menu feature (033 menu access; FeaturePermission.QueryFeaturesAccess: 002, 018, 038). A feature without
+-- rows is open to all users; otherwise UserSGType 'All Users', 'User' (UserSGID = UserID), 'SecurityGroup' (UserSGID = SecurityGroupID) or 'None'.
+CREATE TABLE IF NOT EXISTS [FeaturePermissions] (
+    FeaturePermissionID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Feature TEXT NOT NULL,
+    UserSGType TEXT NOT NULL,
+    UserSGID TEXT NOT NULL DEFAULT ''
+);
+
+-- [HandshakeRequests]: outstanding handshake approvals and their two approvers. Read by: 018 (Handshake.QueryHandshakeRequest)
+CREATE TABLE IF NOT EXISTS [HandshakeRequests] (
+    HandshakeRequestID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Approver1UserID TEXT NOT NULL DEFAULT '' COLLATE NOCASE,
+    Approver2UserID TEXT NOT NULL DEFAULT '' COLLATE NOCASE
 );
 
 -- [Documents]: files attached to a password record (035: Document.QueryPasswordDocuments / QueryPasswordDocument / DeleteDocument).
