@@ -22,18 +22,6 @@ Namespace Passwordstate
             Return "" & Database.Scalar("SELECT Title FROM [Passwords] WHERE PasswordID = ?", Val("" & PasswordID))
         End Function
 
-        ''' <summary>
-        ''' The signed-in user's right on a list, or on one of its passwords ('A', 'M' or 'V'; "" = none): the highest of the
-        ''' unexpired [Permissions] rows of the user or the user's security groups, on the list or on that password.
-        ''' </summary>
-        Public Shared Function ReturnPermissions(PasswordListID As Object, Optional PasswordID As Object = 0) As String
-            Dim UserID As String = "" & Session("UserID")
-            Return "" & Database.Scalar("SELECT Permissions FROM [Permissions] WHERE PasswordListID = ? AND PasswordID IN (0, ?) " &
-                "AND (UserID = ? OR SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?)) " &
-                "AND (IFNULL(AccessExpiresAt, '') = '' OR AccessExpiresAt > ?) ORDER BY instr('VMA', Permissions) DESC LIMIT 1",
-                Val("" & PasswordListID), Val("" & PasswordID), UserID, UserID, Now.ToString("yyyy-MM-dd HH:mm:ss"))
-        End Function
-
         ''' <summary>A password list's settings row with the options of its password strength policy (0 where it has none).</summary>
         Public Shared Function QueryPasswordListSettings(PasswordListID As Object) As DataTable
             Return Database.Query("SELECT l.*, IFNULL(s.PreferredPasswordLength, 0) AS PreferredPasswordLength, IFNULL(s.MinimumLowerCaseCharacters, 0) AS MinimumLowerCaseCharacters, " &
@@ -65,7 +53,7 @@ Namespace Passwordstate
         End Function
 
         ''' <summary>
-        ''' The live passwords of a list for its grid (secrets decrypted), with the signed-in user's right on each, favourite, document,
+        ''' The live passwords of a list for its grid (secrets decrypted), with the signed-in user's right on the list, favourite, document,
         ''' per-password permission and checked-out marks; those with SearchText in a shown field when it is not "".
         ''' </summary>
         Public Shared Function QueryPasswords(PasswordListID As Object, SearchText As String) As DataTable
@@ -81,12 +69,13 @@ Namespace Passwordstate
                 "p.ChangeOnCheckin, l.PropagatePermissions, p.HostID, '' AS QueuedAt, p.Unmanaged, p.HeartbeatEnabled FROM [Passwords] p " &
                 "JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID LEFT JOIN [Users] u ON u.UserID = p.CheckOutUserID " &
                 "WHERE p.PasswordListID = ? AND p.Deleted = 0 ORDER BY p.Title", "" & Session("UserID"), Val("" & PasswordListID)))
+            Dim Right As String = Permission.QueryUserPermission(PasswordListID)
             For Each Row As DataRow In Rows.Rows.Cast(Of DataRow).ToList()
                 Dim Fields As String() = {"Title", "UserName", "Description", "URL", "Notes", "DomainOrHost"}.Concat(EncryptedColumns.Skip(1)).ToArray()
                 If SearchText <> "" AndAlso Not Fields.Any(Function(f) ("" & Row(f)).IndexOf(SearchText, StringComparison.CurrentCultureIgnoreCase) >= 0) Then
                     Rows.Rows.Remove(Row)
                 Else
-                    Row("Permissions") = ReturnPermissions(PasswordListID, Row("PasswordID"))
+                    Row("Permissions") = Right
                     Row("PasswordStrength") = PasswordStrength(Row("Password"))
                 End If
             Next

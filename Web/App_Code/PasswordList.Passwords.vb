@@ -9,7 +9,7 @@ Namespace Passwordstate
 
         ''' <summary>The name of a Password List the signed-in user has rights on ("" otherwise).</summary>
         Public Shared Function ReturnPasswordListName(PasswordListID As Object) As String
-            If Password.ReturnPermissions(PasswordListID) = "" Then Return ""
+            If Permission.QueryUserPermission(PasswordListID) = "" Then Return ""
             Return ReturnPasswordListNameWithoutPermissionCheck(PasswordListID)
         End Function
 

@@ -42,7 +42,7 @@ Partial Public Class help_passwordgenerator
         Common.QuerySessionStatus(Request.Url.AbsolutePath)
         If Page.IsPostBack Then Exit Sub
         litHead.Text = Environment.NewLine & Common.ReturnCSSStyling()
-        Dim Policy As DataTable = PasswordGenerator.QueryPasswordGenerator(Request.QueryString("PasswordGeneratorID"))
+        Dim Policy As DataTable = PasswordGenerator.QueryPasswordGenerators(Request.QueryString("PasswordGeneratorID"))
         If Policy.Rows.Count = 0 Then Exit Sub
         Dim row As DataRow = Policy.Rows(0)
         IncludeAlphaSpecial.Checked = row("IncludeAlphaSpecial")

@@ -68,7 +68,7 @@ Partial Public Class passwords_Shared_viewpasswords
         Common.QuerySessionStatus(Request.Url.AbsolutePath)
         If Not Page.IsPostBack Then
             If Request.QueryString("PasswordListID") <> "" Then Session("PasswordListID") = Request.QueryString("PasswordListID")
-            Dim Permission As String = Passwordstate.Password.ReturnPermissions(ListID)
+            Dim Permission As String = Passwordstate.Permission.QueryUserPermission(ListID)
             Dim Settings As DataTable = Passwordstate.Password.QueryPasswordListSettings(ListID)
             If Permission = "" OrElse Settings.Rows.Count = 0 Then
                 Response.Redirect("/error/recordnotfound.aspx", True)

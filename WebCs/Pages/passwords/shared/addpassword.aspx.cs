@@ -63,7 +63,7 @@ public partial class passwords_shared_addpassword : Page, System.Web.SessionStat
     {
         Common.QuerySessionStatus(Request.Url.AbsolutePath);
         DataTable settings = Passwordstate.Password.QueryPasswordListSettings(ListID);
-        string permission = Passwordstate.Password.ReturnPermissions(ListID);
+        string permission = Permission.QueryUserPermission(ListID);
         if (settings.Rows.Count == 0 || permission == "" || permission == "V")
         {
             Response.Redirect("/error/recordnotfound.aspx", true);
@@ -95,7 +95,7 @@ public partial class passwords_shared_addpassword : Page, System.Web.SessionStat
         TreePath.Text = "(" + List["TreePath"] + ")";
         foreach (string key in new[] { "CalculationWeightings", "PreferredPasswordLength", "MinimumLowerCaseCharacters", "MinimumNumericCharacters", "MinimumSymbolCharacters", "MinimumUpperCaseCharacters", "RequiresUpperAndLowerCase" })
             Session[key] = List[key];
-        DataTable generator = PasswordGenerator.QueryPasswordGenerator(List["PasswordGeneratorID"]);
+        DataTable generator = PasswordGenerator.QueryPasswordGenerators(Convert.ToString(List["PasswordGeneratorID"]));
         for (int i = 0; i < GeneratorOptions.GetLength(0) && generator.Rows.Count == 1; i++)
         {
             object value = generator.Rows[0][GeneratorOptions[i, 1]];
