@@ -687,6 +687,15 @@ CREATE TABLE IF NOT EXISTS [HandshakeRequests] (
     Approver2UserID TEXT NOT NULL DEFAULT '' COLLATE NOCASE
 );
 
+-- [Documents]: files attached to a password record (035: Document.QueryPasswordDocuments / QueryPasswordDocument / DeleteDocument).
+CREATE TABLE IF NOT EXISTS [Documents] (
+    DocumentID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordID INTEGER NOT NULL,
+    DocumentName TEXT NOT NULL,
+    DocumentContent TEXT NOT NULL DEFAULT '',
+    Modified DATETIME NOT NULL
+);
+
 -- [GridSettings]: a user's page size of a grid (0 = no paging) at a screen resolution (GridSetting.Load/SaveGridSettings: 019, 035, 038, 042).
 CREATE TABLE IF NOT EXISTS [GridSettings] (
     UserID TEXT NOT NULL COLLATE NOCASE,
@@ -804,13 +813,18 @@ CREATE TABLE IF NOT EXISTS [DiscoveryJobs] (
     LastResult TEXT NOT NULL DEFAULT ''
 );
 
--- [Documents]: files attached to a password record (035: Document.QueryPasswordDocuments / QueryPasswordDocument / DeleteDocument).
-CREATE TABLE IF NOT EXISTS [Documents] (
-    DocumentID INTEGER PRIMARY KEY AUTOINCREMENT,
+-- [PasswordHistory]: the values of a password record before each change (030 save; 042 history export). Password is stored encrypted.
+CREATE TABLE IF NOT EXISTS [PasswordHistory] (
+    PasswordHistoryID INTEGER PRIMARY KEY AUTOINCREMENT,
     PasswordID INTEGER NOT NULL,
-    DocumentName TEXT NOT NULL,
-    DocumentContent TEXT NOT NULL DEFAULT '',
-    Modified DATETIME NOT NULL
+    Title TEXT NOT NULL DEFAULT '',
+    UserName TEXT NOT NULL DEFAULT '',
+    Description TEXT NOT NULL DEFAULT '',
+    URL TEXT NOT NULL DEFAULT '',
+    Password TEXT NOT NULL DEFAULT '',
+    Notes TEXT NOT NULL DEFAULT '',
+    UpdatedBy TEXT NOT NULL DEFAULT '',
+    DateChanged TEXT NOT NULL
 );
 
 -- [FavoritePasswords] / [FavoritePasswordLists]: the signed-in user's favourites (042 toggles them; the grids' FavoritePasswordID).
@@ -823,4 +837,9 @@ CREATE TABLE IF NOT EXISTS [FavoritePasswordLists] (
     UserID TEXT NOT NULL COLLATE NOCASE,
     PasswordListID INTEGER NOT NULL,
     PRIMARY KEY (UserID, PasswordListID)
+);
+
+-- [BadPasswords]: passwords a list may refuse (PreventBadPasswordUse; matched as regular expressions when UseRegExMatchingBadPasswords). Read by 005.
+CREATE TABLE IF NOT EXISTS [BadPasswords] (
+    BadPassword TEXT NOT NULL PRIMARY KEY
 );
