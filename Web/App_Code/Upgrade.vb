@@ -11,7 +11,7 @@ Namespace Passwordstate
             Get
                 Return {({"Passwords", "PasswordID"}).Concat(Password.EncryptedColumns).ToArray(), ({"PasswordListTemplates", "PasswordListTemplateID", "Password"}),
                         ({"ADDomains", "ADDomainID", "ADReadPassword"}), ({"EmergencyAccess", "EmergencyAccessID", "EA_Password"}),
-                        ({"SelfDestructMessages", "SelfDestructID", "Message"})}
+                        ({"SelfDestructMessages", "SelfDestructID", "Message"}), ({"PasswordHistory", "PasswordHistoryID", "Password"})}
             End Get
         End Property
 
