@@ -58,10 +58,10 @@ Namespace Passwordstate
         ''' </summary>
         Public Shared Function QueryPasswords(PasswordListID As Object, SearchText As String) As DataTable
             Dim Rows As DataTable = Decrypted(Database.Query("SELECT p.PasswordID, p.PasswordListID, p.Title, l.PasswordList, l.TreePath, '' AS Permissions, " &
-                "IFNULL((SELECT MIN(f.PasswordID) FROM [FavoritePasswords] f WHERE f.PasswordID = p.PasswordID AND f.UserID = ?), '') AS FavoritePasswordID, " &
-                "IFNULL((SELECT MIN(pm.PermissionID) FROM [Permissions] pm WHERE pm.PasswordID = p.PasswordID), '') AS PasswordACLID, " &
-                "IFNULL((SELECT MIN(d.DocumentID) FROM [Documents] d WHERE d.PasswordID = p.PasswordID), '') AS DocumentID, IFNULL(p.LinkID, '') AS LinkID, " &
-                "p.Notes, p.DomainOrHost, IFNULL(p.ADDomainID, '') AS ADDomainID, p.UserName, p.Description, p.GenericField1, p.GenericField2, p.GenericField3, " &
+                "IFNULL((SELECT CAST(MIN(f.PasswordID) AS TEXT) FROM [FavoritePasswords] f WHERE f.PasswordID = p.PasswordID AND f.UserID = ?), '') AS FavoritePasswordID, " &
+                "IFNULL((SELECT CAST(MIN(pm.PermissionID) AS TEXT) FROM [Permissions] pm WHERE pm.PasswordID = p.PasswordID), '') AS PasswordACLID, " &
+                "IFNULL((SELECT CAST(MIN(d.DocumentID) AS TEXT) FROM [Documents] d WHERE d.PasswordID = p.PasswordID), '') AS DocumentID, IFNULL(CAST(p.LinkID AS TEXT), '') AS LinkID, " &
+                "p.Notes, p.DomainOrHost, IFNULL(CAST(p.ADDomainID AS TEXT), '') AS ADDomainID, p.UserName, p.Description, p.GenericField1, p.GenericField2, p.GenericField3, " &
                 "p.GenericField4, p.GenericField5, p.GenericField6, p.GenericField7, p.GenericField8, p.GenericField9, p.GenericField10, '' AS AccountType, " &
                 "'' AS ImageFileName, p.URL, p.Password, 0 AS PasswordStrength, p.LastUpdated, '' AS ResetImage, '' AS ResetTooltip, '' AS HeartbeatImage, " &
                 "'' AS HeartbeatTooltip, '' AS Dependencies, CASE p.PasswordResetEnabled WHEN 1 THEN 'True' ELSE 'False' END AS PasswordResetEnabled, p.ExpiryDate, " &

@@ -26,7 +26,7 @@ Public Class PasswordPagesTests
     Public Sub ViewPasswordsListsAndSearchesTheListsPasswords()
         Dim list = NewList("Servers")
         NewPassword(list, "Web01")
-        NewPassword(list, "Db01")
+        site.Execute("UPDATE [Passwords] SET LinkID = PasswordID WHERE PasswordID = ?", NewPassword(list, "Db01"))
         NewPassword(NewList("Other"), "Mail01")
         Dim p = site.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & list)
         Assert.Contains(">Web01<", p.Html)
