@@ -108,6 +108,29 @@ Namespace Passwordstate
             Return PasswordID
         End Function
 
+        ''' <summary>
+        ''' Stores the given column values of a password record (secrets encrypted), keeping its former values in [PasswordHistory]; audited.
+        ''' </summary>
+        Public Shared Sub UpdatePassword(PasswordID As Object, Values As IDictionary(Of String, Object))
+            Dim Row As New Dictionary(Of String, Object)(Values)
+            For Each Column As String In EncryptedColumns.Where(AddressOf Row.ContainsKey)
+                Row(Column) = Crypto.Encrypt("" & Row(Column))
+            Next
+            Row("LastUpdated") = Now.ToString("yyyy-MM-dd HH:mm:ss")
+            Database.Execute("INSERT INTO [PasswordHistory] (PasswordID, Title, UserName, Description, URL, Password, Notes, UpdatedBy, DateChanged) " &
+                             "SELECT PasswordID, Title, UserName, Description, URL, Password, Notes, ?, ? FROM [Passwords] WHERE PasswordID = ?", "" & Session("UserID"), Row("LastUpdated"), Val("" & PasswordID))
+            Change(PasswordID, "UPDATE [Passwords] SET [" & String.Join("] = ?, [", Row.Keys) & "] = ? WHERE PasswordID = ?", "Password Updated", "updated", Row.Values.ToArray())
+        End Sub
+
+        ''' <summary>
+        ''' What a password record's Active Directory actions bind with: its privileged account's UserName and Password (decrypted; ''
+        ''' when it has none) and its domain's ADDomainLDAP ('' when none).
+        ''' </summary>
+        Public Shared Function QueryPrivilegedAccount(PasswordID As Object) As DataTable
+            Return Decrypted(Database.Query("SELECT IFNULL(a.UserName, '') AS UserName, IFNULL(a.Password, '') AS Password, IFNULL(d.ADDomainLDAP, '') AS ADDomainLDAP FROM [Passwords] p " &
+                "LEFT JOIN [Passwords] a ON a.PasswordID = p.PrivilegedAccountID LEFT JOIN [ADDomains] d ON d.ADDomainID = p.ADDomainID WHERE p.PasswordID = ?", Val("" & PasswordID)))
+        End Function
+
         ''' <summary>"" when a password meets the strength policy of the list (its minimum length and counts of character kinds), else why not.</summary>
         Public Shared Function CheckPasswordPolicy(PasswordListID As Object, Text As String) As String
             Dim Policy As DataRow = QueryPasswordListSettings(PasswordListID).Rows(0)

@@ -319,7 +319,8 @@ CREATE TABLE IF NOT EXISTS [Passwords] (
     RequiresCheckOut BOOLEAN NOT NULL DEFAULT 0,
     CheckOutUserID TEXT NOT NULL DEFAULT '',
     CheckInAt TEXT NOT NULL DEFAULT '',
-    ChangeOnCheckin BOOLEAN NOT NULL DEFAULT 0
+    ChangeOnCheckin BOOLEAN NOT NULL DEFAULT 0,
+    PrivilegedAccountID INTEGER
 );
 
 -- [Permissions]: rights on a tree node (list or folder: PasswordListID) or on one password (PasswordID > 0; its PermissionID is the grids'
