@@ -219,6 +219,8 @@ namespace Telerik.Web.UI
         public GridPagerStyle PagerStyle { get; } = new GridPagerStyle();
         public GridSortExpressionCollection SortExpressions { get; } = new GridSortExpressionCollection();
         public GridGroupByExpressionCollection GroupByExpressions { get; } = new GridGroupByExpressionCollection();
+        /// <summary>Setting it to "" clears the filters of the filter row.</summary>
+        public string FilterExpression { get => ""; set { if (string.IsNullOrEmpty(value)) Grid.ClearFilters(); } }
         public GridColumn GetColumn(string uniqueName) => Columns.FindByUniqueName(uniqueName);
         public GridItem[] GetItems(GridItemType itemType) => Rows.OfType<GridItem>().Where(i => i.ItemType == itemType).ToArray();
 
@@ -455,6 +457,8 @@ namespace Telerik.Web.UI
             return sb.Append("</select>").ToString();
         }
         static string DefaultFunction(List<string> functions) => functions.Contains("Contains") ? "Contains" : functions.FirstOrDefault(f => f != "NoFilter") ?? "NoFilter";
+
+        internal void ClearFilters() { filters.Clear(); CurrentPageIndex = 0; }
 
         void ReadFilters(NameValueCollection form)
         {

@@ -236,6 +236,11 @@ Partial Public Class passwords_Shared_viewpasswords
         Search(sender, e)
     End Sub
 
+    Protected Sub ClearFilterButton2_Click(sender As Object, e As EventArgs) Handles ClearFilterButton2.Click
+        RadGrid1.MasterTableView.FilterExpression = ""
+        RadGrid1.Rebind()
+    End Sub
+
     Protected Sub ClearFilterButton_Click(sender As Object, e As EventArgs) Handles ClearFilterButton.Click
         FilterAuditing("")
     End Sub
