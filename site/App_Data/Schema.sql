@@ -26,8 +26,8 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     DialogTitle TEXT NOT NULL DEFAULT '',
     DialogLogoFileName TEXT NOT NULL DEFAULT '',
     CustomLogoFileName TEXT NOT NULL DEFAULT '',
-    BaseColor TEXT NOT NULL DEFAULT '',
-    BackgroundColor TEXT NOT NULL DEFAULT '',
+    BaseColor TEXT NOT NULL DEFAULT '#2A6EBB',
+    BackgroundColor TEXT NOT NULL DEFAULT '#FFFFFF',
     NavigationMenuType TEXT NOT NULL DEFAULT 'H',
     DisableMenusWithNoAccess BOOLEAN NOT NULL DEFAULT 0,
     TrackingCodePosition INTEGER NOT NULL DEFAULT 0,
@@ -73,7 +73,31 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     InstallDate TEXT NOT NULL DEFAULT (datetime('now', 'localtime')),
     NewBuildInfoURL TEXT NOT NULL DEFAULT 'http://127.0.0.1:9/NewBuildInfo.xml',
     UsageTrackingCode TEXT NOT NULL DEFAULT '',
-    AllowBrowserExtension BOOLEAN NOT NULL DEFAULT 1
+    AllowBrowserExtension BOOLEAN NOT NULL DEFAULT 1,
+    BackupsEnabled BOOLEAN NOT NULL DEFAULT 0,
+    BackupStartTime TEXT NOT NULL DEFAULT '',
+    BackupInterval INTEGER NOT NULL DEFAULT 1,
+    BackupFilePath TEXT NOT NULL DEFAULT '',
+    BackupsToKeep INTEGER NOT NULL DEFAULT 7,
+    BackupStatus TEXT NOT NULL DEFAULT '',
+    BackupFileName TEXT NOT NULL DEFAULT '',
+    BackupSuccess BOOLEAN NOT NULL DEFAULT 1,
+    BackupFailure BOOLEAN NOT NULL DEFAULT 1,
+    EnableADSync BOOLEAN NOT NULL DEFAULT 0,
+    ADSyncInterval INTEGER NOT NULL DEFAULT 60,
+    ADSyncAutoAddUsers BOOLEAN NOT NULL DEFAULT 0,
+    SyncADEnabledStatus BOOLEAN NOT NULL DEFAULT 0,
+    DelayPasswordResetTasks INTEGER NOT NULL DEFAULT 0,
+    PasswordResetResults BOOLEAN NOT NULL DEFAULT 1,
+    DiscoveryJobResults BOOLEAN NOT NULL DEFAULT 1,
+    HBPingRequests INTEGER NOT NULL DEFAULT 2,
+    HBPingTimeout INTEGER NOT NULL DEFAULT 1000,
+    HBOpenPortTimeout INTEGER NOT NULL DEFAULT 1000,
+    AuthenticationOption TEXT NOT NULL DEFAULT '0',
+    DeniedIPAuthOption TEXT NOT NULL DEFAULT '0',
+    MobileAuthenticationOption TEXT NOT NULL DEFAULT '0',
+    UseMailboxtoSend BOOLEAN NOT NULL DEFAULT 0,
+    MobileLogoFileName TEXT NOT NULL DEFAULT ''
 );
 INSERT OR IGNORE INTO [SystemSettings] (SystemSettingID) VALUES (1);
 
@@ -320,6 +344,7 @@ CREATE TABLE IF NOT EXISTS [Passwords] (
     CheckOutUserID TEXT NOT NULL DEFAULT '',
     CheckInAt TEXT NOT NULL DEFAULT '',
     ChangeOnCheckin BOOLEAN NOT NULL DEFAULT 0,
+    HeartbeatStatus TEXT NOT NULL DEFAULT '',
     PrivilegedAccountID INTEGER
 );
 
@@ -389,6 +414,7 @@ CREATE TABLE IF NOT EXISTS [PasswordStrengthPolicies] (
     RequiresUpperAndLowerCase BOOLEAN NOT NULL DEFAULT 0,
     CalculationWeightings TEXT NOT NULL DEFAULT ''
 );
+INSERT OR IGNORE INTO [PasswordStrengthPolicies] (PasswordStrengthPolicyID, PolicyName, PolicyDescription) VALUES (1, 'Default Policy', 'The policy of lists that name no other.');
 
 -- [PasswordGenerators]. Read by: 018/021 (QueryPasswordGenerators: GeneratorName, PasswordGeneratorID, GeneratorDescription),
 -- 036 (policy view; option columns named as its controls), 030 (GeneratePassword by generator ID)
@@ -678,6 +704,114 @@ CREATE TABLE IF NOT EXISTS [GridSettings] (
     ScreenResolution TEXT NOT NULL DEFAULT '',
     PageSize INTEGER NOT NULL,
     PRIMARY KEY (UserID, GridName, ScreenResolution)
+);
+
+-- [PasswordValidationScripts]: PowerShell scripts that validate a password against its host (Passwords.ValidationScriptID).
+-- Read by: 045 (ValidationScript.QueryValidationScript / UpdateValidationScript)
+CREATE TABLE IF NOT EXISTS [PasswordValidationScripts] (
+    ValidationScriptID INTEGER PRIMARY KEY AUTOINCREMENT,
+    ScriptName TEXT NOT NULL,
+    Script TEXT NOT NULL DEFAULT ''
+);
+
+-- [Hosts]: the hosts that remote sessions are launched to. Read by: 032 (Host.QueryHostsForRemoteSessionLaunch: CombinedHostName = HostName
+-- with its OperatingSystem, HostID; Host.QueryHosts: HostName, RemoteConnectionType RDP/SSH/Telnet/VNC, RemoteConnectionPortNumber, RemoteConnectionParameters)
+CREATE TABLE IF NOT EXISTS [Hosts] (
+    HostID INTEGER PRIMARY KEY AUTOINCREMENT,
+    HostName TEXT NOT NULL,
+    HostType TEXT NOT NULL DEFAULT '',
+    OperatingSystem TEXT NOT NULL DEFAULT '',
+    Tag TEXT NOT NULL DEFAULT '',
+    RemoteConnectionType TEXT NOT NULL DEFAULT 'RDP',
+    RemoteConnectionPortNumber TEXT NOT NULL DEFAULT '3389',
+    RemoteConnectionParameters TEXT NOT NULL DEFAULT '',
+    HeartbeatStatus TEXT NOT NULL DEFAULT '',
+    LastHeartbeat TEXT NOT NULL DEFAULT ''
+);
+
+-- [EmailTemplates]: the HTML bodies of the e-mails and messages the site composes, one a category. Read by: 013 (EmailTemplate.QueryEmailTemplateByCategory:
+-- "Self Destruct Message Content", its placeholders [Title] [Description] [UserName] [Updated When Message Sent - Do Not Alter])
+CREATE TABLE IF NOT EXISTS [EmailTemplates] (
+    EmailTemplateID INTEGER PRIMARY KEY AUTOINCREMENT,
+    Category TEXT NOT NULL,
+    EmailBody TEXT NOT NULL DEFAULT ''
+);
+INSERT OR IGNORE INTO [EmailTemplates] (EmailTemplateID, Category, EmailBody) VALUES (1, 'Self Destruct Message Content',
+    '<p>Title: [Title]</p><p>Description: [Description]</p><p>UserName: [UserName]</p><p>Password: [Updated When Message Sent - Do Not Alter]</p>');
+
+-- [SelfDestructMessages]: messages readable through their URL GUID until ExpiresAt or for NoViews views; Message is stored encrypted.
+-- Written by: 013 (SelfDestruct.AddSelfDestructMessage; PasswordID/PasswordListID 0 when the message shares no password record)
+CREATE TABLE IF NOT EXISTS [SelfDestructMessages] (
+    SelfDestructID INTEGER PRIMARY KEY AUTOINCREMENT,
+    URLGuid TEXT NOT NULL,
+    Message TEXT NOT NULL DEFAULT '',
+    ExpiresAt TEXT NOT NULL,
+    NoViews INTEGER NOT NULL DEFAULT 1,
+    PasswordID INTEGER NOT NULL DEFAULT 0,
+    PasswordListID INTEGER NOT NULL DEFAULT 0,
+    Reason TEXT NOT NULL DEFAULT '',
+    UserID TEXT NOT NULL DEFAULT '',
+    DateCreated TEXT NOT NULL
+);
+
+-- [UpgradeSteps]: the upgrade steps done. Written by: 016 (Upgrade.CompleteReEncryption, step "Re-Encrypt Data 7580")
+CREATE TABLE IF NOT EXISTS [UpgradeSteps] (
+    UpgradeStep TEXT PRIMARY KEY,
+    CompletedAt TEXT NOT NULL
+);
+
+-- The service's jobs (049). The backup, AD sync, reset, heartbeat and notification settings are [SystemSettings] columns above
+-- (BackupsEnabled ... HBOpenPortTimeout); an account heartbeat's outcome is [Passwords].HeartbeatStatus, a host's
+-- [Hosts].HeartbeatStatus / LastHeartbeat (the service pings it and checks its RemoteConnectionPortNumber).
+-- [ScheduledReports]: reports that the service runs and e-mails on a schedule (003 ScheduledReport.AddScheduledReport). ReportID = the report's
+-- value on 003 (0 Expiring Passwords, 1/2 Custom Auditing, 3..14 the administrators' reports); Interval 'OneTime'/'Daily'/'Weekly'/'Monthly'. The service runs a report when NextRunDate
+-- ('yyyy-MM-dd HH:mm:ss', set from ReportDate/ReportTime when stored; '' = not again) is reached, e-mails it and moves NextRunDate on by its Interval.
+CREATE TABLE IF NOT EXISTS [ScheduledReports] (
+    ScheduledReportID INTEGER PRIMARY KEY AUTOINCREMENT,
+    UserID TEXT NOT NULL COLLATE NOCASE,
+    ReportName TEXT NOT NULL,
+    ReportDescription TEXT NOT NULL DEFAULT '',
+    ReportID INTEGER NOT NULL,
+    CCEmailAddresses TEXT NOT NULL DEFAULT '',
+    EmailReportAs TEXT NOT NULL DEFAULT 'HTML',
+    FileName TEXT NOT NULL DEFAULT '',
+    AppendDate BOOLEAN NOT NULL DEFAULT 1,
+    DoNotSendEmailNoResults BOOLEAN NOT NULL DEFAULT 1,
+    ReportTime TEXT NOT NULL DEFAULT '00:00',
+    Interval TEXT NOT NULL DEFAULT 'Daily',
+    ReportDate TEXT NOT NULL DEFAULT '',
+    DaysOfWeek TEXT NOT NULL DEFAULT '',
+    DayOfMonth TEXT NOT NULL DEFAULT '',
+    ExpiringPasswordsPeriod INTEGER NOT NULL DEFAULT 30,
+    QueryExpiredPasswords BOOLEAN NOT NULL DEFAULT 1,
+    Platform TEXT NOT NULL DEFAULT 'All Platforms',
+    Instance TEXT NOT NULL DEFAULT '0',
+    PasswordListID INTEGER NOT NULL DEFAULT 0,
+    ActivityType TEXT NOT NULL DEFAULT 'All Activities',
+    NextRunDate TEXT NOT NULL DEFAULT ''
+);
+
+-- [PasswordResetQueue] / [PasswordResetScripts]: resets of password records waiting for the service, and the PowerShell scripts
+-- (Passwords.ScriptID) that change the account's password (parameters HostName, UserName, Title, OldPassword, NewPassword).
+CREATE TABLE IF NOT EXISTS [PasswordResetQueue] (
+    PasswordResetQueueID INTEGER PRIMARY KEY AUTOINCREMENT,
+    PasswordID INTEGER NOT NULL,
+    QueuedAt TEXT NOT NULL
+);
+CREATE TABLE IF NOT EXISTS [PasswordResetScripts] (
+    ScriptID INTEGER PRIMARY KEY AUTOINCREMENT,
+    ScriptName TEXT NOT NULL,
+    Script TEXT NOT NULL DEFAULT ''
+);
+
+-- [DiscoveryJobs]: PowerShell discovery scripts the service runs when NextRunDate is reached (Interval as [ScheduledReports]).
+CREATE TABLE IF NOT EXISTS [DiscoveryJobs] (
+    DiscoveryJobID INTEGER PRIMARY KEY AUTOINCREMENT,
+    JobName TEXT NOT NULL,
+    Script TEXT NOT NULL DEFAULT '',
+    Interval TEXT NOT NULL DEFAULT 'Daily',
+    NextRunDate TEXT NOT NULL DEFAULT '',
+    LastResult TEXT NOT NULL DEFAULT ''
 );
 
 -- [PasswordHistory]: the values of a password record before each change (030 save; 042 history export). Password is stored encrypted.

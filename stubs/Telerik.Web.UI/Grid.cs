@@ -223,6 +223,7 @@ namespace Telerik.Web.UI
         public string FilterExpression { get => ""; set { if (string.IsNullOrEmpty(value)) Grid.ClearFilters(); } }
         public GridColumn GetColumn(string uniqueName) => Columns.FindByUniqueName(uniqueName);
         public GridItem[] GetItems(GridItemType itemType) => Rows.OfType<GridItem>().Where(i => i.ItemType == itemType).ToArray();
+        public GridDataItem[] Items => Rows.OfType<GridDataItem>().ToArray();
 
         internal void Build(IList data)
         {
