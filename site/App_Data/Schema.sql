@@ -344,7 +344,8 @@ CREATE TABLE IF NOT EXISTS [Passwords] (
     CheckOutUserID TEXT NOT NULL DEFAULT '',
     CheckInAt TEXT NOT NULL DEFAULT '',
     ChangeOnCheckin BOOLEAN NOT NULL DEFAULT 0,
-    HeartbeatStatus TEXT NOT NULL DEFAULT ''
+    HeartbeatStatus TEXT NOT NULL DEFAULT '',
+    PrivilegedAccountID INTEGER
 );
 
 -- [Permissions]: rights on a tree node (list or folder: PasswordListID) or on one password (PasswordID > 0; its PermissionID is the grids'
