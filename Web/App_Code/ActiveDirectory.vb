@@ -15,9 +15,7 @@ Namespace Passwordstate
         ''' </summary>
         Public Shared Function QueryADUserDetails(ADDomainLDAP As String, UserName As String) As Boolean
             Try
-                Dim Searcher As New DirectorySearcher(New DirectoryEntry("LDAP://" & ADDomainLDAP))
-                Searcher.Filter = "(SAMAccountName=" & UserName & ")"
-                Dim Result As SearchResult = Searcher.FindOne()
+                Dim Result As SearchResult = Setup.QueryADUser(ADDomainLDAP, UserName)
                 If Result Is Nothing Then Return True
                 For Each Key As String() In {({"givenName", "FirstName"}), ({"sn", "Surname"}), ({"mail", "EmailAddress"})}
                     If Result.Properties(Key(0)).Count > 0 Then HttpContext.Current.Session(Key(1)) = Result.Properties(Key(0))(0).ToString()

@@ -8,7 +8,7 @@ Namespace Passwordstate
         ''' </summary>
         Public Shared Sub QueryADAuthenticationDetails(UserID As String, LocalLoginAccount As Boolean, QueryRoles As Boolean)
             Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
-            Dim UserRecord As DataTable = Database.Query("SELECT * FROM [Users] WHERE UserID = ?", UserID)
+            Dim UserRecord As DataTable = User.QueryUserDetails(UserID)
             If UserRecord.Rows.Count = 0 Then Exit Sub
             For Each Column As DataColumn In UserRecord.Columns
                 If Column.ColumnName <> "Password" AndAlso Not Column.ColumnName.EndsWith("APIKey") Then Session(Column.ColumnName) = UserRecord.Rows(0)(Column)

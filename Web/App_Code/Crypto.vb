@@ -21,11 +21,11 @@ Namespace Passwordstate
             End Get
         End Property
 
-        ''' <summary>Encrypts a value for storage (AES-256, random IV; Base64 of IV and cipher text). "" stays "".</summary>
-        Public Shared Function Encrypt(PlainText As String) As String
+        ''' <summary>Encrypts a value for storage (AES-256, random IV; Base64 of IV and cipher text), with the site's key unless another is given. "" stays "".</summary>
+        Public Shared Function Encrypt(PlainText As String, Optional Key As Byte() = Nothing) As String
             If String.IsNullOrEmpty(PlainText) Then Return ""
             Using AesAlg As Aes = Aes.Create()
-                AesAlg.Key = EncryptionKey
+                AesAlg.Key = If(Key, EncryptionKey)
                 Dim Data As Byte() = Text.Encoding.UTF8.GetBytes(PlainText)
                 Dim Cipher As Byte() = AesAlg.CreateEncryptor().TransformFinalBlock(Data, 0, Data.Length)
                 Return Convert.ToBase64String(AesAlg.IV.Concat(Cipher).ToArray())

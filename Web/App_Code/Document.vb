@@ -15,8 +15,7 @@ Namespace Passwordstate
         ''' <summary>Deletes the password record's documents of that name, audited.</summary>
         Public Shared Sub DeleteDocument(PasswordID As Object, PasswordListID As Object, Title As Object, PasswordList As Object, DocumentName As String)
             Database.Execute("DELETE FROM [Documents] WHERE PasswordID = ? AND DocumentName = ?", Val("" & PasswordID), DocumentName)
-            Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
-            Audit.AddAuditing("Document Deleted", Session("FirstName") & " " & Session("Surname") & " (" & Session("UserID") & ") deleted the document '" & DocumentName & "' from the Password record '" & Title & "' (" & PasswordList & ").", PasswordListID, PasswordID)
+            Audit.AddAuditing("Document Deleted", Password.UserText() & " deleted the document '" & DocumentName & "' from the Password record '" & Title & "' (" & PasswordList & ").", PasswordListID, PasswordID)
         End Sub
 
     End Class

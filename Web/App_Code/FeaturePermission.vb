@@ -13,14 +13,10 @@ Namespace Passwordstate
 
         ''' <summary>The features (column Feature) the signed-in user may use: each as FeaturePermission.QueryFeaturesAccess finds it.</summary>
         Public Shared Function QueryAllFeaturesAccess() As DataTable
-            Dim UserID As String = "" & HttpContext.Current.Session("UserID")
-            Dim Allowed As DataTable = Database.Query("SELECT Feature, MAX(UserSGType = 'All Users' OR (UserSGType = 'User' AND UserSGID = ? COLLATE NOCASE) OR (UserSGType = 'SecurityGroup' AND UserSGID IN " &
-                "(SELECT CAST(SecurityGroupID AS TEXT) FROM [SecurityGroupsMembership] WHERE UserID = ?))) AS Allowed FROM [FeaturePermissions] GROUP BY Feature", UserID, UserID)
             Dim Result As New DataTable()
             Result.Columns.Add("Feature")
             For Each Feature As String In Features
-                Dim Rows As DataRow() = Allowed.Select("Feature = '" & Feature & "'")
-                If Rows.Length = 0 OrElse Rows(0)("Allowed") = 1 Then Result.Rows.Add(Feature)
+                If QueryFeaturesAccess(Feature, HttpContext.Current.Session("UserID")) Then Result.Rows.Add(Feature)
             Next
             Return Result
         End Function

@@ -50,7 +50,7 @@ Namespace Passwordstate
                 Dim Text As String = Crypto.Decrypt("" & Row("Password"))
                 Dim Lower As Integer = Text.Count(AddressOf Char.IsLower), Upper As Integer = Text.Count(AddressOf Char.IsUpper), Numeric As Integer = Text.Count(AddressOf Char.IsDigit)
                 Dim Symbol As Integer = Text.Length - Lower - Upper - Numeric
-                Dim Score As Integer = Text.Length * 4 + {Lower, Upper, Numeric, Symbol}.Count(Function(n) n > 0) * 10
+                Dim Score As Integer = PasswordStrength(Text)
                 Row("PasswordStrength") = If(Score >= 80, "Strong", If(Score >= 50, "Medium", "Weak"))
                 Row("Compliant") = If(Text.Length >= Row("MinLength") AndAlso Lower >= Row("MinLower") AndAlso Upper >= Row("MinUpper") AndAlso Numeric >= Row("MinNumeric") AndAlso Symbol >= Row("MinSymbol"), "Yes", "No")
             Next

@@ -30,7 +30,7 @@ Namespace Passwordstate
                 ID = NewID
             End If
             Audit.AddAuditing(Activity, Activity & ": '" & Row("Title") & "' from the Password List '" & Row("PasswordList") & "' to '" &
-                              Database.Scalar("SELECT PasswordList FROM [PasswordLists] WHERE PasswordListID = ?", TargetID) & "'.", TargetID, ID)
+                              PasswordList.ReturnPasswordListNameWithoutPermissionCheck(TargetID) & "'.", TargetID, ID)
             Return True
         End Function
 

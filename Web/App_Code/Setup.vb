@@ -19,8 +19,7 @@ Namespace Passwordstate
                 Config.AppSettings.Settings.Remove("Secret2") : Config.AppSettings.Settings.Add("Secret2", Secret2)
                 Config.Save(ConfigurationSaveMode.Modified)
             End If
-            Dim Part1 As Byte() = Convert.FromBase64String(Secret1), Part2 As Byte() = Convert.FromBase64String(Secret2)
-            HttpRuntime.Cache("EncryptionKey") = Part1.Select(Function(b, i) CByte(b Xor Part2(i))).ToArray()
+            HttpRuntime.Cache("EncryptionKey") = JoinSecrets({Secret1, Secret2})
         End Sub
 
         ''' <summary>The FIPS-mode join: the same two secrets, joined the same way.</summary>
@@ -97,10 +96,16 @@ Namespace Passwordstate
             Return "" & WebConfigurationManager.OpenWebConfiguration("~").AppSettings.Settings(Key)?.Value
         End Function
 
-        Private Shared Function NewSecret() As String
+        Friend Shared Function NewSecret() As String
             Dim Bytes(31) As Byte
             Security.Cryptography.RandomNumberGenerator.Create().GetBytes(Bytes)
             Return Convert.ToBase64String(Bytes)
+        End Function
+
+        ''' <summary>The key joined from two split secrets.</summary>
+        Friend Shared Function JoinSecrets(Secrets As String()) As Byte()
+            Dim Part1 As Byte() = Convert.FromBase64String(Secrets(0)), Part2 As Byte() = Convert.FromBase64String(Secrets(1))
+            Return Part1.Select(Function(b, i) CByte(b Xor Part2(i))).ToArray()
         End Function
 
     End Class

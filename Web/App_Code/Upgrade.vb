@@ -1,5 +1,4 @@
 Imports System.Data.SQLite
-Imports System.Security.Cryptography
 Imports System.Web.Configuration
 
 Namespace Passwordstate
@@ -27,27 +26,7 @@ Namespace Passwordstate
 
         ''' <summary>Two new split secrets, from which the new encryption key is joined.</summary>
         Public Shared Function NewSplitSecrets() As String()
-            Return {0, 1}.Select(Function(i)
-                                     Dim Bytes(31) As Byte
-                                     RandomNumberGenerator.Create().GetBytes(Bytes)
-                                     Return Convert.ToBase64String(Bytes)
-                                 End Function).ToArray()
-        End Function
-
-        ''' <summary>The key joined from two split secrets, as Setup.JoinSplitSecrets joins the site's.</summary>
-        Private Shared Function JoinSecrets(Secrets As String()) As Byte()
-            Dim Part1 As Byte() = Convert.FromBase64String(Secrets(0)), Part2 As Byte() = Convert.FromBase64String(Secrets(1))
-            Return Part1.Select(Function(b, i) CByte(b Xor Part2(i))).ToArray()
-        End Function
-
-        ''' <summary>Encrypts as Crypto.Encrypt does, with the given key.</summary>
-        Private Shared Function EncryptWith(Key As Byte(), PlainText As String) As String
-            If PlainText = "" Then Return ""
-            Using AesAlg As Aes = Aes.Create()
-                AesAlg.Key = Key
-                Dim Data As Byte() = Text.Encoding.UTF8.GetBytes(PlainText)
-                Return Convert.ToBase64String(AesAlg.IV.Concat(AesAlg.CreateEncryptor().TransformFinalBlock(Data, 0, Data.Length)).ToArray())
-            End Using
+            Return {Setup.NewSecret(), Setup.NewSecret()}
         End Function
 
         ''' <summary>
@@ -56,13 +35,13 @@ Namespace Passwordstate
         ''' </summary>
         Public Shared Sub ReEncryptTable(TableName As String, NewSecrets As String())
             Dim Table As String() = EncryptedTables.First(Function(t) t(0) = TableName), Columns As String() = Table.Skip(2).ToArray()
-            Dim NewKey As Byte() = JoinSecrets(NewSecrets)
+            Dim NewKey As Byte() = Setup.JoinSecrets(NewSecrets)
             Dim Rows As DataTable = Database.Query("SELECT " & Table(1) & ", " & String.Join(", ", Columns) & " FROM [" & Table(0) & "]")
             Using Conn As SQLiteConnection = Database.OpenConnection(), Trans As SQLiteTransaction = Conn.BeginTransaction()
                 For Each Row As DataRow In Rows.Rows
                     Using Cmd As New SQLiteCommand("UPDATE [" & Table(0) & "] SET " & String.Join(", ", Columns.Select(Function(c) c & " = ?")) & " WHERE " & Table(1) & " = ?", Conn, Trans)
                         For Each Column As String In Columns
-                            Cmd.Parameters.Add(New SQLiteParameter() With {.Value = EncryptWith(NewKey, Crypto.Decrypt("" & Row(Column)))})
+                            Cmd.Parameters.Add(New SQLiteParameter() With {.Value = Crypto.Encrypt(Crypto.Decrypt("" & Row(Column)), NewKey)})
                         Next
                         Cmd.Parameters.Add(New SQLiteParameter() With {.Value = Row(Table(1))})
                         Cmd.ExecuteNonQuery()
@@ -82,7 +61,7 @@ Namespace Passwordstate
             Config.AppSettings.Settings.Remove("Secret1") : Config.AppSettings.Settings.Add("Secret1", NewSecrets(0))
             Config.AppSettings.Settings.Remove("Secret2") : Config.AppSettings.Settings.Add("Secret2", NewSecrets(1))
             Config.Save(ConfigurationSaveMode.Modified)
-            HttpRuntime.Cache("EncryptionKey") = JoinSecrets(NewSecrets)
+            HttpRuntime.Cache("EncryptionKey") = Setup.JoinSecrets(NewSecrets)
         End Sub
 
     End Class

@@ -650,7 +650,6 @@ CREATE TABLE IF NOT EXISTS [IgnoredURLs] (
 
 -- [DebugInfo]: Common.AddDebugInfoData(DebugType, DebugInfo, Severity), called by 001, 013, 018, 035, 046 (as already in site/App_Data/Schema.sql).
 CREATE TABLE IF NOT EXISTS [DebugInfo] (
-    DebugInfoID INTEGER PRIMARY KEY AUTOINCREMENT,
     DebugType TEXT,
     DebugInfo TEXT,
     Severity TEXT,
@@ -675,7 +674,6 @@ INSERT OR IGNORE INTO [AuthorizedWebServers] (GUID1) VALUES ('30800fd3-96e0-4c0a
 -- [FeaturePermissions]: who may use a menu feature (033 menu access; FeaturePermission.QueryFeaturesAccess: 002, 018, 038). A feature without
 -- rows is open to all users; otherwise UserSGType 'All Users', 'User' (UserSGID = UserID), 'SecurityGroup' (UserSGID = SecurityGroupID) or 'None'.
 CREATE TABLE IF NOT EXISTS [FeaturePermissions] (
-    FeaturePermissionID INTEGER PRIMARY KEY AUTOINCREMENT,
     Feature TEXT NOT NULL,
     UserSGType TEXT NOT NULL,
     UserSGID TEXT NOT NULL DEFAULT ''

@@ -205,8 +205,8 @@ Public Class MainPageTests
     End Sub
 
     ''' <summary>Runs the SQL, then a new session's main page through check, then the restoring SQL.</summary>
-    Private Function MainPageWith(sql As String, restore As String, check As Action(Of Page)) As Page
-        site.Execute(sql)
+    Private Function MainPageWith(sql As String, restore As String, check As Action(Of Page), ParamArray values As Object()) As Page
+        site.Execute(sql, values)
         Try
             site.NewSession()
             Dim p = site.Get("/default.aspx")
@@ -297,9 +297,9 @@ Public Class MainPageTests
                                            End Sub)
         server.Start()
         Try
-            MainPageWith("UPDATE [SystemSettings] SET CheckForNewUpdates = 7, NewBuildInfoURL = 'http://127.0.0.1:" & port & "/NewBuildInfo.xml'",
+            MainPageWith("UPDATE [SystemSettings] SET CheckForNewUpdates = 7, NewBuildInfoURL = ?",
                          "UPDATE [SystemSettings] SET CheckForNewUpdates = 0",
-                         Sub(p) Assert.Contains("<span id=""NewBuildLabel"">New Version Available (V8 Build 9000)</span>", p.Html))
+                         Sub(p) Assert.Contains("<span id=""NewBuildLabel"">New Version Available (V8 Build 9000)</span>", p.Html), "http://127.0.0.1:" & port & "/NewBuildInfo.xml")
             Assert.Equal("9000", site.Scalar("SELECT NewBuildNo FROM [SystemSettings]"))
             ' the feed unreachable: the page sends the administrator to its error page
             MainPageWith("UPDATE [SystemSettings] SET CheckForNewUpdates = 7, LastUpdateCheck = '', NewBuildInfoURL = 'http://127.0.0.1:9/NewBuildInfo.xml'",

@@ -22,9 +22,8 @@ Public Class admin_systemsettings_featurepermissions
                 Response.Redirect("/error/nonsecurityadmin.aspx", True)
             End If
             FeatureName.Text = HttpUtility.HtmlEncode(Request.QueryString("Feature"))
-            For Each Row As DataRow In Passwordstate.Database.Query("SELECT 'User¿' || UserID AS Value, FirstName || ' ' || Surname || ' (' || UserID || ')' AS Text, Surname AS Sort FROM [Users] " &
-                                                                   "UNION ALL SELECT 'SecurityGroup¿' || SecurityGroupID, SecurityGroupName || ' (Security Group)', SecurityGroupName FROM [SecurityGroups] ORDER BY Sort").Rows
-                UsersAndGroups.Items.Add(New ListItem(Row("Text"), Row("Value")))
+            For Each Row As DataRow In Passwordstate.SecurityGroup.QueryUsersAndSecurityGroups().Rows
+                UsersAndGroups.Items.Add(New ListItem(Row("Name"), Row("UserSGType") & "¿" & Row("UserSGID")))
             Next
             Dim Permissions As DataTable = Passwordstate.FeaturePermission.QueryFeaturePermissions(Request.QueryString("Feature"))
             AccessOption.SelectedValue = If(Permissions.Select("UserSGType = 'All Users'").Length > 0 OrElse Permissions.Rows.Count = 0, "All Users", "Selected")
