@@ -90,7 +90,13 @@ public partial class passwords_templates_edit : System.Web.UI.Page
         }
         TemplateForm.FillImages(ImageComboBox);
 
-        DataRow template = PasswordListTemplate.QueryPasswordListTemplate(Request.QueryString["PasswordListTemplateID"]).Rows[0];
+        DataTable templates = PasswordListTemplate.QueryPasswordListTemplate(Request.QueryString["PasswordListTemplateID"]);
+        if (templates.Rows.Count == 0)
+        {
+            Response.Redirect("/error/recordnotfound.aspx", false);
+            return;
+        }
+        DataRow template = templates.Rows[0];
         TemplateForm.Fill(this, template, TemplateForm.All());
         ImageComboBox.SelectedValue = Convert.ToString(template["ImageFileName"]);
         PasswordStrengthComboBox.SelectedValue = Convert.ToString(template["PasswordStrengthPolicyID"]);
