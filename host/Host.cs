@@ -57,13 +57,19 @@ public class Listener : MarshalByRefObject
 
     public void Ping() { }
 
-    /// <summary>Stops taking requests, lets those in flight finish, then unloads this app domain.</summary>
+    /// <summary>Lets the requests in flight finish, stops taking requests, then unloads this app domain.</summary>
     public void Unload()
     {
+        WaitForRequests();
         http.Close();
-        while (Volatile.Read(ref busy) > 0) Thread.Sleep(50);
         HttpRuntime.UnloadAppDomain();
         while (true) Thread.Sleep(500);
+    }
+
+    // The requests in flight (one may be the page that saved web.config) finish before the domain goes.
+    void WaitForRequests()
+    {
+        for (int i = 0; i < 600 && Volatile.Read(ref busy) > 0; i++) Thread.Sleep(50);
     }
 
     public void Start(int port, string user, string dir)
@@ -76,13 +82,15 @@ public class Listener : MarshalByRefObject
             try { http.Start(); break; }
             catch (HttpListenerException) { if (i > 50) throw; Thread.Sleep(200); } // port still held by the old domain
         }
-        AppDomain.CurrentDomain.DomainUnload += (s, e) => http.Close();
+        // Mono also unloads the domain itself when the site saves web.config
+        AppDomain.CurrentDomain.DomainUnload += (s, e) => { WaitForRequests(); http.Close(); };
         new Thread(() =>
         {
             while (http.IsListening)
             {
                 HttpListenerContext c;
                 try { c = http.GetContext(); } catch { break; }
+                Interlocked.Increment(ref busy);
                 ThreadPool.QueueUserWorkItem(_ => Serve(c));
             }
         }) { IsBackground = true }.Start();
@@ -91,7 +99,6 @@ public class Listener : MarshalByRefObject
     void Serve(HttpListenerContext c)
     {
         var wr = new WorkerRequest(this, c);
-        Interlocked.Increment(ref busy);
         try { HttpRuntime.ProcessRequest(wr); }
         catch (Exception e)
         {
