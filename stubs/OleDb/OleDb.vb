@@ -1,7 +1,9 @@
 ' Stand-in for the System.Data.OleDb members that the given SQL calls. Mono does not implement
 ' OleDb and no SQL Server is had here, so each call hands on to System.Data.SQLite: the
 ' "Provider=...;" part of the connection string is dropped and the rest opened as a SQLite
-' connection. OleDb binds "?" placeholders by position, so parameters are added unnamed.
+' connection. OleDb binds "?" placeholders by position, so parameters are added unnamed. A reader
+' holds its rows read in full, so that SQLite's read lock is let go and a write over another
+' connection goes through while the page's reader is open, as it does with SQL Server.
 Imports System.Data.SQLite
 
 Namespace System.Data.OleDb
@@ -54,7 +56,11 @@ Namespace System.Data.OleDb
         End Sub
 
         Public Function ExecuteReader() As OleDbDataReader
-            Return New OleDbDataReader(Command.ExecuteReader())
+            Dim Rows As New DataTable()
+            Using Reader = Command.ExecuteReader()
+                Rows.Load(Reader)
+            End Using
+            Return New OleDbDataReader(Rows.CreateDataReader())
         End Function
 
         Public Function ExecuteNonQuery() As Integer
@@ -69,9 +75,9 @@ Namespace System.Data.OleDb
     Public Class OleDbDataReader
         Implements IDisposable
 
-        Private ReadOnly Reader As SQLiteDataReader
+        Private ReadOnly Reader As DataTableReader
 
-        Friend Sub New(reader As SQLiteDataReader)
+        Friend Sub New(reader As DataTableReader)
             Me.Reader = reader
         End Sub
 

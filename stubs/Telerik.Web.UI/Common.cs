@@ -117,7 +117,15 @@ namespace Telerik.Web.UI
         public string Value { get => Util.Str(ViewState, "Value"); set => ViewState["Value"] = value; }
         internal virtual IList ChildList => null;
         internal virtual ControlItem NewChild() => null;
-        internal void Added() { if (IsTrackingViewState) ViewState.SetDirty(true); }
+        public override bool Enabled { get => Util.Get(ViewState, "Enabled", true); set => ViewState["Enabled"] = value; }
+        // An item added after the tracking began keeps what was set on it before (its view state and attributes), and so do its children.
+        internal void Added()
+        {
+            if (!IsTrackingViewState) return;
+            ViewState.SetDirty(true);
+            foreach (var key in Attributes.Keys.Cast<string>().ToArray()) Attributes[key] = Attributes[key];
+            if (ChildList != null) foreach (ControlItem c in ChildList) c.Added();
+        }
         internal string Key => Value != "" ? Value : Text;
         internal Control ItemOwner;
         internal IEnumerable<ControlItem> Descendants()

@@ -383,6 +383,8 @@ namespace Telerik.Web.UI
     public class EditorCssFileCollection : List<EditorCssFile> { }
 
     [ValidationProperty("Content")]
+    /// <summary>Editor: a textarea. As the real editor does, a submit script posts its content URL-encoded in a hidden field, so that
+    /// request validation passes, and the posted content goes through the default content filter, which removes scripts.</summary>
     public class RadEditor : RadWebControl, IPostBackDataHandler
     {
         public string Content { get => Util.Str(ViewState, "Content"); set => ViewState["Content"] = value; }
@@ -400,18 +402,25 @@ namespace Telerik.Web.UI
         {
             base.OnPreRender(e);
             Page.RegisterRequiresPostBack(this);
+            Page.ClientScript.RegisterOnSubmitStatement(typeof(RadEditor), ClientID,
+                "document.getElementById('" + ClientID + "_Post').value = encodeURIComponent(document.getElementById('" + ClientID + "_Content').value);");
         }
         public bool LoadPostData(string postDataKey, NameValueCollection post)
         {
             string text = post[UniqueID];
             if (text == null || !Enabled) return false;
-            Content = text;
+            Content = new Ganss.Xss.HtmlSanitizer().Sanitize(HttpUtility.UrlDecode(text));
             return false;
         }
         public void RaisePostDataChangedEvent() { }
         protected override void RenderContents(HtmlTextWriter w)
         {
+            w.AddAttribute(HtmlTextWriterAttribute.Type, "hidden");
             w.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID);
+            w.AddAttribute(HtmlTextWriterAttribute.Id, ClientID + "_Post");
+            w.AddAttribute(HtmlTextWriterAttribute.Value, HttpUtility.UrlEncode(Content));
+            w.RenderBeginTag(HtmlTextWriterTag.Input);
+            w.RenderEndTag();
             w.AddAttribute(HtmlTextWriterAttribute.Id, ClientID + "_Content");
             w.AddStyleAttribute(HtmlTextWriterStyle.Width, "100%");
             w.AddStyleAttribute(HtmlTextWriterStyle.Height, "100%");

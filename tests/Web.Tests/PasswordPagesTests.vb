@@ -72,6 +72,22 @@ Public Class PasswordPagesTests
     End Sub
 
     <Fact>
+    Public Sub DeleteOfALinkedDocumentDeletesItFromEachLinkedRecord()
+        site.Execute("UPDATE [SystemSettings] SET SyncLinkedPasswordDeleteStatus = 1")
+        site.Cookies = New Net.CookieContainer()
+        Dim list = NewList("Switches")
+        Dim id = NewPassword(list, "Core")
+        Dim linked = NewPassword(NewList("Copies"), "Core")
+        site.Execute("UPDATE [Passwords] SET LinkID = ? WHERE PasswordID IN (?, ?)", id, id, linked)
+        site.Execute("INSERT INTO [Documents] (PasswordID, DocumentName, DocumentContent, Modified) VALUES (?, 'vlan.txt', 'v', '2024-05-01'), (?, 'vlan.txt', 'v', '2024-05-01')", id, linked)
+        Dim p = site.PostBack(site.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & list), "", New Dictionary(Of String, String) From {{"RadGrid1$i0$DocumentButton.x", "1"}, {"RadGrid1$i0$DocumentButton.y", "1"}})
+        p = site.PostBack(site.Get(p.Location), "RadGrid1$i0$RadMenu1", New Dictionary(Of String, String) From {{"__EVENTARGUMENT", "1"}})
+        Assert.Equal(200, p.Status)
+        Assert.Equal(0L, site.Scalar("SELECT COUNT(*) FROM [Documents] WHERE DocumentName = 'vlan.txt'"))
+        site.Execute("UPDATE [SystemSettings] SET SyncLinkedPasswordDeleteStatus = 0")
+    End Sub
+
+    <Fact>
     Public Sub GeneratorPolicyViewShowsThePolicyReadOnly()
         Dim id = site.Scalar("INSERT INTO [PasswordGenerators] (GeneratorName, MinLength, MaxLength, SpecialChars, PrefixAppend) VALUES ('G', 9, 15, '!#', 'I'); SELECT last_insert_rowid()")
         Dim p = site.Get("/help/passwordgenerator.aspx?PasswordGeneratorID=" & id)

@@ -84,6 +84,14 @@ Public Class PasswordsHomeTests
     End Sub
 
     <Fact>
+    Public Sub FolderStaysRefusedAsTargetAfterAPostback()
+        Dim p = site.PostBack(OpenCopyMove("Router"), "RadTreeView1", New Dictionary(Of String, String) From {{"__EVENTARGUMENT", "1"}})
+        Assert.Contains("<span>IT</span>", p.Html)
+        Assert.Contains("__doPostBack(&#39;RadTreeView1&#39;,&#39;0:0&#39;)", p.Html)
+        Assert.DoesNotContain("__doPostBack(&#39;RadTreeView1&#39;,&#39;0&#39;)", p.Html)
+    End Sub
+
+    <Fact>
     Public Sub CopyOfAPasswordEnabledForResetsIsRefused()
         site.Execute("INSERT INTO [Passwords] (PasswordListID, Title, PasswordResetEnabled) VALUES (3, 'Reset account', 1)")
         Dim p = OpenCopyMove("Reset account")

@@ -48,10 +48,10 @@ Public Class ToolsTests
     <Fact>
     Public Sub SelfDestructMessageIsStoredEncryptedWithItsExpiryAndViews()
         Dim p = site.PostBack(site.Get("/selfdestructcreate/createmessage.aspx"), "CreateButton", New Dictionary(Of String, String) From {
-            {"RadEditor1", "<p>the code is 1234</p>"}, {"ExpiresAt", "1440"}, {"NoViews", "3"}})
+            {"RadEditor1", Uri.EscapeDataString("<p>the code is 1234</p><script>alert(1)</script><img src=""x.png"" onerror=""alert(2)"">")}, {"ExpiresAt", "1440"}, {"NoViews", "3"}})
         Dim m = LastMessage()
         Assert.Equal("/selfdestructcreate/sendemail.aspx?SelfDestructURL=" & m("URLGuid") & "&ExpiresIn=1+Day", p.Location)
-        Assert.Equal("<p>the code is 1234</p>", Decrypt(site, m("Message")))
+        Assert.Equal("<p>the code is 1234</p><img src=""x.png"">", Decrypt(site, m("Message")))
         Assert.Equal(3L, m("NoViews"))
         Assert.InRange(DateTime.Parse(m("ExpiresAt")), Now.AddMinutes(1439), Now.AddMinutes(1441))
     End Sub
@@ -61,7 +61,7 @@ Public Class ToolsTests
         site.Execute("UPDATE [EmailTemplates] SET EmailBody = EmailBody || '<img src=""x.png"" onerror=""alert(1)"">' WHERE Category = 'Self Destruct Message Content'")
         Dim id = SelectPassword("root", "p<w>d", provideReason:=True)
         Dim p = site.Get("/selfdestructcreate/createmessage.aspx?For=PasswordRecord")
-        Assert.Contains("<p>Description: web &amp; db</p><p>UserName: root</p><p>Password: [Updated When Message Sent - Do Not Alter]</p><img src=""x.png"">", p.Fields("RadEditor1"))
+        Assert.Contains("<p>Description: web &amp; db</p><p>UserName: root</p><p>Password: [Updated When Message Sent - Do Not Alter]</p><img src=""x.png"">", Net.WebUtility.UrlDecode(p.Fields("RadEditor1")))
         Assert.Contains("You must first specify a reason", site.PostBack(p, "CreateButton").Html)
         p = site.PostBack(p, "CreateButton", New Dictionary(Of String, String) From {{"Reason", "handover"}})
         Dim m = LastMessage()

@@ -41,6 +41,18 @@ public class PasswordListPagesTests : IClassFixture<SiteFixture>
     }
 
     [Fact]
+    public void GuideTypedWithFormattingIsSavedAndShownAgain()
+    {
+        // the editor's submit script posts its content URL-encoded
+        site.PostBack(site.Get("/passwords/shared/addpasswordlist.aspx?NodeID=0"), "SaveButton", new Dictionary<string, string> {
+            { "PasswordList", "Guided" }, { "RadEditor1", System.Uri.EscapeDataString("<p>Ops <b>only</b></p>") } });
+        var id = site.Scalar("SELECT PasswordListID FROM [PasswordLists] WHERE PasswordList = 'Guided'");
+        Assert.Equal("<p>Ops <b>only</b></p>", site.Scalar("SELECT Guide FROM [PasswordLists] WHERE PasswordListID = ?", id));
+        site.Get(site.Get("/plid=" + id).Location);
+        Assert.Contains("&lt;p&gt;Ops &lt;b&gt;only&lt;/b&gt;&lt;/p&gt;</textarea>", site.Get("/passwords/shared/editpasswordlist.aspx").Html);
+    }
+
+    [Fact]
     public void GenerateNewKeyPutsANewRandomKeyIntoAPIKey()
     {
         var first = site.PostBack(site.Get("/passwords/shared/addpasswordlist.aspx?NodeID=0"), "GenerateNewKeyButton");
