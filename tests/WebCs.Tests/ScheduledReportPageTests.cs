@@ -1,4 +1,5 @@
 using System.Collections.Generic;
+using System.Linq;
 using Xunit;
 
 // Part 003: adding a scheduled report.
@@ -31,7 +32,21 @@ public class ScheduledReportPageTests : IClassFixture<SiteFixture>
         Assert.Equal("Weekly", r["Interval"]);
         Assert.Equal("Monday", r["DaysOfWeek"]);
         Assert.Equal(14L, r["ExpiringPasswordsPeriod"]);
-        Assert.Equal(System.DateTime.Today.ToString("yyyy-MM-dd") + " 07:30:00", r["NextRunDate"]);
+        Assert.Equal(Enumerable.Range(0, 8).Select(d => System.DateTime.Today.AddDays(d).AddHours(7.5)).First(t => t >= System.DateTime.Now && t.DayOfWeek == System.DayOfWeek.Monday).ToString("yyyy-MM-dd HH:mm:ss"), r["NextRunDate"]);
+    }
+
+    [Fact]
+    public void FirstRunIsTheNextChosenWeekdayOrDayOfMonth()
+    {
+        AdminSignIn.SignInWithRoles(site);
+        var day = System.DateTime.Today.AddDays(3);
+        foreach (var (interval, field, value) in new[] { ("Weekly", "DaysOfWeek$" + (int)day.DayOfWeek, day.DayOfWeek.ToString()), ("Monthly", "DayOfMonth", day.Day.ToString()) })
+        {
+            var p = site.PostBack(site.Get("/reports/add.aspx"), "Interval", new Dictionary<string, string> { { "Interval", interval } });
+            site.PostBack(p, "SaveButton", new Dictionary<string, string> { { "ReportName", interval }, { "FileName", "r" }, { "GeneralUsersReports", "0" }, { field, value }, { "ReportHour", "07" }, { "ReportMinute", "30" } });
+        }
+        string firstRun = day.ToString("yyyy-MM-dd") + " 07:30:00";
+        Assert.Equal(new[] { firstRun, firstRun }, site.Query("SELECT NextRunDate FROM [ScheduledReports]").Rows.Cast<System.Data.DataRow>().Select(r => (string)r[0]));
     }
 
     [Fact]
