@@ -161,40 +161,85 @@ namespace PasswordstateService
         }
 
         // The reports that the report owner may run, by report ID (part 003's values). Each query gets the report's owner,
-        // password list filter (0 = all), expiry horizon and the time now, as Args.
+        // password list filter (0 = all), expiry horizon and the time now, as Args. The administrators' reports (3 and up) give the
+        // columns and rows of the Reporting screen's report of the same name (part 017); 6 and 9 are finished by Reuse and Strength.
         private const string Visible = " IN (SELECT PasswordListID FROM [Permissions] WHERE UserID = a.UserID OR SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = a.UserID))";
         private const string AuditRecords = "SELECT x.AuditDate, x.UserID, x.Activity, x.Description, IFNULL(l.PasswordList, '') AS PasswordList, IFNULL(p.Title, '') AS Title FROM [Auditing] x " +
             "LEFT JOIN [PasswordLists] l ON l.PasswordListID = x.PasswordListID LEFT JOIN [Passwords] p ON p.PasswordID = x.PasswordID, Args a WHERE ";
-        private const string LivePasswords = " FROM [Passwords] p JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID, Args a WHERE p.Deleted = 0 AND l.PrivatePasswordList = 0 AND (a.ListID = 0 OR p.PasswordListID = a.ListID)";
+        private const string AdminAudit = "SELECT x.AuditDate, IFNULL(u.FirstName, '') AS FirstName, IFNULL(u.Surname, '') AS Surname, x.UserID, x.Activity, {0}x.Description FROM [Auditing] x " +
+            "LEFT JOIN [Users] u ON u.UserID = x.UserID LEFT JOIN [PasswordLists] l ON l.PasswordListID = x.PasswordListID LEFT JOIN [Passwords] p ON p.PasswordID = x.PasswordID WHERE x.PasswordListID {1} ORDER BY x.AuditDate DESC, x.AuditingID DESC";
         private const string Rights = "CASE m.Permissions WHEN 'V' THEN 'View' WHEN 'M' THEN 'Modify' ELSE 'Administrator' END AS Permissions";
+
+        // The live passwords outside Private Password Lists, by folder path, list and title, with the given columns.
+        private static string LivePasswords(string columns, string joins = "", string orderBy = "") => "SELECT l.TreePath, l.PasswordList, p.Title, p.UserName, " + columns +
+            " FROM [Passwords] p JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID " + joins + "WHERE p.Deleted = 0 AND l.PrivatePasswordList = 0 ORDER BY l.TreePath, l.PasswordList, p.Title" + orderBy;
+
         private static readonly Dictionary<string, string> Reports = new Dictionary<string, string>
         {
             ["0"] = "SELECT l.TreePath, l.PasswordList, p.Title, p.UserName, p.ExpiryDate FROM [Passwords] p JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID, Args a " +
                     "WHERE p.Deleted = 0 AND p.ExpiryDate <= a.Until AND (a.Expired OR p.ExpiryDate >= a.Now) AND p.PasswordListID" + Visible + " ORDER BY p.ExpiryDate",
             ["1"] = AuditRecords + "(a.ListID = 0 OR x.PasswordListID = a.ListID) AND x.PasswordListID" + Visible + " ORDER BY x.AuditDate DESC",
             ["2"] = AuditRecords + "(a.ListID = 0 OR x.PasswordListID = a.ListID) ORDER BY x.AuditDate DESC",
-            ["3"] = AuditRecords + "x.PasswordListID = 0 ORDER BY x.AuditDate DESC",
-            ["4"] = AuditRecords + "x.PasswordListID <> 0 ORDER BY x.AuditDate DESC",
-            ["5"] = "SELECT l.TreePath, l.PasswordList, IFNULL(g.SecurityGroupName, m.UserID) AS UserOrSecurityGroup, " + Rights + " FROM [Permissions] m JOIN [PasswordLists] l ON l.PasswordListID = m.PasswordListID " +
-                    "LEFT JOIN [SecurityGroups] g ON g.SecurityGroupID = m.SecurityGroupID, Args a WHERE a.ListID = 0 OR m.PasswordListID = a.ListID ORDER BY l.TreePath, l.PasswordList",
-            ["7"] = "SELECT l.TreePath, l.PasswordList, p.Title, p.UserName, IFNULL((SELECT MAX(AuditDate) FROM [Auditing] x WHERE x.PasswordID = p.PasswordID), IFNULL(p.LastUpdated, '')) AS LastActivity" + LivePasswords + " ORDER BY LastActivity",
-            ["8"] = "SELECT l.TreePath, l.PasswordList, p.Title, u.UserID, " + Rights + LivePasswords.Replace(", Args a", " JOIN [Permissions] m ON m.PasswordListID = p.PasswordListID AND m.PasswordID IN (0, p.PasswordID) " +
-                    "JOIN [Users] u ON u.UserID = m.UserID OR u.UserID IN (SELECT UserID FROM [SecurityGroupsMembership] s WHERE s.SecurityGroupID = m.SecurityGroupID), Args a") + " ORDER BY l.TreePath, l.PasswordList, p.Title",
-            ["10"] = "SELECT g.SecurityGroupName, u.UserID, u.FirstName, u.Surname FROM [SecurityGroups] g JOIN [SecurityGroupsMembership] m ON m.SecurityGroupID = g.SecurityGroupID JOIN [Users] u ON u.UserID = m.UserID ORDER BY 1, 4",
-            ["11"] = "SELECT UserID, FirstName, Surname, EmailAddress, LastLoginDate, Enabled FROM [Users] ORDER BY Surname, FirstName",
-            ["12"] = "SELECT UserSGType AS AccessVia, CASE WHEN UserSecurityGroup <> '' THEN UserSecurityGroup ELSE UserSGID END AS UserOrSecurityGroup FROM [SecurityAdministrators] ORDER BY 2",
-            ["14"] = "SELECT l.TreePath, l.PasswordList, p.Title, p.UserName, IFNULL(p.LastUpdated, '') AS LastUpdated" + LivePasswords + " ORDER BY l.TreePath, l.PasswordList, p.Title",
+            ["3"] = string.Format(AdminAudit, "", "= 0"),
+            ["4"] = string.Format(AdminAudit, "IFNULL(l.TreePath, '') AS TreePath, IFNULL(l.PasswordList, '') AS PasswordList, IFNULL(p.Title, '') AS Title, IFNULL(p.UserName, '') AS UserName, ", "<> 0"),
+            ["5"] = "SELECT l.TreePath, l.PasswordList, IFNULL(p.Title, '') AS Title, IFNULL(g.SecurityGroupName, m.UserID) AS UserOrSecurityGroup, CASE WHEN m.SecurityGroupID IS NULL THEN 'User' ELSE 'Security Group' END AS AppliedTo, " +
+                    Rights + " FROM [Permissions] m JOIN [PasswordLists] l ON l.PasswordListID = m.PasswordListID LEFT JOIN [Passwords] p ON p.PasswordID = m.PasswordID " +
+                    "LEFT JOIN [SecurityGroups] g ON g.SecurityGroupID = m.SecurityGroupID WHERE l.PrivatePasswordList = 0 ORDER BY l.TreePath, l.PasswordList, Title, UserOrSecurityGroup",
+            ["6"] = LivePasswords("p.Password"),
+            ["7"] = LivePasswords("IFNULL((SELECT MAX(AuditDate) FROM [Auditing] x WHERE x.PasswordID = p.PasswordID), IFNULL(p.LastUpdated, '')) AS LastActivity"),
+            ["8"] = LivePasswords("u.UserID, u.FirstName, u.Surname, " + Rights + ", IFNULL(g.SecurityGroupName, '') AS ViaSecurityGroup", "JOIN [Permissions] m ON m.PasswordListID = p.PasswordListID AND m.PasswordID IN (0, p.PasswordID) " +
+                    "LEFT JOIN [SecurityGroups] g ON g.SecurityGroupID = m.SecurityGroupID JOIN [Users] u ON u.UserID = m.UserID OR u.UserID IN (SELECT s.UserID FROM [SecurityGroupsMembership] s WHERE s.SecurityGroupID = m.SecurityGroupID) ", ", u.UserID"),
+            ["9"] = LivePasswords("p.Password, IFNULL(s.PreferredPasswordLength, 0) AS MinLength, IFNULL(s.MinimumLowerCaseCharacters, 0) AS MinLower, IFNULL(s.MinimumUpperCaseCharacters, 0) AS MinUpper, " +
+                    "IFNULL(s.MinimumNumericCharacters, 0) AS MinNumeric, IFNULL(s.MinimumSymbolCharacters, 0) AS MinSymbol", "LEFT JOIN [PasswordStrengthPolicies] s ON s.PasswordStrengthPolicyID = l.PasswordStrengthPolicyID "),
+            ["10"] = "SELECT g.SecurityGroupName, u.UserID, u.FirstName, u.Surname, u.EmailAddress FROM [SecurityGroups] g JOIN [SecurityGroupsMembership] m ON m.SecurityGroupID = g.SecurityGroupID " +
+                    "JOIN [Users] u ON u.UserID = m.UserID ORDER BY g.SecurityGroupName, u.Surname, u.FirstName",
+            ["11"] = "SELECT UserID, FirstName, Surname, EmailAddress, LastLoginDate, Enabled FROM [Users] ORDER BY Surname, FirstName, UserID",
+            ["12"] = "SELECT UserSGType AS AccessVia, CASE WHEN UserSecurityGroup <> '' THEN UserSecurityGroup ELSE UserSGID END AS UserOrSecurityGroup, Role_ADDomains, Role_Auditing, Role_BadPasswords, " +
+                    "Role_EmailTemplates, Role_EmergencyAccess, Role_ExportPasswords, Role_Licensing, Role_PasswordGenerator, Role_PasswordLists, Role_PasswordStrengthPolicy, Role_Reporting, " +
+                    "Role_SecurityAdministrators, Role_SecurityGroups, Role_SystemSettings, Role_UserAccounts FROM [SecurityAdministrators] ORDER BY UserOrSecurityGroup",
+            ["14"] = LivePasswords("IFNULL(p.LastUpdated, '') AS LastUpdated"),
         };
 
+        // Report 6: the records whose password is another record's too, numbered by ReuseGroup.
+        private DataTable Reuse(DataTable records)
+        {
+            DataTable report = records.Clone();
+            report.Columns.Add("ReuseGroup", typeof(int));
+            var groups = records.Rows.Cast<DataRow>().GroupBy(row => Decrypt((string)row["Password"])).Where(g => g.Key != "" && g.Count() > 1);
+            foreach (var group in groups.Select((rows, i) => new { rows, Number = i + 1 }))
+                foreach (DataRow row in group.rows)
+                    report.Rows.Add(row.ItemArray.Concat(new object[] { group.Number }).ToArray());
+            return report.DefaultView.ToTable(false, "TreePath", "PasswordList", "Title", "UserName", "ReuseGroup");
+        }
+
+        // Report 9: each password's strength (the site's score: 4 a character, 10 a kind of character) and whether it meets its list's policy.
+        private DataTable Strength(DataTable records)
+        {
+            records.Columns.Add("PasswordStrength");
+            records.Columns.Add("Compliant");
+            foreach (DataRow row in records.Rows)
+            {
+                string text = Decrypt((string)row["Password"]);
+                int lower = text.Count(char.IsLower), upper = text.Count(char.IsUpper), numeric = text.Count(char.IsDigit);
+                int score = text.Length * 4 + 10 * new[] { lower > 0, upper > 0, numeric > 0, text.Any(c => !char.IsLetterOrDigit(c)) }.Count(kind => kind);
+                row["PasswordStrength"] = score >= 80 ? "Strong" : score >= 50 ? "Medium" : "Weak";
+                row["Compliant"] = text.Length >= Convert.ToInt32(row["MinLength"]) && lower >= Convert.ToInt32(row["MinLower"]) && upper >= Convert.ToInt32(row["MinUpper"]) &&
+                    numeric >= Convert.ToInt32(row["MinNumeric"]) && text.Length - lower - upper - numeric >= Convert.ToInt32(row["MinSymbol"]) ? "Yes" : "No";
+            }
+            return records.DefaultView.ToTable(false, "TreePath", "PasswordList", "Title", "UserName", "PasswordStrength", "Compliant");
+        }
+
         // Runs the scheduled reports that are due (NextRunDate reached) and e-mails each to its owner and CC addresses, as a
-        // CSV attachment or (EmailReportAs 'HTML') a table in the message; then moves NextRunDate on by its Interval.
+        // CSV attachment or (EmailReportAs 'HTML') a table in the message; then moves NextRunDate on to its schedule's next run.
         internal void ScheduledReportsTimer_Elapsed(object sender, ElapsedEventArgs e)
         {
             foreach (DataRow r in Query("SELECT s.*, IFNULL(u.EmailAddress, '') AS EmailAddress FROM [ScheduledReports] s LEFT JOIN [Users] u ON u.UserID = s.UserID WHERE NextRunDate <> '' AND NextRunDate <= ?", Now()).Rows)
             {
-                if (!Reports.ContainsKey(Convert.ToString(r["ReportID"]))) continue;
-                DataTable report = Query("WITH Args(UserID, ListID, Until, Now, Expired) AS (SELECT ?, ?, ?, ?, ?) " + Reports[Convert.ToString(r["ReportID"])],
+                string id = Convert.ToString(r["ReportID"]);
+                if (!Reports.ContainsKey(id)) continue;
+                DataTable report = Query("WITH Args(UserID, ListID, Until, Now, Expired) AS (SELECT ?, ?, ?, ?, ?) " + Reports[id],
                     r["UserID"], r["PasswordListID"], DateTime.Now.AddDays(Convert.ToInt32(r["ExpiringPasswordsPeriod"])).ToString("yyyy-MM-dd"), Now(), r["QueryExpiredPasswords"]);
+                report = id == "6" ? Reuse(report) : id == "9" ? Strength(report) : report;
                 if (report.Rows.Count > 0 || !(bool)r["DoNotSendEmailNoResults"])
                 {
                     string to = string.Join(",", new[] { (string)r["EmailAddress"], ((string)r["CCEmailAddresses"]).Replace(';', ',') }.Where(a => a.Trim() != ""));
@@ -210,8 +255,18 @@ namespace PasswordstateService
                             new Attachment(new MemoryStream(Encoding.UTF8.GetBytes(csv)), fileName, "text/csv"));
                     }
                 }
-                Execute("UPDATE [ScheduledReports] SET NextRunDate = ? WHERE ScheduledReportID = ?", NextRun((string)r["NextRunDate"], (string)r["Interval"]), r["ScheduledReportID"]);
+                Execute("UPDATE [ScheduledReports] SET NextRunDate = ? WHERE ScheduledReportID = ?", NextRun(r), r["ScheduledReportID"]);
             }
+        }
+
+        // A scheduled report's next run: the first moment after now that its schedule names, at its ReportTime every day (Daily), on its
+        // DaysOfWeek (Weekly) or on its DayOfMonth ('Last' = the month's last day; Monthly); '' when none (OneTime).
+        private static string NextRun(DataRow r)
+        {
+            string interval = (string)r["Interval"], dayOfMonth = (string)r["DayOfMonth"];
+            DateTime next = Enumerable.Range(0, 366).Select(d => DateTime.Today.AddDays(d) + TimeSpan.Parse((string)r["ReportTime"])).FirstOrDefault(t => t > DateTime.Now && (interval == "Daily" ||
+                interval == "Weekly" && ((string)r["DaysOfWeek"]).Split(',').Contains(t.DayOfWeek.ToString()) || interval == "Monthly" && (dayOfMonth == t.Day.ToString() || dayOfMonth == "Last" && t.AddDays(1).Day == 1)));
+            return next == default ? "" : next.ToString("yyyy-MM-dd HH:mm:ss");
         }
 
         // Interval 'OneTime' (no next run), 'Daily', 'Weekly' or 'Monthly'.

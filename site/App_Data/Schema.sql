@@ -763,7 +763,8 @@ CREATE TABLE IF NOT EXISTS [UpgradeSteps] (
 -- [Hosts].HeartbeatStatus / LastHeartbeat (the service pings it and checks its RemoteConnectionPortNumber).
 -- [ScheduledReports]: reports that the service runs and e-mails on a schedule (003 ScheduledReport.AddScheduledReport). ReportID = the report's
 -- value on 003 (0 Expiring Passwords, 1/2 Custom Auditing, 3..14 the administrators' reports); Interval 'OneTime'/'Daily'/'Weekly'/'Monthly'. The service runs a report when NextRunDate
--- ('yyyy-MM-dd HH:mm:ss', set from ReportDate/ReportTime when stored; '' = not again) is reached, e-mails it and moves NextRunDate on by its Interval.
+-- ('yyyy-MM-dd HH:mm:ss', the schedule's first run when stored; '' = not again) is reached, e-mails it and moves NextRunDate on to the schedule's next run
+-- (ReportTime on the DaysOfWeek, comma-separated day names, or the DayOfMonth, '1'..'31' or 'Last').
 CREATE TABLE IF NOT EXISTS [ScheduledReports] (
     ScheduledReportID INTEGER PRIMARY KEY AUTOINCREMENT,
     UserID TEXT NOT NULL COLLATE NOCASE,

@@ -1,8 +1,11 @@
 using System;
+using System.Data;
 using System.IO;
 using System.Linq;
 using System.Net;
 using System.Net.Sockets;
+using System.Text;
+using System.Text.RegularExpressions;
 using Xunit;
 
 // Part 049: the service's jobs, each run in-process against a fresh site folder (web.config with split secrets, the
@@ -92,6 +95,23 @@ public class ServiceJobsTests : IDisposable
         Assert.Contains("Subject: All Users", message);
         Assert.Contains("Users.csv", message);
         Assert.Equal("", service.Scalar("SELECT NextRunDate FROM [ScheduledReports]"));
+    }
+
+    [Fact]
+    public void DueReuseAndStrengthReportsAreMailedAsOnTheReportingScreenAndKeepTheirSchedule()
+    {
+        service.Execute("UPDATE [PasswordStrengthPolicies] SET PreferredPasswordLength = 8");
+        service.Execute("INSERT INTO [PasswordLists] (PasswordListID, PasswordList, PasswordStrengthPolicyID) VALUES (1, 'Web', 1)");
+        service.Execute("INSERT INTO [Passwords] (PasswordListID, Title, UserName, Password) VALUES (1, 'a', 'x', ?), (1, 'b', 'y', ?), (1, 'c', 'z', ?)", service.Encrypt("Same1"), service.Encrypt("Abcdefgh12!"), service.Encrypt("Same1"));
+        DateTime day = DateTime.Today.AddDays(3);
+        service.Execute("INSERT INTO [ScheduledReports] (UserID, ReportName, ReportID, EmailReportAs, FileName, AppendDate, ReportTime, Interval, DaysOfWeek, DayOfMonth, NextRunDate) VALUES " +
+            "('TESTDOMAIN\\admin', 'Reuse', 6, 'CSV', 'Reuse', 0, '07:30', 'Weekly', ?, '', '2000-01-01 07:30:00'), ('TESTDOMAIN\\admin', 'Strength', 9, 'CSV', 'Strength', 0, '07:30', 'Monthly', '', ?, '2000-01-01 07:30:00')",
+            day.DayOfWeek.ToString(), day.Day.ToString());
+        service.ScheduledReportsTimer_Elapsed(null, null);
+        Func<string, string> csv = name => Encoding.UTF8.GetString(Convert.FromBase64String(Regex.Match(smtp.Messages.Single(m => m.Contains(name + ".csv")), "filename=.*?\\n\\r?\\n([^-]+)", RegexOptions.Singleline).Groups[1].Value)).Replace("\"", "");
+        Assert.Equal("TreePath,PasswordList,Title,UserName,ReuseGroup\r\n\\,Web,a,x,1\r\n\\,Web,c,z,1", csv("Reuse"));
+        Assert.Equal("TreePath,PasswordList,Title,UserName,PasswordStrength,Compliant\r\n\\,Web,a,x,Medium,No\r\n\\,Web,b,y,Strong,Yes\r\n\\,Web,c,z,Medium,No", csv("Strength"));
+        Assert.Equal(new object[] { day.ToString("yyyy-MM-dd") + " 07:30:00", day.ToString("yyyy-MM-dd") + " 07:30:00" }, service.Query("SELECT NextRunDate FROM [ScheduledReports]").Rows.Cast<DataRow>().Select(r => r[0]));
     }
 
     [Fact]
