@@ -34,4 +34,16 @@ Public Class SystemSettingsPageTests
         Assert.Equal(200, p.Status)
         Assert.Contains("Only Forms Based Authentication", p.Html)
     End Sub
+
+    <Theory>
+    <InlineData("InactivityTimeout", "abc")>
+    <InlineData("BruteForceAttempts", "2.5")>
+    <InlineData("MailServerPort", "")>
+    Public Sub AValueThatIsNotAWholeNumberIsRefusedAndNothingStored(field As String, value As String)
+        SignInWithRoles(site, "Role_SystemSettings")
+        Dim before = site.Query("SELECT * FROM [SystemSettings]").Rows(0).ItemArray
+        Dim p = site.PostBack(site.Get("/admin/systemsettings/default.aspx"), "SaveButton", New Dictionary(Of String, String) From {{"PageTitle", "Refused"}, {field, value}})
+        Assert.Contains("must be a whole number.</li>", p.Html)
+        Assert.Equal(before, site.Query("SELECT * FROM [SystemSettings]").Rows(0).ItemArray)
+    End Sub
 End Class

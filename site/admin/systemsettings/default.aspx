@@ -32,7 +32,7 @@
                         <tr><td>Dialog Title</td><td><asp:TextBox ID="DialogTitle" runat="server" Width="330px" /></td></tr>
                         <tr><td>Navigation Menu</td><td><asp:RadioButtonList ID="NavigationMenuType" runat="server" RepeatDirection="Horizontal"><asp:ListItem Text="Horizontal" Value="H" /><asp:ListItem Text="Vertical" Value="V" /></asp:RadioButtonList></td></tr>
                         <tr><td>Locale</td><td><telerik:RadComboBox ID="LocaleComboBox" runat="server" Width="330px" /></td></tr>
-                        <tr><td>Inactivity Timeout (minutes)</td><td><asp:TextBox ID="InactivityTimeout" runat="server" Width="50px" /></td></tr>
+                        <tr><td>Inactivity Timeout (minutes)</td><td><asp:TextBox ID="InactivityTimeout" runat="server" Width="50px" /><asp:RequiredFieldValidator ID="InactivityTimeoutRequired" runat="server" ControlToValidate="InactivityTimeout" Display="None" ErrorMessage="Inactivity Timeout must be a whole number." /><asp:CompareValidator ID="InactivityTimeoutValidator" runat="server" ControlToValidate="InactivityTimeout" Type="Integer" Operator="DataTypeCheck" Display="None" ErrorMessage="Inactivity Timeout must be a whole number." /></td></tr>
                         <tr><td>Disable the Guided Tour</td><td><asp:RadioButtonList ID="DisableGuidedTour" runat="server" RepeatDirection="Horizontal"><asp:ListItem Text="Yes" Value="True" /><asp:ListItem Text="No" Value="False" /></asp:RadioButtonList></td></tr>
                     </table>
                 </telerik:RadPageView>
@@ -101,7 +101,7 @@
                             <telerik:RadComboBoxItem Text="Forms Based Authentication" Value="1" />
                         </telerik:RadComboBox></td></tr>
                         <tr><td>Forms Based Authentication</td><td><asp:RadioButtonList ID="FormsBasedAuthentication" runat="server" RepeatDirection="Horizontal"><asp:ListItem Text="Yes" Value="True" /><asp:ListItem Text="No" Value="False" /></asp:RadioButtonList></td></tr>
-                        <tr><td>Failed Login Attempts Allowed</td><td><asp:TextBox ID="BruteForceAttempts" runat="server" Width="50px" /></td></tr>
+                        <tr><td>Failed Login Attempts Allowed</td><td><asp:TextBox ID="BruteForceAttempts" runat="server" Width="50px" /><asp:RequiredFieldValidator ID="BruteForceAttemptsRequired" runat="server" ControlToValidate="BruteForceAttempts" Display="None" ErrorMessage="Failed Login Attempts Allowed must be a whole number." /><asp:CompareValidator ID="BruteForceAttemptsValidator" runat="server" ControlToValidate="BruteForceAttempts" Type="Integer" Operator="DataTypeCheck" Display="None" ErrorMessage="Failed Login Attempts Allowed must be a whole number." /></td></tr>
                     </table>
                 </telerik:RadPageView>
                 <telerik:RadPageView ID="ADOptionsPage" runat="server">
@@ -113,7 +113,7 @@
                 <telerik:RadPageView ID="EmailPage" runat="server">
                     <table>
                         <tr><td>Mail Server</td><td><asp:TextBox ID="MailServer" runat="server" Width="330px" /></td></tr>
-                        <tr><td>Mail Server Port</td><td><asp:TextBox ID="MailServerPort" runat="server" Width="50px" /></td></tr>
+                        <tr><td>Mail Server Port</td><td><asp:TextBox ID="MailServerPort" runat="server" Width="50px" /><asp:RequiredFieldValidator ID="MailServerPortRequired" runat="server" ControlToValidate="MailServerPort" Display="None" ErrorMessage="Mail Server Port must be a whole number." /><asp:CompareValidator ID="MailServerPortValidator" runat="server" ControlToValidate="MailServerPort" Type="Integer" Operator="DataTypeCheck" Display="None" ErrorMessage="Mail Server Port must be a whole number." /></td></tr>
                         <tr><td>From Email Address</td><td><asp:TextBox ID="FromEmailAddress" runat="server" Width="330px" /></td></tr>
                         <tr><td>Send through a Mailbox</td><td><asp:RadioButtonList ID="UseMailboxtoSend" runat="server" RepeatDirection="Horizontal" AutoPostBack="true"><asp:ListItem Text="Yes" Value="True" /><asp:ListItem Text="No" Value="False" /></asp:RadioButtonList></td></tr>
                     </table>
@@ -140,6 +140,7 @@
             </telerik:RadMultiPage>
             <br />
             <asp:LinkButton ID="SaveButton" runat="server" CssClass="stLink2" Text="Save" />&nbsp;|&nbsp;<asp:LinkButton ID="SaveCloseButton" runat="server" CssClass="stLink2" Text="Save &amp; Close" />
+            <asp:ValidationSummary ID="ValidationSummary1" runat="server" ForeColor="Red" />
         </div>
     </form>
 </body>

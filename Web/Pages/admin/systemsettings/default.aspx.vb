@@ -47,6 +47,7 @@ Partial Public Class admin_systemsettings_default
     End Function
 
     Protected Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click, SaveCloseButton.Click
+        If Not Page.IsValid Then Exit Sub
         Dim Settings As New Dictionary(Of String, Object)
         For Each Setting As String In SettingControls
             Settings(Setting.Split("="c)(0)) = FieldValue(FindControl(Setting.Split("="c).Last()))
