@@ -94,7 +94,7 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
     HBPingTimeout INTEGER NOT NULL DEFAULT 1000,
     HBOpenPortTimeout INTEGER NOT NULL DEFAULT 1000,
     AuthenticationOption TEXT NOT NULL DEFAULT '0',
-    DeniedIPAuthOption TEXT NOT NULL DEFAULT '0',
+    DeniedIPAuthOption TEXT NOT NULL DEFAULT '5',
     MobileAuthenticationOption TEXT NOT NULL DEFAULT '0',
     UseMailboxtoSend BOOLEAN NOT NULL DEFAULT 0,
     MobileLogoFileName TEXT NOT NULL DEFAULT ''

@@ -46,4 +46,14 @@ Public Class SystemSettingsPageTests
         Assert.Contains("must be a whole number.</li>", p.Html)
         Assert.Equal(before, site.Query("SELECT * FROM [SystemSettings]").Rows(0).ItemArray)
     End Sub
+
+    <Fact>
+    Public Sub TheFormSavedAsLoadedStoresWhatItLoaded()
+        ' the row as a new site has it: the schema's defaults
+        site.Execute("DELETE FROM [SystemSettings]; INSERT INTO [SystemSettings] (SystemSettingID) VALUES (1)")
+        Dim before = site.Query("SELECT * FROM [SystemSettings]").Rows(0).ItemArray
+        SignInWithRoles(site, "Role_SystemSettings")
+        site.PostBack(site.Get("/admin/systemsettings/default.aspx"), "SaveButton")
+        Assert.Equal(before, site.Query("SELECT * FROM [SystemSettings]").Rows(0).ItemArray)
+    End Sub
 End Class
