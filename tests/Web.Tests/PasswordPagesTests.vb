@@ -88,6 +88,19 @@ Public Class PasswordPagesTests
     End Sub
 
     <Fact>
+    Public Sub RowMenuCopyOrMoveOpensItsDialogForTheRecord()
+        Dim list = NewList("Routers")
+        NewPassword(list, "Edge")
+        Dim target = NewList("Spares")
+        Dim p = site.PostBack(site.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & list), "RadGrid1$i0$RadMenu1", New Dictionary(Of String, String) From {{"__EVENTARGUMENT", "0:2"}})
+        Assert.Contains("top.openMyRadWindow('/passwords/shared/copymove.aspx', 800, 650);", p.Html)
+        p = site.Get("/passwords/shared/copymove.aspx")
+        Dim node = Text.RegularExpressions.Regex.Match(p.Html, "RadTreeView1&#39;,&#39;([\d:]+)&#39;\)"" class=""rtIn""><span>Spares<").Groups(1).Value
+        p = site.PostBack(site.PostBack(p, "RadTreeView1", New Dictionary(Of String, String) From {{"__EVENTARGUMENT", node}}), "SaveButton", New Dictionary(Of String, String) From {{"CopyMoveRadioList", "Copy"}})
+        Assert.Equal(1L, site.Scalar("SELECT COUNT(*) FROM [Passwords] WHERE PasswordListID = ? AND Title = 'Edge'", target))
+    End Sub
+
+    <Fact>
     Public Sub GeneratorPolicyViewShowsThePolicyReadOnly()
         Dim id = site.Scalar("INSERT INTO [PasswordGenerators] (GeneratorName, MinLength, MaxLength, SpecialChars, PrefixAppend) VALUES ('G', 9, 15, '!#', 'I'); SELECT last_insert_rowid()")
         Dim p = site.Get("/help/passwordgenerator.aspx?PasswordGeneratorID=" & id)

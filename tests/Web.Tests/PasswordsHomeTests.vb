@@ -64,6 +64,15 @@ Public Class PasswordsHomeTests
         Assert.DoesNotContain("db01", found)
     End Sub
 
+    <Fact>
+    Public Sub GetValueHandsBackTheValueOfARecordTheUserMaySeeAudited()
+        site.Execute("UPDATE [Passwords] SET Password = ? WHERE PasswordID IN (2, 3)", Encrypt(site, "R0uter!"))
+        Dim GetValue = Function(id As String) site.PostBack(site.Get(Home), "GetValueButton", New Dictionary(Of String, String) From {{"PasswordID", id}, {"ObjectID", "Password"}}).Fields("TheValue")
+        Assert.Equal("R0uter!", GetValue("2"))
+        Assert.Equal(1L, site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE Activity = 'Password Viewed' AND PasswordID = 2"))
+        Assert.Equal("", GetValue("3"))
+    End Sub
+
     ' The row menu's "Copy or Move" keeps the password in Session for the dialog; the dialog's tree offers the user's lists.
     Private Function OpenCopyMove(title As String) As Page
         ClickMenu(Search(title), 0, 2)

@@ -38,6 +38,13 @@ Public Class SecurityAdminEditTests
     End Sub
 
     <Fact>
+    Public Sub UnknownRecordAfterAnOpenedOneGoesToRecordNotFound()
+        AddAdmin("TESTDOMAIN\admin", "Ad Min", True)
+        Open(AddAdmin("TESTDOMAIN\jsmith", "John Smith", True))
+        Assert.Equal("/error/recordnotfound.aspx", site.Get("/admin/securityadmins/edit.aspx?SecurityAdminID=999").Location)
+    End Sub
+
+    <Fact>
     Public Sub OwnRecordCannotBeSaved()
         Dim id = AddAdmin("TESTDOMAIN\admin", "Ad Min", True)
         Dim p = Open(id)

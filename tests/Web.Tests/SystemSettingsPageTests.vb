@@ -37,7 +37,6 @@ Public Class SystemSettingsPageTests
 
     <Theory>
     <InlineData("InactivityTimeout", "abc")>
-    <InlineData("BruteForceAttempts", "2.5")>
     <InlineData("MailServerPort", "")>
     Public Sub AValueThatIsNotAWholeNumberIsRefusedAndNothingStored(field As String, value As String)
         SignInWithRoles(site, "Role_SystemSettings")

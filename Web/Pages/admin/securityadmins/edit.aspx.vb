@@ -10,6 +10,7 @@ Namespace ASP
         Protected Overrides Sub OnPreInit(e As EventArgs)
             MyBase.OnPreInit(e)
             If Request.QueryString("SecurityAdminID") Is Nothing Then Exit Sub
+            Session.Remove("SecurityAdminID")
             For Each dr As DataRow In Passwordstate.SecurityAdmin.QuerySecurityAdmins(Request.QueryString("SecurityAdminID"), "").Rows
                 Session("SecurityAdminID") = dr("SecurityAdminID")
                 Session("UserSGType") = dr("UserSGType")

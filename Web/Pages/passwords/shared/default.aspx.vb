@@ -33,7 +33,7 @@ Partial Public Class passwords_shared_default
     Protected WithEvents SearchPasswordsGrid, RecentPasswordsGrid, FavoritePasswordsGrid, RecentHostsGrid, FavoritePasswordListsGrid As RadGrid
 
     ''' <summary>The dialogs of the password rows' menu items that are pages of this site; each brings the session back to the folder on close.</summary>
-    Private Shared ReadOnly Dialogs As New Dictionary(Of String, String) From {
+    Friend Shared ReadOnly Dialogs As New Dictionary(Of String, String) From {
         {"Copy or Move to Different Password List", "/passwords/shared/copymove.aspx"}, {"View Documents", "/passwords/documents/passworddocuments.aspx"},
         {"Send Self Destruct Message", "/selfdestructcreate/createmessage.aspx?For=PasswordRecord"},
         {"Remote Session Launcher with these Credentials", "/remotesessionlauncher/manuallaunchwithcredentials.aspx"}}
@@ -254,6 +254,17 @@ Partial Public Class passwords_shared_default
         Dim Item As GridDataItem = CType(sender, Control).NamingContainer
         PasswordList.UpdateFavoritePasswordList(Item.OwnerTableView.DataKeyValues(Item.ItemIndex)("PasswordListID"), False)
         FavoritePasswordListsGrid.Rebind()
+    End Sub
+
+    ''' <summary>Hands the client the secret ObjectID (Password or GenericFieldN) of the record PasswordID, in a list the user has rights on,
+    ''' audited as viewed, as the list's page does.</summary>
+    Protected Sub GetValueButton_Click(sender As Object, e As EventArgs) Handles GetValueButton.Click
+        Dim ListID As String = "" & Database.Scalar("SELECT PasswordListID FROM [Passwords] WHERE PasswordID = ?", Val(PasswordID.Text))
+        If Permission.QueryUserPermission(ListID) = "" Then Exit Sub
+        Dim Record As DataTable = Password.QueryPassword(ListID, PasswordID.Text)
+        If Record.Rows.Count = 0 OrElse Not Record.Columns.Contains(ObjectID.Text) Then Exit Sub
+        TheValue.Text = Record.Rows(0)(ObjectID.Text)
+        Audit.AddAuditing("Password Viewed", Password.UserText() & " viewed the password record '" & Record.Rows(0)("Title") & "' (" & Record.Rows(0)("PasswordList") & ").", ListID, PasswordID.Text)
     End Sub
 
     ''' <summary>The client copied a password record's value (ObjectValue names it) to the clipboard: audited.</summary>

@@ -158,6 +158,7 @@ Partial Public Class passwords_Shared_viewpasswords
         Session("PasswordList") = Args(3)
         Session("LinkID") = Args(4)
         Session("Permission") = Args(5)
+        Session("CopyMoveForViewAccess") = Args(5) = "V"
     End Sub
 
     Protected Sub RadGrid1_ItemCommand(sender As Object, e As GridCommandEventArgs) Handles RadGrid1.ItemCommand
@@ -220,6 +221,10 @@ Partial Public Class passwords_Shared_viewpasswords
                 SelectPassword({PasswordID, ListID, Keys("Title"), Keys("PasswordList"), Keys("LinkID"), Keys("Permissions")})
                 Response.Redirect("/passwords/documents/passworddocuments.aspx")
             Case Else
+                If passwords_shared_default.Dialogs.ContainsKey(e.Item.Text) Then
+                    SelectPassword({PasswordID, ListID, Keys("Title"), Keys("PasswordList"), Keys("LinkID"), Keys("Permissions")})
+                    OpenWindow(passwords_shared_default.Dialogs(e.Item.Text))
+                End If
                 Exit Sub
         End Select
         RadGrid1.Rebind()
