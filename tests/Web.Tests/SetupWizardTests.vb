@@ -47,8 +47,10 @@ Public Class RegistrationStageTests
     End Sub
 
     <Fact>
-    Public Sub ShellRendersTheStageAndTheNavigationPane()
-        Dim p = site.Get("/setup/defaultshell.aspx")
+    Public Sub StartLeadsToTheShellWithTheStageAndTheNavigationPane()
+        Dim start = site.Get("/")
+        Assert.Equal("/setup/", start.Location)
+        Dim p = site.Get(start.Location)
         Assert.Equal(200, p.Status)
         Assert.Contains("var SetupStage = 'Registration Details", p.Html)
         Assert.Contains("<iframe src=""/setup/navigation/default.aspx""", p.Html)
