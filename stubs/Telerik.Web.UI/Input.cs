@@ -382,9 +382,9 @@ namespace Telerik.Web.UI
     }
     public class EditorCssFileCollection : List<EditorCssFile> { }
 
-    [ValidationProperty("Content")]
     /// <summary>Editor: a textarea. As the real editor does, a submit script posts its content URL-encoded in a hidden field, so that
     /// request validation passes, and the posted content goes through the default content filter, which removes scripts.</summary>
+    [ValidationProperty("Content")]
     public class RadEditor : RadWebControl, IPostBackDataHandler
     {
         public string Content { get => Util.Str(ViewState, "Content"); set => ViewState["Content"] = value; }
