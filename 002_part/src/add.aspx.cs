@@ -120,7 +120,6 @@ public partial class passwords_templates_add : System.Web.UI.Page
             // Passing false to Redirect does not end the request. Execution carries on past this
             // branch to the default selection and Dispose below.
             Response.Redirect("/error/recordnotfound.aspx", false);
-            return;
         }
         else
         {
@@ -138,9 +137,11 @@ public partial class passwords_templates_add : System.Web.UI.Page
         }
 
         // This runs whether or not the combo boxes were filled, and makes the policy with value
-        // "1" the default selection. It must come after the FillRadComboBox calls, because before
+        // "1", when present, the default selection. It must come after the FillRadComboBox calls, because before
         // them the list has no items to select.
-        PasswordStrengthComboBox.Items.FindItemByValue(Convert.ToString(1)).Selected = true;
+        RadComboBoxItem defaultPolicyItem = PasswordStrengthComboBox.Items.FindItemByValue(Convert.ToString(1));
+        if (defaultPolicyItem != null)
+            defaultPolicyItem.Selected = true;
         dt.Dispose();
     }
 
