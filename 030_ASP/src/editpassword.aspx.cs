@@ -27,7 +27,7 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page, System.
         string impersonatedUserName = "";
         string userString = UserName.Text;
         string[] userNameArray = userString.Split('\\');
-        impersonatedUserName = userNameArray[1];
+        impersonatedUserName = userNameArray[userNameArray.Length - 1];
         // The flags text is built before any directory work so that the failure audit entry can
         // name the actions that were requested. Example: Unlock and Disable ticked gives "Unlock
         // Account, Disable Account, ".
@@ -92,21 +92,20 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page, System.
                     User.CommitChanges();
                 }
 
-                // Disable and Enable both overwrite the whole userAccountControl value instead of
-                // toggling one bit, so any other flags already on the account are replaced. If
-                // both boxes are ticked, Enable runs last and wins.
+                // Disable and Enable each change only the ACCOUNTDISABLE bit of userAccountControl,
+                // so any other flags already on the account are kept. If both boxes are ticked,
+                // Enable runs last and wins.
                 if (DisableAccountCheckbox.Checked == true)
                 {
                     // 2 is the ACCOUNTDISABLE bit of userAccountControl.
-                    User.Properties["userAccountControl"].Value = 2;
+                    User.Properties["userAccountControl"].Value = Conversions.ToInteger(User.Properties["userAccountControl"].Value) | 2;
                     User.CommitChanges();
                 }
 
                 if (EnableAccountCheckbox.Checked == true)
                 {
-                    // 512 is NORMAL_ACCOUNT with no other bits set, which leaves the account
-                    // enabled.
-                    User.Properties["userAccountControl"].Value = 512;
+                    // Clearing the ACCOUNTDISABLE bit (2) leaves the account enabled.
+                    User.Properties["userAccountControl"].Value = Conversions.ToInteger(User.Properties["userAccountControl"].Value) & ~2;
                     User.CommitChanges();
                 }
 

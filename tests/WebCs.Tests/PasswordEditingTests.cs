@@ -120,7 +120,12 @@ public class PasswordEditingTests : IClassFixture<SiteFixture>
         var edit = Edit(list, "John", "TESTDOMAIN\\jsmith");
         site.Execute("UPDATE [Passwords] SET PrivilegedAccountID = (SELECT PasswordID FROM [Passwords] WHERE Title = 'Privileged') WHERE Title = 'John'");
         Save(edit, "DisableAccountCheckbox", "on");
-        Assert.Matches("sAMAccountName=\"jsmith\"[^>]* userAccountControl=\"2\"", System.IO.File.ReadAllText(System.IO.Path.Combine(site.Dir, "App_Data", "directory.xml")));
+        Assert.Matches("sAMAccountName=\"jsmith\"[^>]* userAccountControl=\"514\"", System.IO.File.ReadAllText(System.IO.Path.Combine(site.Dir, "App_Data", "directory.xml")));
         Assert.Equal(1L, site.Scalar("SELECT COUNT(*) FROM [Auditing] WHERE Activity = 'Password Reset Successful' AND Description LIKE '%Disable Account%'"));
+        // A user name without a domain part names the account alone.
+        var bill = Edit(OpenList(), "Bill", "bbrown");
+        site.Execute("UPDATE [Passwords] SET PrivilegedAccountID = (SELECT PasswordID FROM [Passwords] WHERE Title = 'Privileged') WHERE Title = 'Bill'");
+        Save(bill, "EnableAccountCheckbox", "on");
+        Assert.Matches("sAMAccountName=\"bbrown\"[^>]* userAccountControl=\"512\"", System.IO.File.ReadAllText(System.IO.Path.Combine(site.Dir, "App_Data", "directory.xml")));
     }
 }
