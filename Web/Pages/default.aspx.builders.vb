@@ -3,7 +3,7 @@ Imports System.Web.UI.HtmlControls
 Imports System.Web.UI.WebControls
 Imports Telerik.Web.UI
 
-' Part 018: the members of the generated page class ASP.default_aspx that its pieces (018_ASP/src/ASP/*.vb) call and no
+' Part 018: the members of the generated page class ASP.default_aspx that its pieces (default.aspx.*.vb) call and no
 ' piece holds: the class infrastructure and the missing builders, written in the generated style. The page's compiled
 ' string resource is a blank placeholder, so the script of RadCodeBlock1 renders as blanks.
 Namespace ASP

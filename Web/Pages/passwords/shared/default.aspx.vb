@@ -4,7 +4,7 @@ Imports Telerik.Web.UI
 
 ''' <summary>
 ''' Passwords home (part 014), the dashboard of a folder or of all passwords: the code-behind of the generated class
-''' ASP.passwords_shared_default_aspx (default.5.aspx.vb is its empty start, the two designer pieces hold three of its fields).
+''' ASP.passwords_shared_default_aspx (default.aspx.PageBaseClass.vb is its empty start, default.aspx.SearchHostsGridField.vb and default.aspx.HeadControlFields.vb hold three of its fields).
 ''' </summary>
 Partial Public Class passwords_shared_default
     Implements System.Web.SessionState.IRequiresSessionState

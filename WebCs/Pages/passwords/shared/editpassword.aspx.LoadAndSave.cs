@@ -1,4 +1,4 @@
-// The rest of the edit password page's code-behind (its other part is 030_ASP/src/editpassword.aspx.cs): the controls,
+// The rest of the edit password page's code-behind (its other part is editpassword.aspx.cs): the controls,
 // loading the record, saving it and generating values for generic password fields.
 using System;
 using System.Collections.Generic;

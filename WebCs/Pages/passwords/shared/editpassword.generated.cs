@@ -1,5 +1,5 @@
 // The rest of the generated class ASP.passwords_shared_editpassword_aspx, of which only __RenderRadCodeBlock1 (the head script,
-// 030_ASP/src/ASP) is left: its set-up, the Page Inspector helpers it calls and the control tree, written plainly with the controls
+// editpassword.aspx.HeadScript.cs) is left: its set-up, the Page Inspector helpers it calls and the control tree, written plainly with the controls
 // that the code-behind uses (the compiled markup is lost).
 using System.Web;
 using System.Web.UI;

@@ -6,8 +6,8 @@ using Passwordstate;
 using Telerik.Web.UI;
 
 /// <summary>
-/// What the code-behind 002_part/src/add.aspx.cs lacks: the controls of its markup (site/passwords/templates/add.aspx),
-/// the six methods it calls, and from the left-out copy add.2.aspx.cs the Load wiring and the AuthenticationType change
+/// What the code-behind add.aspx.cs lacks: the controls of its markup (site/passwords/templates/add.aspx),
+/// the six methods it calls, and from the left-out copy add.aspx.PreRenderVariant.cs the Load wiring and the AuthenticationType change
 /// handler (written without that copy's missing `utilities` class).
 /// </summary>
 public partial class passwords_templates_add
