@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Issue 8: the password pages (042 view, 035 documents, 036 generator policy), signed in as TESTDOMAIN\admin.
+' The password pages (042 view, 035 documents, 036 generator policy), signed in as TESTDOMAIN\admin.
 Public Class PasswordPagesTests
     Implements IClassFixture(Of SiteFixture)
 

@@ -1,7 +1,7 @@
 Imports System.Security.Cryptography
 Imports Xunit
 
-' Issue 12: the tools pages (013 and 039 self-destruct messages, 010 and 032 remote session launcher, 045 validation script
+' The tools pages (013 and 039 self-destruct messages, 010 and 032 remote session launcher, 045 validation script
 ' test, 016 re-encryption upgrade), signed in as TESTDOMAIN\admin.
 Public Class ToolsTests
     Implements IClassFixture(Of SiteFixture)

@@ -2,7 +2,7 @@ using System.Collections.Generic;
 using System.Net;
 using Xunit;
 
-// Issue 8: adding (005) and editing (030) a password record of a list, signed in as TESTDOMAIN\admin.
+// Adding (005) and editing (030) a password record of a list, signed in as TESTDOMAIN\admin.
 public class PasswordEditingTests : IClassFixture<SiteFixture>
 {
     readonly SiteFixture site;
