@@ -84,23 +84,23 @@ Public Class logins_duoad
 
             If Session("AutoPopManualUserID") = True Then
                 If Session("ShowDomainsLoginScreens") = True Then
-                    Dim a() As String
-                    Dim b As Boolean
-                    Dim i, c As Integer
+                    Dim UserIDParts() As String
+                    Dim DomainSelected As Boolean
+                    Dim i As Integer
                     Dim UserBits As String = Session("UserID")
 
-                    b = False
+                    DomainSelected = False
 
-                    a = UserBits.ToString.Split(CChar("\"))
+                    UserIDParts = UserBits.ToString.Split(CChar("\"))
 
                     For i = 0 To UserID.SearchContext.Items.Count - 1
-                        If UserID.SearchContext.Items(i).Text.Contains(a(0)) And b = False Then
+                        If UserID.SearchContext.Items(i).Text.Contains(UserIDParts(0)) And DomainSelected = False Then
                             UserID.SearchContext.Items(i).Selected = True
-                            b = True
+                            DomainSelected = True
                         End If
                     Next
 
-                    UserID.Text = a(1)
+                    UserID.Text = UserIDParts(1)
                 Else
                     UserID2.Text = Session("UserID")
                 End If
@@ -606,9 +606,9 @@ Public Class logins_duoad
 
         Dim Username As String = UserIDVar
 
-        Dim a() As String = Username.Split("\")
-        Dim Domain As String = a(1)
-        DomainNetBIOS = a(0)
+        Dim UserIDParts() As String = Username.Split("\")
+        Dim SAMAccountName As String = UserIDParts(1)
+        DomainNetBIOS = UserIDParts(0)
 
         Dim Container As String = ""
         Dim DefaultNamingContext As String = ""
@@ -645,7 +645,7 @@ Public Class logins_duoad
                 Dim NativeObject As Object = entry.NativeObject
 
                 Dim searcher As New DirectoryServices.DirectorySearcher(entry)
-                searcher.Filter = "(SAMAccountName=" + EscapeLdapFilterValue(Domain) + ")"
+                searcher.Filter = "(SAMAccountName=" + EscapeLdapFilterValue(SAMAccountName) + ")"
                 searcher.PropertiesToLoad.Add("cn")
                 Dim result As DirectoryServices.SearchResult = searcher.FindOne()
 
