@@ -54,8 +54,8 @@ Partial Class passwords_documents_passworddocuments
     Protected Sub RadMenu1_ItemClick(ByVal sender As Object, ByVal e As Telerik.Web.UI.RadMenuEventArgs)
         Dim menuItemValue As String = e.Item.Value.ToString
 
-        Dim b() As String
-        b = menuItemValue.Split("¿"c)
+        Dim MenuItemValues() As String
+        MenuItemValues = menuItemValue.Split("¿"c)
 
         Dim MenuItemText As String = e.Item.Text
 
@@ -63,16 +63,16 @@ Partial Class passwords_documents_passworddocuments
 
             Case "Edit Properties"
 
-                Session("DocumentID") = b(6)
-                Session("LinkID") = b(5)
+                Session("DocumentID") = MenuItemValues(6)
+                Session("LinkID") = MenuItemValues(5)
 
-                Dim SI As String = "/passwords/documents/editdocument.aspx?PasswordListDocument=False&DocumentName=" & Server.UrlEncode(b(4))
+                Dim SI As String = "/passwords/documents/editdocument.aspx?PasswordListDocument=False&DocumentName=" & Server.UrlEncode(MenuItemValues(4))
                 Dim JAvascriptString = "top.openMyRadWindow('" + SI + "', 600, 410);"
                 ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", JAvascriptString.ToString, True)
 
             Case "Delete"
 
-                DeleteDocument(b(4))
+                DeleteDocument(MenuItemValues(4))
 
                 RadGrid1.Rebind()
 
@@ -202,16 +202,16 @@ Partial Class passwords_documents_passworddocuments
     End Sub
 
     Public Sub OpenDocument()
-        Dim b() As String
+        Dim DocumentProperties() As String
         Dim DocumentDatatable As New DataTable
         Dim values As String = hiddenDocumentProperties.Value.ToString
         Dim DocumentID As String
         Dim PasswordPath As String
 
-        b = values.Split("¿"c)
+        DocumentProperties = values.Split("¿"c)
 
-        DocumentID = b(0)
-        PasswordPath = b(1)
+        DocumentID = DocumentProperties(0)
+        PasswordPath = DocumentProperties(1)
 
         If DocumentBelongsToPassword(DocumentID) Then
             DocumentDatatable = Passwordstate.Document.QueryPasswordDocument(DocumentID)
