@@ -85,13 +85,14 @@ Partial Class error_404
         Dim strSQL As String = ""
         Dim ReturnURL As String = ""
         Dim RedirectURL As String = ""
+        Dim conn As OleDb.OleDbConnection = Nothing
+        Dim myReader As OleDb.OleDbDataReader = Nothing
+        Dim myCommand As OleDb.OleDbCommand = Nothing
 
         Try
             ' OleDbConnection needs a Provider keyword, so one is prepended to the configured
             ' connection string.
-            Dim conn As OleDb.OleDbConnection = New OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            Dim myReader As OleDb.OleDbDataReader
-            Dim myCommand As OleDb.OleDbCommand
+            conn = New OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
 
             conn.Open()
 
@@ -143,6 +144,9 @@ Partial Class error_404
                 Common.AddDebugInfoData("General Error", "Error Code = " & ex.Message.ToString & ", StackTrace = " & ex.StackTrace.ToString, "Error")
             End If
         Finally
+            If myReader IsNot Nothing Then myReader.Dispose()
+            If myCommand IsNot Nothing Then myCommand.Dispose()
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
     End Sub
@@ -152,11 +156,12 @@ Partial Class error_404
         Dim strSQL As String = ""
         Dim ReturnURL As String = ""
         Dim RedirectURL As String = ""
+        Dim conn As OleDb.OleDbConnection = Nothing
+        Dim myReader As OleDb.OleDbDataReader = Nothing
+        Dim myCommand As OleDb.OleDbCommand = Nothing
 
         Try
-            Dim conn As OleDb.OleDbConnection = New OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            Dim myReader As OleDb.OleDbDataReader
-            Dim myCommand As OleDb.OleDbCommand
+            conn = New OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
 
             conn.Open()
 
@@ -197,7 +202,9 @@ Partial Class error_404
             End If
 
         Finally
-
+            If myReader IsNot Nothing Then myReader.Dispose()
+            If myCommand IsNot Nothing Then myCommand.Dispose()
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
     End Sub
@@ -207,11 +214,12 @@ Partial Class error_404
         Dim strSQL As String = ""
         Dim ReturnURL As String = ""
         Dim RedirectURL As String = ""
+        Dim conn As OleDb.OleDbConnection = Nothing
+        Dim myReader As OleDb.OleDbDataReader = Nothing
+        Dim myCommand As OleDb.OleDbCommand = Nothing
 
         Try
-            Dim conn As OleDb.OleDbConnection = New OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            Dim myReader As OleDb.OleDbDataReader
-            Dim myCommand As OleDb.OleDbCommand
+            conn = New OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
 
             conn.Open()
 
@@ -251,7 +259,9 @@ Partial Class error_404
             End If
 
         Finally
-
+            If myReader IsNot Nothing Then myReader.Dispose()
+            If myCommand IsNot Nothing Then myCommand.Dispose()
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
     End Sub
