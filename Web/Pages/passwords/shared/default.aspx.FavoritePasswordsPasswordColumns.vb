@@ -540,7 +540,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim Container As Telerik.Web.UI.GridItem
         Dim target As System.Web.UI.WebControls.Image = CType(sender,System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.ImageUrl = System.Convert.ToString( GetPasswordStrengthImage(System.Web.HttpUtility.HtmlEncode(Eval("Password").ToString),CStr(Eval("MinimumLowerCaseCharacters")),CStr(Eval("MinimumNumericCharacters")),CStr(Eval("MinimumSymbolCharacters")),CStr(Eval("MinimumUpperCaseCharacters")),CStr(Eval("PreferredPasswordLength")),CStr(Eval("RequiresUpperAndLowerCase")),CStr(Eval("CalculationWeightings"))), System.Globalization.CultureInfo.CurrentCulture)
+        target.ImageUrl = System.Convert.ToString( GetPasswordStrengthImage(Eval("Password").ToString,CStr(Eval("MinimumLowerCaseCharacters")),CStr(Eval("MinimumNumericCharacters")),CStr(Eval("MinimumSymbolCharacters")),CStr(Eval("MinimumUpperCaseCharacters")),CStr(Eval("PreferredPasswordLength")),CStr(Eval("RequiresUpperAndLowerCase")),CStr(Eval("CalculationWeightings"))), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
     
     '''<summary>

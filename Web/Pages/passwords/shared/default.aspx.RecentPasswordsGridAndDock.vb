@@ -199,7 +199,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim target As System.Web.UI.WebControls.Image
         target = CType(sender,Global.System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer,Global.Telerik.Web.UI.GridItem)
-        target.ImageUrl = Convert.ToString(GetPasswordStrengthImage(System.Web.HttpUtility.HtmlEncode(Me.Eval("Password").ToString()), CType(Me.Eval("MinimumLowerCaseCharacters"),String), CType(Me.Eval("MinimumNumericCharacters"),String), CType(Me.Eval("MinimumSymbolCharacters"),String), CType(Me.Eval("MinimumUpperCaseCharacters"),String), CType(Me.Eval("PreferredPasswordLength"),String), CType(Me.Eval("RequiresUpperAndLowerCase"),String), CType(Me.Eval("CalculationWeightings"),String)),Global.System.Globalization.CultureInfo.CurrentCulture)
+        target.ImageUrl = Convert.ToString(GetPasswordStrengthImage(Me.Eval("Password").ToString(), CType(Me.Eval("MinimumLowerCaseCharacters"),String), CType(Me.Eval("MinimumNumericCharacters"),String), CType(Me.Eval("MinimumSymbolCharacters"),String), CType(Me.Eval("MinimumUpperCaseCharacters"),String), CType(Me.Eval("PreferredPasswordLength"),String), CType(Me.Eval("RequiresUpperAndLowerCase"),String), CType(Me.Eval("CalculationWeightings"),String)),Global.System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     '''<summary>
