@@ -46,7 +46,7 @@ Partial Public Class passwords_shared_default_aspx
         control = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Dim container As Telerik.Web.UI.GridItem
         container = CType(control.BindingContainer, Telerik.Web.UI.GridItem)
-        control.SetDataBoundString(0, Global.System.Convert.ToString(Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("URL")), Global.System.Globalization.CultureInfo.CurrentCulture))
+        control.SetDataBoundString(0, Global.System.Convert.ToString(EncodeLaunchUrl(Me.Eval("URL")), Global.System.Globalization.CultureInfo.CurrentCulture))
         control.SetDataBoundString(1, Global.System.Convert.ToString(IIf((Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(container.DataItem, "URL").ToString) = ""), "none", "block"), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -203,7 +203,7 @@ Partial Public Class passwords_shared_default_aspx
         control = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Dim container As Telerik.Web.UI.GridItem
         container = CType(control.BindingContainer, Telerik.Web.UI.GridItem)
-        control.SetDataBoundString(0, Global.System.Convert.ToString(Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("URL")), Global.System.Globalization.CultureInfo.CurrentCulture))
+        control.SetDataBoundString(0, Global.System.Convert.ToString(EncodeLaunchUrl(Me.Eval("URL")), Global.System.Globalization.CultureInfo.CurrentCulture))
         control.SetDataBoundString(1, Global.System.Convert.ToString(IIf(((Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(container.DataItem, "URL").ToString) Is Global.System.DBNull.Value)  _
                             Or (Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(container.DataItem, "URL").ToString) = "")), "&nbsp;", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("URL"))), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
