@@ -135,7 +135,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim dataItemContainer As GridItem
         Dim target As System.Web.UI.WebControls.LinkButton = CType(sender, System.Web.UI.WebControls.LinkButton)
         dataItemContainer = CType(target.BindingContainer, GridItem)
-        target.CommandArgument = System.Convert.ToString(String.Format("{0}¿{1}", Me.Eval("PasswordListID"), Me.Eval("PasswordListID")), System.Globalization.CultureInfo.CurrentCulture)
+        target.CommandArgument = System.Convert.ToString(String.Format("{0}¿{1}", Me.Eval("PasswordListID"), Me.Eval("PasswordList")), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <DebuggerNonUserCode()>
