@@ -163,7 +163,7 @@ Partial Public Class passwords_shared_default_aspx
 
         target = CType(sender,System.Web.UI.DataBoundLiteralControl)
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Eval("URL")),System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString(EncodeLaunchUrl(Eval("URL")),System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("URL"))),System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
