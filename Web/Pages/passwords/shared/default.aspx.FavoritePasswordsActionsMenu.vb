@@ -384,7 +384,7 @@ Namespace ASP
             Dim dataBindingExpressionBuilderTarget As System.Web.UI.WebControls.Image = CType(sender, System.Web.UI.WebControls.Image)
             Container = CType(dataBindingExpressionBuilderTarget.BindingContainer, GridItem)
             dataBindingExpressionBuilderTarget.ImageUrl = Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "PL_ImageFileName").ToString()) <> "", "~/images/lookupimages/" & HttpUtility.HtmlEncode(Me.Eval("PL_ImageFileName").ToString()), "~/images/bullet_key.png"), CultureInfo.CurrentCulture)
-            dataBindingExpressionBuilderTarget.ToolTip = Convert.ToString("Tree Path = " & ReturnFullTreePath(HttpUtility.HtmlEncode(Me.Eval("TreePath")), HttpUtility.HtmlEncode(Me.Eval("PasswordList"))), CultureInfo.CurrentCulture)
+            dataBindingExpressionBuilderTarget.ToolTip = Convert.ToString("Tree Path = " & ReturnFullTreePath(Me.Eval("TreePath").ToString(), Me.Eval("PasswordList").ToString()), CultureInfo.CurrentCulture)
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>

@@ -298,7 +298,7 @@ Partial Public Class passwords_shared_default_aspx
         
         __ctrl.ImageUrl = System.Convert.ToString(IIf((HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"PL_ImageFileName").ToString())) <> "", ("~/images/lookupimages/" & HttpUtility.HtmlEncode(Me.Eval("PL_ImageFileName").ToString())), "~/images/bullet_key.png"),System.Globalization.CultureInfo.CurrentCulture)
         
-        __ctrl.ToolTip = System.Convert.ToString(("Tree Path = " & ReturnFullTreePath(HttpUtility.HtmlEncode(Me.Eval("TreePath").ToString()), HttpUtility.HtmlEncode(Me.Eval("PasswordList").ToString()))),System.Globalization.CultureInfo.CurrentCulture)
+        __ctrl.ToolTip = System.Convert.ToString(("Tree Path = " & ReturnFullTreePath(Me.Eval("TreePath").ToString(), Me.Eval("PasswordList").ToString())),System.Globalization.CultureInfo.CurrentCulture)
         
     End Sub
     

@@ -603,7 +603,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim c As Global.System.Web.UI.WebControls.Image = DirectCast(sender, Global.System.Web.UI.WebControls.Image)
         Dim Container As Global.Telerik.Web.UI.GridItem = DirectCast(c.BindingContainer, Global.Telerik.Web.UI.GridItem)
         c.ImageUrl = Global.System.Convert.ToString(Global.Microsoft.VisualBasic.Interaction.IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "PL_ImageFileName").ToString) <> "", "~/images/lookupimages/" & Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("PL_ImageFileName").ToString), "~/images/bullet_key.png"), Global.System.Globalization.CultureInfo.CurrentCulture)
-        c.ToolTip = Global.System.Convert.ToString("Tree Path = " & ReturnFullTreePath(Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("TreePath")), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordList"))), Global.System.Globalization.CultureInfo.CurrentCulture)
+        c.ToolTip = Global.System.Convert.ToString("Tree Path = " & ReturnFullTreePath(Me.Eval("TreePath").ToString(), Me.Eval("PasswordList").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture)
 
     End Sub
 
