@@ -283,7 +283,7 @@ Namespace ASP
             ' Each Write leaves a quote open that the next Write closes, so these calls must stay
             ' in this order.
             __w.Write(vbCrLf & "        <script type=""text/javascript"">" & vbCrLf & vbCrLf & "            var UserID = '")
-            __w.Write(Session("UserID").Replace("\", "¿"))
+            __w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Session("UserID").Replace("\", "¿")))
             __w.Write("';" & vbCrLf & "            var PasswordListID = '")
             ' PasswordListID is written between the quotes unaltered, without the replacement
             ' applied to UserID.

@@ -68,7 +68,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         __w.Write(vbCrLf & "    <script>" & vbCrLf & vbCrLf & "    function createCharts() {" & vbCrLf & vbCrLf & "        var UserID = '")
         Me.__PageInspector_EndRenderTracing(New Object() {__w})
         Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate7/passwords/shared/viewpasswords.aspx", 157852, 40, False})
-        __w.Write(Session("UserID").Replace("\", "¿"))
+        __w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Session("UserID").Replace("\", "¿")))
         Me.__PageInspector_EndRenderTracing(New Object() {__w})
         Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate7/passwords/shared/viewpasswords.aspx", 157892, 29, True})
         __w.Write("';" & vbCrLf & "        var WebCharts = '")
