@@ -351,7 +351,8 @@ Partial Class _default
     End Sub
 
     Sub CheckForNewBuildNo()
-        Dim writer As XmlTextReader
+        Dim writer As XmlTextReader = Nothing
+        Dim resp As WebResponse = Nothing
         Dim req As WebRequest
         Dim Root As XmlElement
         Dim xn, ver As XmlNodeList
@@ -382,7 +383,8 @@ Partial Class _default
                 req.Proxy = wpDefault
             End If
 
-            writer = New XmlTextReader(req.GetResponse().GetResponseStream())
+            resp = req.GetResponse()
+            writer = New XmlTextReader(resp.GetResponseStream())
             writer.DtdProcessing = DtdProcessing.Ignore
             writer.XmlResolver = Nothing
 
@@ -429,6 +431,9 @@ Partial Class _default
             Else
                 HttpContext.Current.Response.Redirect("/error/httprequesttimeout.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace))
             End If
+        Finally
+            If writer IsNot Nothing Then writer.Close()
+            If resp IsNot Nothing Then resp.Close()
         End Try
     End Sub
 
@@ -1756,7 +1761,7 @@ Partial Class _default
             Dim RemoteSessionLauncherHelpButton As LinkButton = CType(RadMenu8.FindItemByValue("HelpTemplate").FindControl("RemoteSessionLauncherHelpButton2"), LinkButton)
             RemoteSessionLauncherHelpButton.Enabled = False
             RemoteSessionLauncherHelpButton.OnClientClick = Nothing
-            RemoteSessionLauncherHelpButton.CssClass = "NaviationLinkButton_Disabled"
+            RemoteSessionLauncherHelpButton.CssClass = "vPopOutMenuItem_Disabled"
             RemoteSessionLauncherHelpButton.ToolTip = "This feature is not enabled for your account."
             If Session("DisableMenusWithNoAccess") = False Then
                 RemoteSessionLauncherHelpButton.Visible = False
