@@ -260,7 +260,7 @@ Partial Class passwords_documents_passworddocuments
 
             Dim cmd As OleDbCommand
             Dim con As OleDbConnection
-            Dim rdr As OleDbDataReader
+            Dim rdr As OleDbDataReader = Nothing
             Dim DatabaseConn As String = ""
             Dim SQL As String
             Dim RecordCount As Integer = 0
@@ -269,26 +269,29 @@ Partial Class passwords_documents_passworddocuments
 
             con = New Data.OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             cmd = New OleDbCommand(SQL, con)
-            con.Open()
+            Try
+                con.Open()
 
-            SQL = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
-            SQL &= "FROM [Passwords] "
-            SQL &= "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID "
-            SQL &= "WHERE (Passwords.LinkID = ?)"
+                SQL = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
+                SQL &= "FROM [Passwords] "
+                SQL &= "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID "
+                SQL &= "WHERE (Passwords.LinkID = ?)"
 
-            cmd = New OleDbCommand(SQL, con)
-            cmd.Parameters.AddWithValue("LinkID", Session("LinkID"))
-            rdr = cmd.ExecuteReader
+                cmd = New OleDbCommand(SQL, con)
+                cmd.Parameters.AddWithValue("LinkID", Session("LinkID"))
+                rdr = cmd.ExecuteReader
 
-            If rdr.HasRows Then
-                Do While rdr.Read
-                    Passwordstate.Document.DeleteDocument(rdr("PasswordID"), rdr("PasswordListID"), rdr("Title"), rdr("PasswordList"), DocumentName)
-                Loop
-            End If
+                If rdr.HasRows Then
+                    Do While rdr.Read
+                        Passwordstate.Document.DeleteDocument(rdr("PasswordID"), rdr("PasswordListID"), rdr("Title"), rdr("PasswordList"), DocumentName)
+                    Loop
+                End If
 
-            rdr.Dispose()
-            cmd.Dispose()
-            con.Dispose()
+            Finally
+                If rdr IsNot Nothing Then rdr.Dispose()
+                cmd.Dispose()
+                con.Dispose()
+            End Try
 
         Else
             Passwordstate.Document.DeleteDocument(Session("PasswordID"), Session("PasswordListID"), Session("Title"), Session("PasswordList"), DocumentName)
