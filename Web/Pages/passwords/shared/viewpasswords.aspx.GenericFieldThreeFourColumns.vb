@@ -68,7 +68,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control322(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim ctrl As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(ctrl.BindingContainer, Telerik.Web.UI.GridItem)
-        ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField3")), System.Globalization.CultureInfo.CurrentCulture))
+        ctrl.SetDataBoundString(0, System.Convert.ToString(EncodeScriptUrlArgument(Me.Eval("GenericField3")), System.Globalization.CultureInfo.CurrentCulture))
         ctrl.SetDataBoundString(1, System.Convert.ToString(iif(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField3").ToString()) Is DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField3").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField3"))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -283,7 +283,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control335(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim ctrl As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(ctrl.BindingContainer, Telerik.Web.UI.GridItem)
-        ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField4")), System.Globalization.CultureInfo.CurrentCulture))
+        ctrl.SetDataBoundString(0, System.Convert.ToString(EncodeScriptUrlArgument(Me.Eval("GenericField4")), System.Globalization.CultureInfo.CurrentCulture))
         ctrl.SetDataBoundString(1, System.Convert.ToString(iif(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField4").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
