@@ -216,7 +216,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control395(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim TemplateControl As System.Web.UI.DataBoundLiteralControl = CType(sender,System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(TemplateControl.BindingContainer,Telerik.Web.UI.GridItem)
-        TemplateControl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Eval("GenericField7")), System.Globalization.CultureInfo.CurrentCulture))
+        TemplateControl.SetDataBoundString(0, System.Convert.ToString(EncodeScriptUrlArgument(Eval("GenericField7")), System.Globalization.CultureInfo.CurrentCulture))
         TemplateControl.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString)="", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -376,7 +376,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control402(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim TemplateControl As System.Web.UI.DataBoundLiteralControl = CType(sender,System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(TemplateControl.BindingContainer,Telerik.Web.UI.GridItem)
-        TemplateControl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Eval("GenericField7")), System.Globalization.CultureInfo.CurrentCulture))
+        TemplateControl.SetDataBoundString(0, System.Convert.ToString(EncodeScriptUrlArgument(Eval("GenericField7")), System.Globalization.CultureInfo.CurrentCulture))
         TemplateControl.SetDataBoundString(1, System.Convert.ToString(Microsoft.VisualBasic.IIf((System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString) Is System.DBNull.Value) Or (System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField7").ToString = ""), "&nbsp;", System.Web.HttpUtility.HtmlEncode(Eval("GenericField7"))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
