@@ -120,7 +120,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control435(sender As Object, e As System.EventArgs)
 
         Dim cellItem As Telerik.Web.UI.GridItem = CType(CType(sender, System.Web.UI.DataBoundLiteralControl).BindingContainer, Telerik.Web.UI.GridItem)
-        CType(sender, System.Web.UI.DataBoundLiteralControl).SetDataBoundString(0, System.Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("GenericField9")), System.Globalization.CultureInfo.CurrentCulture))
+        CType(sender, System.Web.UI.DataBoundLiteralControl).SetDataBoundString(0, System.Convert.ToString(EncodeScriptUrlArgument(Me.Eval("GenericField9")), System.Globalization.CultureInfo.CurrentCulture))
         CType(sender, System.Web.UI.DataBoundLiteralControl).SetDataBoundString(1, System.Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(cellItem.DataItem, "GenericField9").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
@@ -293,7 +293,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control442(sender As Object, e As System.EventArgs)
 
         Dim cellItem As Telerik.Web.UI.GridItem = CType(CType(sender, System.Web.UI.DataBoundLiteralControl).BindingContainer, Telerik.Web.UI.GridItem)
-        CType(sender, System.Web.UI.DataBoundLiteralControl).SetDataBoundString(0, System.Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("GenericField9")), System.Globalization.CultureInfo.CurrentCulture))
+        CType(sender, System.Web.UI.DataBoundLiteralControl).SetDataBoundString(0, System.Convert.ToString(EncodeScriptUrlArgument(Me.Eval("GenericField9")), System.Globalization.CultureInfo.CurrentCulture))
         CType(sender, System.Web.UI.DataBoundLiteralControl).SetDataBoundString(1, System.Convert.ToString(IIf((HttpUtility.HtmlEncode(DataBinder.Eval(cellItem.DataItem, "GenericField9").ToString()) Is DBNull.Value) Or DataBinder.Eval(cellItem.DataItem, "GenericField9").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Me.Eval("GenericField9"))), System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
