@@ -104,7 +104,7 @@ Namespace ASP
             Dim container As GridItem
             Dim literal As DataBoundLiteralControl = DirectCast(sender, DataBoundLiteralControl)
             container = DirectCast(literal.BindingContainer, GridItem)
-            literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Eval("URL")), System.Globalization.CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(0, Convert.ToString(EncodeScriptUrlArgument(Eval("URL")), System.Globalization.CultureInfo.CurrentCulture))
             literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("URL"))), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
