@@ -28,9 +28,9 @@ Partial Public Class passwords_shared_accessrequestprep
             litHead.Text = Environment.NewLine & Common.ReturnCSSStyling()
 
             Dim sqlStatement As String = ""
-            Dim connection As OleDbConnection
-            Dim command As OleDbCommand
-            Dim reader As OleDbDataReader
+            Dim connection As OleDbConnection = Nothing
+            Dim command As OleDbCommand = Nothing
+            Dim reader As OleDbDataReader = Nothing
             Dim ReturnUrl As String = ""
 
 
@@ -86,6 +86,10 @@ Partial Public Class passwords_shared_accessrequestprep
                     HttpContext.Current.Session("stacktrace") = ex.StackTrace.ToString()
                     Common.AddDebugInfoData("General Error", "Error Code = " & ex.Message.ToString() & ", StackTrace = " & ex.StackTrace.ToString(), "Error")
                 End If
+            Finally
+                If Not reader Is Nothing Then reader.Dispose()
+                If Not command Is Nothing Then command.Dispose()
+                If Not connection Is Nothing Then connection.Dispose()
             End Try
 
         End If
