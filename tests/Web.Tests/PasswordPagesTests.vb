@@ -28,7 +28,11 @@ Public Class PasswordPagesTests
         NewPassword(list, "Web01")
         site.Execute("UPDATE [Passwords] SET LinkID = PasswordID WHERE PasswordID = ?", NewPassword(list, "Db01"))
         NewPassword(NewList("Other"), "Mail01")
+        site.Execute("UPDATE [PasswordLists] SET GenericField1FieldType = '7' WHERE PasswordListID = ?", list)
+        site.Execute("UPDATE [Passwords] SET GenericField1 = ? WHERE Title = 'Web01'", Encrypt(site, "http://portal/d'arcy"))
         Dim p = site.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & list)
+        ' The launch link of a URL field keeps the URL's quote inside its script string.
+        Assert.Contains("MM_openBrWindow('http://portal/d\u0027arcy');", p.Html)
         Assert.Contains(">Web01<", p.Html)
         Assert.Contains(">Db01<", p.Html)
         Assert.Contains(">Port</a></th>", p.Html)

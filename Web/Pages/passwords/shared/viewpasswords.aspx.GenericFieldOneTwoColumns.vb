@@ -26,7 +26,7 @@ Namespace ASP
         Public Sub __DataBind__control275(ByVal sender As Object, ByVal e As EventArgs)
             Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             Dim container As GridItem = CType(CObj(literal.BindingContainer), GridItem)
-            literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("GenericField1")), CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(0, Convert.ToString(EncodeScriptUrlArgument(Me.Eval("GenericField1")), CultureInfo.CurrentCulture))
             literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField1").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
         End Sub
 
@@ -135,7 +135,7 @@ Namespace ASP
         Public Sub __DataBind__control282(ByVal sender As Object, ByVal e As EventArgs)
             Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             Dim container As GridItem = CType(CObj(literal.BindingContainer), GridItem)
-            literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("GenericField1")), CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(0, Convert.ToString(EncodeScriptUrlArgument(Me.Eval("GenericField1")), CultureInfo.CurrentCulture))
             literal.SetDataBoundString(1, Convert.ToString(IIf(CObj(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField1").ToString())) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField1").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Me.Eval("GenericField1"))), CultureInfo.CurrentCulture))
         End Sub
 
@@ -321,7 +321,7 @@ Namespace ASP
         Public Sub __DataBind__control295(ByVal sender As Object, ByVal e As EventArgs)
             Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             Dim container As GridItem = CType(CObj(literal.BindingContainer), GridItem)
-            literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Me.Eval("GenericField2")), CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(0, Convert.ToString(EncodeScriptUrlArgument(Me.Eval("GenericField2")), CultureInfo.CurrentCulture))
             literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField2").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
         End Sub
 

@@ -102,7 +102,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim container As GridItem
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         container = CType(target.BindingContainer, GridItem)
-        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Eval("GenericField2")), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString(EncodeScriptUrlArgument(Eval("GenericField2")), CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(IIf(CObj(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField2").ToString())) Is DBNull.Value Or DataBinder.Eval(container.DataItem, "GenericField2").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("GenericField2"))), CultureInfo.CurrentCulture))
     End Sub
 
@@ -298,7 +298,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim container As GridItem
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
         container = CType(target.BindingContainer, GridItem)
-        target.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(Eval("GenericField3")), CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, Convert.ToString(EncodeScriptUrlArgument(Eval("GenericField3")), CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField3").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
     End Sub
 

@@ -187,7 +187,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
     Public Sub __DataBind__control355(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim ctrl As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(ctrl.BindingContainer, Telerik.Web.UI.GridItem)
-        ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField5")), System.Globalization.CultureInfo.CurrentCulture))
+        ctrl.SetDataBoundString(0, System.Convert.ToString(EncodeScriptUrlArgument(Me.Eval("GenericField5")), System.Globalization.CultureInfo.CurrentCulture))
         ctrl.SetDataBoundString(1, System.Convert.ToString(iif(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
