@@ -71,6 +71,26 @@ Public Class DuoLoginTests
         Dim p = PushAndPoll(SendPush("TESTDOMAIN\jsmith", "Summer2024!", "mjones"))
         Assert.Contains("Status: Dou Authentication Failed", p.Html)
         Assert.Null(p.Location)
+        ' the status polled is that of the push this sign-in sent, not of a transaction posted in its place
+        Dim approved = site.PostBack(SendPush("TESTDOMAIN\admin", "Adm1n!Pass", "admin"), "SendPushButton2").Fields("txid")
+        p = site.PostBack(SendPush("TESTDOMAIN\jsmith", "Summer2024!", "mjones"), "SendPushButton2")
+        p = site.PostBack(p, "Timer2", New Dictionary(Of String, String) From {{"txid", approved}})
+        Assert.Contains("Status: Dou Authentication Failed", p.Html)
+        Assert.Null(p.Location)
+    End Sub
+
+    <Fact>
+    Public Sub DomainListAndUserIDAreFilledInFromTheSessionsUserID()
+        site.Execute("UPDATE [SystemSettings] SET ShowDomainsLoginScreens = 1, AutoPopManualUserID = 1")
+        Try
+            Dim p = LoginPage()
+            Assert.Contains("name=""UserID"" id=""UserID_Input"" value=""admin""", p.Html)
+            ' a local account's user ID, as a sign-in attempt with the Local Login Account leaves it, has no domain part
+            site.PostBack(p, "SendPushButton", New Dictionary(Of String, String) From {{"UserID$context", "1"}, {"UserID", "localuser"}, {"Password", "wrong"}, {"Username", "jsmith"}})
+            Assert.Contains("name=""UserID"" id=""UserID_Input"" value=""localuser""", site.Get("/logins/duoad.aspx").Html)
+        Finally
+            site.Execute("UPDATE [SystemSettings] SET ShowDomainsLoginScreens = 0, AutoPopManualUserID = 0")
+        End Try
     End Sub
 
     <Fact>

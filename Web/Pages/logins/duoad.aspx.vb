@@ -100,7 +100,7 @@ Public Class logins_duoad
                         End If
                     Next
 
-                    UserID.Text = UserIDParts(1)
+                    UserID.Text = UserIDParts(UserIDParts.Length - 1)
                 Else
                     UserID2.Text = Session("UserID")
                 End If
@@ -249,6 +249,7 @@ Public Class logins_duoad
         Counter = 0
 
         Session.Remove("DuoFirstFactorUserID")
+        Session.Remove("DuoTxid")
 
         If Username.Text = "" Then
             StatusLabel.Text = "Status: Username cannot be blank."
@@ -390,6 +391,7 @@ Public Class logins_duoad
                     If result.ContainsKey("txid") Then
 
                         txid.Text = result("txid").ToString()
+                        Session("DuoTxid") = txid.Text
 
                         DisableControls()
 
@@ -519,9 +521,9 @@ Public Class logins_duoad
 
 
         Dim prams As Dictionary(Of String, String) = New Dictionary(Of String, String)()
-        prams("txid") = txid.Text
+        prams("txid") = Convert.ToString(Session("DuoTxid"))
 
-        If txid.Text = "" Then
+        If prams("txid") = "" Then
 
             StatusLabel.Text = "Status: Push Notification Not Sent Yet"
             StatusLabel.ForeColor = Color.Red
